@@ -1,0 +1,165 @@
+Option Strict On
+Imports System.IO
+Imports System.Drawing.Text
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraEditors
+Imports DevExpress.Utils
+Imports System.Windows.Forms
+
+
+Namespace MobileAdapterTool
+Partial Public Class Main
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents DockControl As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents MainBar As DevExpress.XtraBars.Bar
+    Friend WithEvents FirstToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SecondToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ThirdToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FourthToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FifthToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents StatusItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents PathRepositoryEdit As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents SixthToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SeventhToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EighthToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NinthToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FirstLabel As System.Windows.Forms.Label
+    Friend WithEvents SecondLabel As System.Windows.Forms.Label
+    Friend WithEvents TargetFileEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CompatBrowserPathEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BrowseCompatButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BrowseWebConfigButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SaveCompatCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SaveWebConfigCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ChangeCompatButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ChangeWebConfigButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PathLabelControl As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents AssemblyPathEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ResetCompatButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GacInstallButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents HelpToolButton As DevExpress.XtraBars.BarButtonItem
+
+    Private Sub SaveBrowserPathSettings(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            If SaveCompatCheck.Checked = True Then
+                If CompatBrowserPathEdit.Text <> "" Then
+                    ' The setting is rewritten only when the path differs from the stored one.
+                    If CompatBrowserPathEdit.Text <> My.Settings.DefaultCompatBrowserPath.ToString Then
+                        My.Settings.DefaultCompatBrowserPath = CompatBrowserPathEdit.Text
+                        My.Settings.SaveCompatBrowserPath = True
+                    End If
+                Else
+                    My.Settings.DefaultCompatBrowserPath = My.Settings.DefaultPath
+                    SaveCompatCheck.Checked = False
+                    My.Settings.SaveCompatBrowserPath = False
+                End If
+            End If
+            If SaveWebConfigCheck.Checked = True Then
+                If TargetFileEdit.Text <> "" Then
+                    If TargetFileEdit.Text <> My.Settings.DefaultWebConfigPath.ToString Then
+                        My.Settings.DefaultWebConfigPath = TargetFileEdit.Text
+                        My.Settings.SaveWebConfigPath = True
+                    End If
+                Else
+                    My.Settings.DefaultWebConfigPath = My.Settings.DefaultPath
+                    My.Settings.SaveWebConfigPath = False
+                End If
+            End If
+            ' These two lines override the flags set above. Unchecking the compat box on an empty
+            ' path therefore stores False.
+            My.Settings.SaveCompatBrowserPath = SaveCompatCheck.Checked
+            My.Settings.SaveWebConfigPath = SaveWebConfigCheck.Checked
+            ' Settings are written to disk only when at least one box is checked. Otherwise the
+            ' values assigned above last only for this session.
+            If SaveCompatCheck.Checked = True Or SaveWebConfigCheck.Checked = True Then
+                My.Settings.Save()
+            End If
+        Catch ex As Exception
+            ' The form is closing, so the status bar is the only place this message can appear.
+            StatusItem.Caption = BuildErrorMessage(ex, "Application closing")
+        End Try
+    End Sub
+
+    Private Sub OnMainLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Try
+
+            UpdateLicenseState()
+            ' Without a checked license the splash screen always shows, whatever ShowSplashScreen
+            ' says.
+            If _licenseChecked = True Then
+                If My.Settings.ShowSplashScreen = True Then
+                    SplashScreen.Show()
+                End If
+            Else
+                SplashScreen.Show()
+            End If
+
+            ClearErrorLists()
+
+            Me.Visible = True 'Show the form so we can see things going on in the background
+            ' Saved paths and check states must be loaded before the tips window opens on top of
+            ' the form.
+            SettingsLoad()
+            If My.Settings.ShowAtStartup = True Then
+                Dim NewfrmTips As New frmTipsNew
+                NewfrmTips.Show()
+            End If
+
+        Catch ex As Exception
+            BuildErrorMessage(ex, "Loading application")
+        End Try
+    End Sub
+
+    Protected Sub SettingsLoad()
+
+        Try
+            With My.Settings
+                ' An empty stored path leaves the edit's current text unchanged instead of
+                ' blanking it.
+                If .DefaultCompatBrowserPath <> "" Then CompatBrowserPathEdit.Text = My.Settings.DefaultCompatBrowserPath
+                If .DefaultWebConfigPath <> "" Then TargetFileEdit.Text = My.Settings.DefaultWebConfigPath
+                SaveCompatCheck.Checked = .SaveCompatBrowserPath
+                SaveWebConfigCheck.Checked = .SaveWebConfigPath
+
+                ' The Change buttons follow the saved check state and are usable only while that
+                ' path is being remembered.
+                ChangeCompatButton.Enabled = SaveCompatCheck.Checked
+                ChangeWebConfigButton.Enabled = SaveWebConfigCheck.Checked
+
+            End With
+        Catch ex As Exception
+            Dim message As String = BuildErrorMessage(ex, "Setting configuration values from config file")
+        End Try
+
+    End Sub
+
+#Region "Some menu click handlers"
+
+    Public Shared Sub ShowHelp(ByVal parent As System.Windows.Forms.Control, ByVal url As String)
+
+        Exit Sub
+
+    End Sub
+
+#End Region
+
+    Private Sub UpdateStatusCaption()
+
+        Try
+
+            ' The caption is cleared only when both paths are filled. An earlier error message
+            ' stays visible until then.
+            If Not InputPathEdit.Text = "" And Not OutputPathEdit.Text = "" Then StatusItem.Caption = ""
+
+        Catch ex As Exception
+
+            StatusItem.Caption = BuildErrorMessage(ex, "Show app version in status bar")
+
+        End Try
+
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,452 @@
+Imports System.Reflection
+Imports System.Text
+Imports DevExpress.XtraEditors
+Imports Licensing
+
+Namespace MobileAdapterTool
+Partial Public Class Main
+    Inherits XtraForm
+
+    Private Sub ClearErrorLists()
+        Try
+            FirstNamespaceCombo.Items.Clear()
+            SecondNamespaceCombo.Items.Clear()
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8287))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Returns the picked library's full display name (name, version, culture, public key token),
+    ''' or "" if the dialog is cancelled or its types fail to load. Only ReflectionTypeLoadException
+    ''' is caught here; other load errors reach the caller's handler.
+    ''' </summary>
+    Private Function LoadAssemblyNamespaces(ByVal toLoad As String) As String
+
+        Dim dialog As OpenFileDialog = New OpenFileDialog
+        dialog.Title = StringTable.GetString(8306)
+        dialog.Filter = StringTable.GetString(8331)
+
+        ' UseDefaultPath always opens in the configured folder; otherwise the dialog starts in the
+        ' folder of the last library that loaded.
+        If (AppConfig.Settings.UseDefaultPath) Then
+            dialog.InitialDirectory = AppConfig.Settings.DefaultPath
+        Else
+            dialog.InitialDirectory = AppConfig.Settings.LastPath
+        End If
+
+        Try
+            If (dialog.ShowDialog = System.Windows.Forms.DialogResult.OK) Then
+
+                Dim asm As Assembly = Nothing
+
+                asm = Assembly.LoadFrom(dialog.FileName)
+
+                Dim sbasmfullname As New StringBuilder()
+
+                Dim asmKeyName As AssemblyName = asm.GetName()
+
+                ' toLoad picks which combo is cleared and filled. A value matching neither key
+                ' still lists the types and saves LastPath, but fills no combo and returns "".
+                If toLoad = StringTable.GetString(8368) Then
+
+
+                    Dim asmKeyNamestring As String = asmKeyName.ToString()
+
+                    sbasmfullname.Append(asmKeyNamestring)
+
+                    FirstNamespaceCombo.Items.Clear()
+
+                ElseIf toLoad = StringTable.GetString(8383) Then
+
+
+                    Dim asmKeyNamestring As String = asmKeyName.ToString()
+
+                    sbasmfullname.Append(asmKeyNamestring)
+
+
+
+                    AssemblyPathEdit.Text = dialog.FileName
+
+                    SecondNamespaceCombo.Items.Clear()
+
+                End If
+
+                Dim types As Type() = Nothing
+
+                types = asm.GetTypes()
+
+                Dim namespaces As HashSet(Of String) = New HashSet(Of String)
+                For Each tt As Type In types
+                    Dim nn As String = tt.Namespace
+                    ' Types in the global namespace have no namespace, so skip them before ToUpper
+                    ' is called on a null value.
+                    If nn Is Nothing Then Continue For
+                    If toLoad = StringTable.GetString(8368) Then
+                        ' The combo check keeps each namespace listed once, even though many types
+                        ' share it.
+                        If Not FirstNamespaceCombo.Items.Contains(nn) Then
+                            ' The name is upper-cased before the test, so the excluded text only
+                            ' ever matches if that key is itself upper case.
+                            If nn.ToUpper.Contains(StringTable.GetString(8396)) Then
+                            Else
+                                FirstNamespaceCombo.Items.Add(nn)
+                            End If
+                        End If
+                    ElseIf toLoad = StringTable.GetString(8383) Then
+                        If Not SecondNamespaceCombo.Items.Contains(nn) Then
+                            If nn.ToUpper.Contains(StringTable.GetString(8396)) Then
+                            Else
+                                SecondNamespaceCombo.Items.Add(nn)
+                                AssemblyPathEdit.Text = dialog.FileName
+                            End If
+                        End If
+                    End If
+
+                Next
+
+                asmKeyName = Nothing
+
+                ' LastPath is only updated after a library has been picked and all its types have
+                ' loaded.
+                AppConfig.Settings.LastPath = System.IO.Path.GetDirectoryName(dialog.FileName)
+                AppConfig.Settings.Save()
+
+                Return sbasmfullname.ToString()
+
+            End If
+
+        Catch typeEx As ReflectionTypeLoadException
+
+            Dim sb As New StringBuilder
+            ' Each loader exception describes one type that failed to load; they are all joined
+            ' into one message box.
+            For Each Exception As Exception In typeEx.LoaderExceptions
+                sb.Append(Exception.ToString())
+            Next
+            Dim box As DialogResult = MessageBox.Show(sb.ToString())
+
+            StatusItem.Caption = BuildErrorMessage(typeEx, StringTable.GetString(8401))
+        End Try
+
+        ' Reached on cancel or after a type-load failure, so the label is cleared instead of
+        ' keeping the old name.
+        Return ""
+
+    End Function
+
+    ''' <summary>
+    ''' Joins the bytes using one format per byte. An empty token, as an unsigned library has, gives
+    ''' "". Any error shows in the status bar and also returns "".
+    ''' </summary>
+    Private Function FormatByteArray(ByVal byteArray As Byte()) As String
+        Dim i As Integer
+        Dim sB As String = String.Empty
+        i = 0
+        Dim s As String = ""
+        Try
+            While i < byteArray.Length
+                sB += String.Format(StringTable.GetString(8416), _
+                    byteArray(i))
+                i += 1
+            End While
+            s = sB
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8427))
+        End Try
+        Return s
+    End Function
+
+    ''' <summary>
+    ''' The label receives the full display name, which BuildComparisonReport later writes into the
+    ''' generated text.
+    ''' </summary>
+    Private Sub ShowScanResult(ByVal b As LabelControl, ByVal tooltoLoad As String)
+        Try
+            b.Text = LoadAssemblyNamespaces(tooltoLoad)
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8444))
+        End Try
+    End Sub
+
+#Region "enable or disable"
+
+    Private Sub OnScanButtonClick(ByVal sender As System.Object, _
+                           ByVal e As System.EventArgs)
+
+        EnableControlsOnLoad()
+
+    End Sub
+
+
+    Private Function BuildErrorMessage(ByVal ex As Exception, _
+        ByVal into_method As String) As String
+        Return StringTable.GetString(8461) + _
+            ex.Message + _
+            StringTable.GetString(8508) + _
+            into_method + _
+            StringTable.GetString(8513)
+
+    End Function
+
+    ''' <summary>
+    ''' Step one of the workflow: loading the first library unlocks the second scan and both alias
+    ''' inputs. This happens whether or not a library was picked; ResetAllControls locks them again.
+    ''' </summary>
+    Private Sub EnableControlsOnLoad()
+        Try
+
+            ShowScanResult(FirstAssemblyLabel, StringTable.GetString(8368))
+
+
+            SecondToolButton.Enabled = True
+            FirstInputControl.Enabled = True
+            SecondInputControl.Enabled = True
+
+
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8516))
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Step two: the compare button is only enabled from here. BuildComparisonReport then enables
+    ''' the fourth button.
+    ''' </summary>
+    Private Sub ProcessSecondAssembly()
+        Try
+
+            ShowScanResult(SecondAssemblyLabel, StringTable.GetString(8383))
+
+            ThirdToolButton.Enabled = True
+
+
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8537))
+        End Try
+    End Sub
+
+
+    Private Sub OnSecondScanClick(ByVal sender As System.Object, _
+                           ByVal e As System.EventArgs)
+        ProcessSecondAssembly()
+    End Sub
+
+    Private Sub OnResetClick(ByVal sender As System.Object, _
+                           ByVal e As System.EventArgs)
+        ResetAllControls()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the form back to its starting state, with every later step disabled, both names and
+    ''' lists empty, and all generated text removed.
+    ''' </summary>
+    Private Sub ResetAllControls()
+        Try
+            SecondToolButton.Enabled = False
+            ThirdToolButton.Enabled = False
+            FirstInputControl.Enabled = False
+            SecondInputControl.Enabled = False
+            FirstAssemblyLabel.Text = ""
+            SecondAssemblyLabel.Text = ""
+            ClearErrorLists()
+            StatusItem.Caption = ""
+            SourceTextBox.Text = ""
+            TargetTextBox.Text = ""
+            FirstNamespaceCombo.Items.Clear()
+            SecondNamespaceCombo.Items.Clear()
+            FirstAliasTextBox.Text = ""
+            SecondAliasTextBox.Text = ""
+            AssemblyPathEdit.Text = ""
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8556))
+        End Try
+    End Sub
+
+    Private Sub ShowPublicKeyToken(ByVal sender As System.Object, _
+                                           ByVal e As System.EventArgs)
+
+        Dim o As New OpenFileDialog
+        o.Title = StringTable.GetString(8306)
+        o.Filter = StringTable.GetString(8331)
+
+        Try
+            If (o.ShowDialog = System.Windows.Forms.DialogResult.OK) Then
+                Dim lAsmItem As System.Reflection.Assembly = System.Reflection.Assembly.LoadFrom(o.FileName)
+
+                Dim bytes() As Byte = lAsmItem.GetName().GetPublicKeyToken()
+                Dim box As DialogResult = MessageBox.Show(FormatByteArray(bytes))
+            End If
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8573))
+        End Try
+    End Sub
+
+    Private Sub OnPublicKeyClick(ByVal sender As System.Object, _
+                                           ByVal e As System.EventArgs)
+        UpdateStatusCaption()
+    End Sub
+
+#End Region
+
+#Region "Dialog Launchers"
+
+    Private Sub OnCompareClick(ByVal sender As System.Object, _
+                                  ByVal e As System.EventArgs)
+        BuildComparisonReport()
+    End Sub
+
+    Private Sub BuildComparisonReport()
+        ' Both namespaces must be chosen, because each one goes into the generated text.
+        If FirstNamespaceCombo.Text = "" Or SecondNamespaceCombo.Text = "" Then
+
+            StatusItem.Caption = StringTable.GetString(8620)
+            Return
+
+        End If
+
+        ' The report is refused if either library name contains this marker after its first
+        ' character. Index 0 is not counted.
+        If FirstAssemblyLabel.Text.IndexOf(StringTable.GetString(8760)) > 0 Or SecondAssemblyLabel.Text.IndexOf(StringTable.GetString(8760)) > 0 Then
+            StatusItem.Caption = StringTable.GetString(8799)
+            Return
+
+        End If
+        Try
+
+            ' The alias part is only added when an alias was typed, so an empty box leaves no
+            ' separator behind.
+            SourceTextBox.Text = _
+                StringTable.GetString(8890) + _
+                FirstNamespaceCombo.Text & _
+                IIf(FirstAliasTextBox.Text <> "", StringTable.GetString(585) + FirstAliasTextBox.Text, "") & _
+                 StringTable.GetString(8939) & FirstAssemblyLabel.Text & """"c & _
+                 StringTable.GetString(8944)
+
+            SourceTextBox.Text += _
+                 StringTable.GetString(8947) + _
+                 SecondNamespaceCombo.Text & _
+                 IIf(SecondAliasTextBox.Text <> "", StringTable.GetString(585) + SecondAliasTextBox.Text, "") & _
+                 StringTable.GetString(8939) & SecondAssemblyLabel.Text & """"c & _
+                 StringTable.GetString(8980)
+
+
+            TargetTextBox.Text = _
+            StringTable.GetString(8987) + SecondAssemblyLabel.Text + StringTable.GetString(9034) + SecondNamespaceCombo.Text + _
+            StringTable.GetString(9061)
+
+
+            ' ForeColor recolors the whole box, so it must be set before the individual matches
+            ' are colored. Setting it afterwards would wipe them out.
+            If AppConfig.Settings.doColorCode = True Then
+
+                SourceTextBox.SelectionStart = 0
+                SourceTextBox.ForeColor = Color.Blue
+
+                SourceTextBox.SelectionStart = SourceTextBox.Find(StringTable.GetString(9172))
+                SourceTextBox.SelectionColor = Color.Blue
+
+                SourceTextBox.SelectionStart = SourceTextBox.Find(StringTable.GetString(9175))
+                SourceTextBox.SelectionColor = Color.Brown
+
+                ChangeColor(SourceTextBox, Color.Red, StringTable.GetString(9190))
+                ChangeColor(SourceTextBox, Color.Blue, StringTable.GetString(9213))
+                ChangeColor(SourceTextBox, Color.Red, StringTable.GetString(9216))
+                ChangeColor(SourceTextBox, Color.Blue, StringTable.GetString(9213))
+
+                TargetTextBox.SelectionStart = 0
+                TargetTextBox.ForeColor = Color.Blue
+
+
+                ChangeColor(TargetTextBox, Color.Blue, StringTable.GetString(9172))
+                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9239))
+                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9256))
+                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9275))
+                TargetTextBox.SelectionStart = TargetTextBox.Find(StringTable.GetString(9292))
+                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9295))
+                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9306))
+                ChangeColor(TargetTextBox, Color.Brown, StringTable.GetString(9341))
+
+
+            End If
+
+
+            ' The fourth button only becomes usable once the text has been built without an
+            ' exception.
+            FourthToolButton.Enabled = True
+
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(9364))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Find selects the first match of txt and SelectionColor colors that selection, so each call
+    ''' colors only one occurrence.
+    ''' </summary>
+    Protected Sub ChangeColor(ByVal rtf As RichTextBox, ByVal col As Color, ByVal txt As String)
+        rtf.SelectionStart = rtf.Find(txt)
+        rtf.SelectionColor = col
+    End Sub
+
+    Private Sub OnFocusSearchClick(ByVal sender As System.Object, _
+              ByVal e As System.EventArgs)
+        CopySelectedText()
+    End Sub
+
+
+    Private Sub OnExitClick(ByVal sender As System.Object, _
+              ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
+
+    Private Sub OnOptionsClick(ByVal sender As System.Object, _
+              ByVal e As System.EventArgs)
+        Dim box As DialogResult = AppProject.Forms.OptionsForm.ShowDialog()
+    End Sub
+
+    Private Sub OnMenuItemClick(ByVal sender As System.Object, _
+              ByVal e As System.EventArgs)
+        Dim item As ToolStripMenuItem = ToolsMenuItem
+    End Sub
+
+    Private Sub OnFocusedCopyClick(ByVal sender As System.Object, _
+              ByVal e As System.EventArgs)
+        CopySelectedText()
+    End Sub
+
+    ''' <summary>
+    ''' The source box gets focus first. The target box is only tried when the source box cannot
+    ''' take focus.
+    ''' </summary>
+    Private Sub CopySelectedText()
+        Try
+            If SourceTextBox.Focus = True Then
+                CopyText(SourceTextBox)
+                Return
+            ElseIf TargetTextBox.Focus = True Then
+                CopyText(TargetTextBox)
+            End If
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(9383))
+        End Try
+    End Sub
+
+    Private Sub SelectFocusedText()
+        Try
+            If SourceTextBox.Focus = True Then
+                CutText(SourceTextBox)
+                Return
+            ElseIf TargetTextBox.Focus = True Then
+                CutText(TargetTextBox)
+            End If
+        Catch ex As Exception
+            StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(9396))
+        End Try
+    End Sub
+
+#End Region
+
+
+End Class
+End Namespace
