@@ -39,6 +39,7 @@ Partial Public Class Main
     Friend WithEvents ResetCompatButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GacInstallButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents HelpToolButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PublicKeyTokenButton As DevExpress.XtraBars.BarButtonItem
 
     Private Sub SaveBrowserPathSettings(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
@@ -90,10 +91,10 @@ Partial Public Class Main
             ' says.
             If _licenseChecked = True Then
                 If My.Settings.ShowSplashScreen = True Then
-                    SplashScreen.Show()
+                    SplashScreen1.Show()
                 End If
             Else
-                SplashScreen.Show()
+                SplashScreen1.Show()
             End If
 
             ClearErrorLists()
@@ -151,7 +152,7 @@ Partial Public Class Main
 
             ' The caption is cleared only when both paths are filled. An earlier error message
             ' stays visible until then.
-            If Not InputPathEdit.Text = "" And Not OutputPathEdit.Text = "" Then StatusItem.Caption = ""
+            If Not CompatBrowserPathEdit.Text = "" And Not TargetFileEdit.Text = "" Then StatusItem.Caption = ""
 
         Catch ex As Exception
 

@@ -9,8 +9,8 @@ Partial Public Class Main
 
     Private Sub ClearErrorLists()
         Try
-            FirstNamespaceCombo.Items.Clear()
-            SecondNamespaceCombo.Items.Clear()
+            cboControl.Items.Clear()
+            cboMobile.Items.Clear()
         Catch ex As Exception
             StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8287))
         End Try
@@ -29,10 +29,10 @@ Partial Public Class Main
 
         ' UseDefaultPath always opens in the configured folder; otherwise the dialog starts in the
         ' folder of the last library that loaded.
-        If (AppConfig.Settings.UseDefaultPath) Then
-            dialog.InitialDirectory = AppConfig.Settings.DefaultPath
+        If (My.Settings.UseDefaultPath) Then
+            dialog.InitialDirectory = My.Settings.DefaultPath
         Else
-            dialog.InitialDirectory = AppConfig.Settings.LastPath
+            dialog.InitialDirectory = My.Settings.LastPath
         End If
 
         Try
@@ -55,7 +55,7 @@ Partial Public Class Main
 
                     sbasmfullname.Append(asmKeyNamestring)
 
-                    FirstNamespaceCombo.Items.Clear()
+                    cboControl.Items.Clear()
 
                 ElseIf toLoad = StringTable.GetString(8383) Then
 
@@ -68,7 +68,7 @@ Partial Public Class Main
 
                     AssemblyPathEdit.Text = dialog.FileName
 
-                    SecondNamespaceCombo.Items.Clear()
+                    cboMobile.Items.Clear()
 
                 End If
 
@@ -85,19 +85,19 @@ Partial Public Class Main
                     If toLoad = StringTable.GetString(8368) Then
                         ' The combo check keeps each namespace listed once, even though many types
                         ' share it.
-                        If Not FirstNamespaceCombo.Items.Contains(nn) Then
+                        If Not cboControl.Items.Contains(nn) Then
                             ' The name is upper-cased before the test, so the excluded text only
                             ' ever matches if that key is itself upper case.
                             If nn.ToUpper.Contains(StringTable.GetString(8396)) Then
                             Else
-                                FirstNamespaceCombo.Items.Add(nn)
+                                cboControl.Items.Add(nn)
                             End If
                         End If
                     ElseIf toLoad = StringTable.GetString(8383) Then
-                        If Not SecondNamespaceCombo.Items.Contains(nn) Then
+                        If Not cboMobile.Items.Contains(nn) Then
                             If nn.ToUpper.Contains(StringTable.GetString(8396)) Then
                             Else
-                                SecondNamespaceCombo.Items.Add(nn)
+                                cboMobile.Items.Add(nn)
                                 AssemblyPathEdit.Text = dialog.FileName
                             End If
                         End If
@@ -109,8 +109,8 @@ Partial Public Class Main
 
                 ' LastPath is only updated after a library has been picked and all its types have
                 ' loaded.
-                AppConfig.Settings.LastPath = System.IO.Path.GetDirectoryName(dialog.FileName)
-                AppConfig.Settings.Save()
+                My.Settings.LastPath = System.IO.Path.GetDirectoryName(dialog.FileName)
+                My.Settings.Save()
 
                 Return sbasmfullname.ToString()
 
@@ -196,12 +196,12 @@ Partial Public Class Main
     Private Sub EnableControlsOnLoad()
         Try
 
-            ShowScanResult(FirstAssemblyLabel, StringTable.GetString(8368))
+            ShowScanResult(lblCtrl, StringTable.GetString(8368))
 
 
             SecondToolButton.Enabled = True
-            FirstInputControl.Enabled = True
-            SecondInputControl.Enabled = True
+            GroupBox1.Enabled = True
+            GroupBox2.Enabled = True
 
 
         Catch ex As Exception
@@ -215,7 +215,7 @@ Partial Public Class Main
     Private Sub ProcessSecondAssembly()
         Try
 
-            ShowScanResult(SecondAssemblyLabel, StringTable.GetString(8383))
+            ShowScanResult(lblMobile, StringTable.GetString(8383))
 
             ThirdToolButton.Enabled = True
 
@@ -244,18 +244,18 @@ Partial Public Class Main
         Try
             SecondToolButton.Enabled = False
             ThirdToolButton.Enabled = False
-            FirstInputControl.Enabled = False
-            SecondInputControl.Enabled = False
-            FirstAssemblyLabel.Text = ""
-            SecondAssemblyLabel.Text = ""
+            GroupBox1.Enabled = False
+            GroupBox2.Enabled = False
+            lblCtrl.Text = ""
+            lblMobile.Text = ""
             ClearErrorLists()
             StatusItem.Caption = ""
             SourceTextBox.Text = ""
             TargetTextBox.Text = ""
-            FirstNamespaceCombo.Items.Clear()
-            SecondNamespaceCombo.Items.Clear()
-            FirstAliasTextBox.Text = ""
-            SecondAliasTextBox.Text = ""
+            cboControl.Items.Clear()
+            cboMobile.Items.Clear()
+            txtControlClass.Text = ""
+            txtMobileClass.Text = ""
             AssemblyPathEdit.Text = ""
         Catch ex As Exception
             StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8556))
@@ -263,7 +263,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub ShowPublicKeyToken(ByVal sender As System.Object, _
-                                           ByVal e As System.EventArgs)
+                                           ByVal e As System.EventArgs) Handles PublicKeyTokenButton.ItemClick
 
         Dim o As New OpenFileDialog
         o.Title = StringTable.GetString(8306)
@@ -282,7 +282,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub OnPublicKeyClick(ByVal sender As System.Object, _
-                                           ByVal e As System.EventArgs)
+                                           ByVal e As System.EventArgs) Handles CompatBrowserPathEdit.EditValueChanged, TargetFileEdit.EditValueChanged
         UpdateStatusCaption()
     End Sub
 
@@ -297,7 +297,7 @@ Partial Public Class Main
 
     Private Sub BuildComparisonReport()
         ' Both namespaces must be chosen, because each one goes into the generated text.
-        If FirstNamespaceCombo.Text = "" Or SecondNamespaceCombo.Text = "" Then
+        If cboControl.Text = "" Or cboMobile.Text = "" Then
 
             StatusItem.Caption = StringTable.GetString(8620)
             Return
@@ -306,7 +306,7 @@ Partial Public Class Main
 
         ' The report is refused if either library name contains this marker after its first
         ' character. Index 0 is not counted.
-        If FirstAssemblyLabel.Text.IndexOf(StringTable.GetString(8760)) > 0 Or SecondAssemblyLabel.Text.IndexOf(StringTable.GetString(8760)) > 0 Then
+        If lblCtrl.Text.IndexOf(StringTable.GetString(8760)) > 0 Or lblMobile.Text.IndexOf(StringTable.GetString(8760)) > 0 Then
             StatusItem.Caption = StringTable.GetString(8799)
             Return
 
@@ -317,27 +317,27 @@ Partial Public Class Main
             ' separator behind.
             SourceTextBox.Text = _
                 StringTable.GetString(8890) + _
-                FirstNamespaceCombo.Text & _
-                IIf(FirstAliasTextBox.Text <> "", StringTable.GetString(585) + FirstAliasTextBox.Text, "") & _
-                 StringTable.GetString(8939) & FirstAssemblyLabel.Text & """"c & _
+                cboControl.Text & _
+                IIf(txtControlClass.Text <> "", StringTable.GetString(585) + txtControlClass.Text, "") & _
+                 StringTable.GetString(8939) & lblCtrl.Text & """"c & _
                  StringTable.GetString(8944)
 
             SourceTextBox.Text += _
                  StringTable.GetString(8947) + _
-                 SecondNamespaceCombo.Text & _
-                 IIf(SecondAliasTextBox.Text <> "", StringTable.GetString(585) + SecondAliasTextBox.Text, "") & _
-                 StringTable.GetString(8939) & SecondAssemblyLabel.Text & """"c & _
+                 cboMobile.Text & _
+                 IIf(txtMobileClass.Text <> "", StringTable.GetString(585) + txtMobileClass.Text, "") & _
+                 StringTable.GetString(8939) & lblMobile.Text & """"c & _
                  StringTable.GetString(8980)
 
 
             TargetTextBox.Text = _
-            StringTable.GetString(8987) + SecondAssemblyLabel.Text + StringTable.GetString(9034) + SecondNamespaceCombo.Text + _
+            StringTable.GetString(8987) + lblMobile.Text + StringTable.GetString(9034) + cboMobile.Text + _
             StringTable.GetString(9061)
 
 
             ' ForeColor recolors the whole box, so it must be set before the individual matches
             ' are colored. Setting it afterwards would wipe them out.
-            If AppConfig.Settings.doColorCode = True Then
+            If My.Settings.doColorCode = True Then
 
                 SourceTextBox.SelectionStart = 0
                 SourceTextBox.ForeColor = Color.Blue
@@ -402,16 +402,16 @@ Partial Public Class Main
 
     Private Sub OnOptionsClick(ByVal sender As System.Object, _
               ByVal e As System.EventArgs)
-        Dim box As DialogResult = AppProject.Forms.OptionsForm.ShowDialog()
+        Dim box As DialogResult = My.Forms.Settings.ShowDialog()
     End Sub
 
     Private Sub OnMenuItemClick(ByVal sender As System.Object, _
               ByVal e As System.EventArgs)
-        Dim item As ToolStripMenuItem = ToolsMenuItem
+        Dim item As ToolStripMenuItem = ChooseToolStripMenuItem
     End Sub
 
     Private Sub OnFocusedCopyClick(ByVal sender As System.Object, _
-              ByVal e As System.EventArgs)
+              ByVal e As System.EventArgs) Handles FourthToolButton.ItemClick, tsmiCopy.Click
         CopySelectedText()
     End Sub
 

@@ -58,62 +58,70 @@ Namespace MobileAdapterTool
             box.Text = ""
         End Sub
 
+        Private Sub OnPasteClick(ByVal sender As Object, ByVal e As EventArgs) Handles txmiPaste.Click
+            If SourceTextBox.Focus = True Then
+                PasteText(SourceTextBox)
+            ElseIf TargetTextBox.Focus = True Then
+                PasteText(TargetTextBox)
+            End If
+        End Sub
+
         Private Sub PasteText(ByVal box As System.Windows.Forms.RichTextBox)
             ' This replaces the whole contents rather than inserting at the caret. GetText returns
             ' an empty string when the clipboard holds no text, which empties the box.
             box.Text = Clipboard.GetText()
         End Sub
 
-        Private Sub OnInstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        Private Sub OnInstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FirstToolButton.ItemClick
             EnableControlsOnLoad()
         End Sub
 
-        Private Sub OnUninstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        Private Sub OnUninstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles SecondToolButton.ItemClick
             ProcessSecondAssembly()
         End Sub
 
-        Private Sub OnRefreshItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        Private Sub OnRefreshItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ThirdToolButton.ItemClick
             BuildComparisonReport()
         End Sub
 
-        Private Sub OnInstallAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles InstallAltBarButton.ItemClick
+        Private Sub OnInstallAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barFileChooseControl.ItemClick
             EnableControlsOnLoad()
         End Sub
 
-        Private Sub OnUninstallAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles UninstallAltBarButton.ItemClick
+        Private Sub OnUninstallAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barFileChooseAdapter.ItemClick
             ProcessSecondAssembly()
         End Sub
 
-        Private Sub OnRefreshAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles RefreshAltBarButton.ItemClick
+        Private Sub OnRefreshAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditCombine.ItemClick
             BuildComparisonReport()
         End Sub
 
-        Private Sub OnCheckItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        Private Sub OnCheckItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FifthToolButton.ItemClick
             ResetAllControls()
         End Sub
 
-        Private Sub OnCheckAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CheckAltBarButton.ItemClick
+        Private Sub OnCheckAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditReset.ItemClick
             ResetAllControls()
         End Sub
 
-        Private Sub OnAboutItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles AboutBarButton.ItemClick
+        Private Sub OnAboutItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditCopy.ItemClick
             CopySelectedText()
         End Sub
 
         Private Sub OnSettingsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-            AppProject.Forms.OptionsDialog.ShowDialog()
+            My.Forms.Settings.ShowDialog()
         End Sub
 
-        Private Sub OnExitItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+        Private Sub OnExitItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
             Application.Exit()
         End Sub
 
-        Private Sub OnOptionsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles OptionsBarButton.ItemClick
-            AppProject.Forms.OptionsDialog.ShowDialog()
+        Private Sub OnOptionsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles EighthToolButton.ItemClick
+            My.Forms.Settings.ShowDialog()
         End Sub
 
-        Private Sub OnAltOptionsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles AltOptionsBarButton.ItemClick
-            AppProject.Forms.SecondaryOptionsDialog.ShowDialog()
+        Private Sub OnAltOptionsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barHelpAbout.ItemClick
+            My.Forms.AboutBox1.ShowDialog()
         End Sub
 
         Private Sub ValidateLicense()
@@ -141,11 +149,11 @@ Namespace MobileAdapterTool
             End Try
         End Sub
 
-        Private Sub OnHelpItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles HelpBarButton.ItemClick
+        Private Sub OnHelpItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles NinthToolButton.ItemClick, SixthToolButton.ItemClick
             Help.ShowHelp(Me.Parent, Application.StartupPath & StringTable.GetString(9838))
         End Sub
 
-        Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles tsmiCut.Click
             SelectFocusedText()
         End Sub
 
@@ -166,12 +174,12 @@ Namespace MobileAdapterTool
         Private Sub OnPlaceholderEvent(ByVal sender As Object, ByVal e As EventArgs)
         End Sub
 
-        Private Sub OnBrowseSourceClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseSourceButton.Click
+        Private Sub OnBrowseSourceClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseCompatButton.Click
             Dim dialog As New OpenFileDialog()
             Try
                 dialog.Filter = StringTable.GetString(9887)
                 dialog.Title = StringTable.GetString(9956)
-                dialog.InitialDirectory = AppConfig.Settings.DefaultPath
+                dialog.InitialDirectory = My.Settings.DefaultPath
                 If dialog.ShowDialog() = DialogResult.OK Then
                     CompatBrowserPathEdit.Text = dialog.FileName
                     ' Enabling the checkbox here is what makes the change button reachable,
@@ -183,12 +191,12 @@ Namespace MobileAdapterTool
             End Try
         End Sub
 
-        Private Sub OnBrowseTargetClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseTargetButton.Click
+        Private Sub OnBrowseTargetClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseWebConfigButton.Click
             Dim dialog As New OpenFileDialog()
             Try
                 dialog.Filter = StringTable.GetString(10066)
                 dialog.Title = StringTable.GetString(10129)
-                dialog.InitialDirectory = AppConfig.Settings.DefaultPath
+                dialog.InitialDirectory = My.Settings.DefaultPath
                 If dialog.ShowDialog() = DialogResult.OK Then
                     TargetFileEdit.Text = dialog.FileName
                     SaveWebConfigCheck.Enabled = True
@@ -231,7 +239,7 @@ Namespace MobileAdapterTool
         Private Sub InsertIntoFile(ByVal filePath As String, ByVal insertText As String, ByVal marker As String)
             Try
                 Dim position As Long
-                Dim reader As StreamReader = File.OpenText(filePath)
+                Dim reader As StreamReader = IO.File.OpenText(filePath)
                 Dim content As String = reader.ReadToEnd()
                 ' The reader must be closed before WriteFile opens the same path for writing;
                 ' while it is still open, the StreamWriter would fail with a sharing violation.
@@ -281,7 +289,7 @@ Namespace MobileAdapterTool
             End If
             ' Both a non-empty tool path and the UseGacUtil flag are required. Or evaluates both
             ' sides, so sGacUtilPath must not be Nothing; Trim runs outside the Try.
-            If AppConfig.Settings.sGacUtilPath.Trim() = "" Or Not AppConfig.Settings.UseGacUtil Then
+            If My.Settings.sGacUtilPath.Trim() = "" Or Not My.Settings.UseGacUtil Then
                 StatusItem.Caption = StringTable.GetString(10787)
                 Return
             End If
@@ -291,16 +299,16 @@ Namespace MobileAdapterTool
                 ' "Foo.Adapter".
                 StatusItem.Caption = StringTable.GetString(10969) & Path.GetFileNameWithoutExtension(AssemblyPathEdit.Text) & StringTable.GetString(10978)
             Catch ex As Exception
-                BuildErrorMessage(ex, StringTable.GetString(11073))
+                StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(11073))
             End Try
         End Sub
 
-        Private Sub OnUninstallGacClick(ByVal sender As Object, ByVal e As EventArgs) Handles GacUninstallButton.Click
+        Private Sub OnUninstallGacClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetCompatButton.Click
             If AssemblyPathEdit.Text.Trim() = "" Then
                 StatusItem.Caption = StringTable.GetString(10710)
                 Return
             End If
-            If AppConfig.Settings.sGacUtilPath.Trim() = "" Or Not AppConfig.Settings.UseGacUtil Then
+            If My.Settings.sGacUtilPath.Trim() = "" Or Not My.Settings.UseGacUtil Then
                 StatusItem.Caption = StringTable.GetString(10787)
                 Return
             End If
@@ -308,7 +316,7 @@ Namespace MobileAdapterTool
                 UnInstallInGac(AssemblyPathEdit.Text)
                 StatusItem.Caption = StringTable.GetString(10969) & Path.GetFileNameWithoutExtension(AssemblyPathEdit.Text) & StringTable.GetString(11106)
             Catch ex As Exception
-                BuildErrorMessage(ex, StringTable.GetString(11207))
+                StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(11207))
             End Try
         End Sub
 
@@ -316,7 +324,7 @@ Namespace MobileAdapterTool
             ' When the tool is not configured, the button keeps whatever state it had. This check
             ' does not trim, so a whitespace path enables the button, but the click handler then
             ' rejects it.
-            If AppConfig.Settings.UseGacUtil And Not (AppConfig.Settings.sGacUtilPath.Trim() = "") Then
+            If My.Settings.UseGacUtil And Not (My.Settings.sGacUtilPath.Trim() = "") Then
                 If AssemblyPathEdit.Text <> "" Then
                     GacInstallButton.Enabled = True
                 Else
@@ -325,9 +333,15 @@ Namespace MobileAdapterTool
             End If
         End Sub
 
-        Private Sub OnTipsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles TipsBarButton.ItemClick
+        Private Sub OnTipsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles HelpToolButton.ItemClick
             Dim tips As New frmTipsNew()
             tips.ShowDialog()
+        End Sub
+
+        Public Sub UnInstallInGac(ByVal AssemblyPath As String)
+            ' Removal goes through Publish.GacRemove; a failure reaches the caller's handler.
+            Dim publisher As New System.EnterpriseServices.Internal.Publish()
+            publisher.GacRemove(AssemblyPath)
         End Sub
 
         Public Sub InstallInGac(ByVal AssemblyPath As String)
@@ -338,7 +352,7 @@ Namespace MobileAdapterTool
                 publisher.GacInstall(AssemblyPath)
             Catch ex As FileNotFoundException
             Catch ex As Exception
-                BuildErrorMessage(ex, StringTable.GetString(11244))
+                Throw New Exception(BuildErrorMessage(ex, StringTable.GetString(11244)), ex)
             End Try
         End Sub
     End Class

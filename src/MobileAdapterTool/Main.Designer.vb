@@ -9,25 +9,25 @@ Partial Class Main
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Main))
         Me.PathRepositoryEdit = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
-        Me.GroupTemplate = New DevExpress.XtraEditors.GroupControl()
+        Me.GroupBox1 = New DevExpress.XtraEditors.GroupControl()
         Me.PathLabelControl = New DevExpress.XtraEditors.LabelControl()
         Me.AssemblyPathEdit = New DevExpress.XtraEditors.TextEdit()
         Me.BarManager1 = New DevExpress.XtraBars.BarManager()
         Me.Bar1 = New DevExpress.XtraBars.Bar()
-        Me.miEdit = New DevExpress.XtraBars.BarSubItem()
-        Me.miView = New DevExpress.XtraBars.BarSubItem()
-        Me.miSQLQuery1 = New DevExpress.XtraBars.BarButtonItem()
-        Me.miSQLQuery2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.File = New DevExpress.XtraBars.BarSubItem()
+        Me.barFileChoose = New DevExpress.XtraBars.BarSubItem()
+        Me.barFileChooseControl = New DevExpress.XtraBars.BarButtonItem()
+        Me.barFileChooseAdapter = New DevExpress.XtraBars.BarButtonItem()
         Me.EighthToolButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.miExit = New DevExpress.XtraBars.BarButtonItem()
-        Me.miRunXslt = New DevExpress.XtraBars.BarSubItem()
-        Me.miRunXsltUsingTemplate = New DevExpress.XtraBars.BarButtonItem()
-        Me.miRunXsltUsingManualFilePath = New DevExpress.XtraBars.BarButtonItem()
-        Me.miImportCustomers = New DevExpress.XtraBars.BarButtonItem()
-        Me.miHelp = New DevExpress.XtraBars.BarSubItem()
-        Me.miAbout = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.barEdit = New DevExpress.XtraBars.BarSubItem()
+        Me.barEditCombine = New DevExpress.XtraBars.BarButtonItem()
+        Me.barEditCopy = New DevExpress.XtraBars.BarButtonItem()
+        Me.barEditReset = New DevExpress.XtraBars.BarButtonItem()
+        Me.barHelp = New DevExpress.XtraBars.BarSubItem()
+        Me.barHelpAbout = New DevExpress.XtraBars.BarButtonItem()
         Me.NinthToolButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.StatusBar1 = New DevExpress.XtraBars.Bar()
         Me.StatusItem = New DevExpress.XtraBars.BarStaticItem()
         Me.SixthToolButton = New DevExpress.XtraBars.BarButtonItem()
         Me.SeventhToolButton = New DevExpress.XtraBars.BarButtonItem()
@@ -43,39 +43,39 @@ Partial Class Main
         Me.DockControl = New DevExpress.XtraBars.BarDockControl()
         Me.ResetCompatButton = New DevExpress.XtraEditors.SimpleButton()
         Me.GacInstallButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.UcbMtTemplateIdType = New DevExpress.XtraEditors.TextEdit()
-        Me.UcbStarTemplateIdType = New DevExpress.XtraEditors.TextEdit()
+        Me.txtMobileClass = New DevExpress.XtraEditors.TextEdit()
+        Me.txtControlClass = New DevExpress.XtraEditors.TextEdit()
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
-        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
-        Me.UcbMT = New System.Windows.Forms.ComboBox()
-        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
-        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
-        Me.UcbStarTemplate = New System.Windows.Forms.ComboBox()
-        Me.GroupModelItem = New DevExpress.XtraEditors.GroupControl()
-        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
-        Me.LabelControl9 = New DevExpress.XtraEditors.LabelControl()
-        Me.LabelControl8 = New DevExpress.XtraEditors.LabelControl()
-        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
-        Me.MenuStrip3 = New System.Windows.Forms.MenuStrip()
-        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TempDbInstallToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SqlQuery1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SqlQuery2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Label6 = New DevExpress.XtraEditors.LabelControl()
+        Me.cboMobile = New System.Windows.Forms.ComboBox()
+        Me.Label4 = New DevExpress.XtraEditors.LabelControl()
+        Me.Label3 = New DevExpress.XtraEditors.LabelControl()
+        Me.cboControl = New System.Windows.Forms.ComboBox()
+        Me.GroupBox2 = New DevExpress.XtraEditors.GroupControl()
+        Me.lblMobile = New DevExpress.XtraEditors.LabelControl()
+        Me.Label2 = New DevExpress.XtraEditors.LabelControl()
+        Me.lblCtrl = New DevExpress.XtraEditors.LabelControl()
+        Me.Label1 = New DevExpress.XtraEditors.LabelControl()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ChooseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ControlDLLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AdapterDLLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PasteInsertToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CombineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RunUpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ResetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SqlXtraTabControl = New DevExpress.XtraTab.XtraTabControl()
-        Me.tabqueryText = New DevExpress.XtraTab.XtraTabPage()
-        Me.ctxtQuery = New System.Windows.Forms.ContextMenuStrip()
-        Me.tsiCopy = New System.Windows.Forms.ToolStripMenuItem()
-        Me.tsiPaste = New System.Windows.Forms.ToolStripMenuItem()
-        Me.tsiCut = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tc1 = New DevExpress.XtraTab.XtraTabControl()
+        Me.tpBrowser = New DevExpress.XtraTab.XtraTabPage()
+        Me.cms1 = New System.Windows.Forms.ContextMenuStrip()
+        Me.tsmiCopy = New System.Windows.Forms.ToolStripMenuItem()
+        Me.txmiPaste = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmiCut = New System.Windows.Forms.ToolStripMenuItem()
         Me.SourceTextBox = New System.Windows.Forms.RichTextBox()
-        Me.tabResults = New DevExpress.XtraTab.XtraTabPage()
+        Me.tpSafe = New DevExpress.XtraTab.XtraTabPage()
         Me.TargetTextBox = New System.Windows.Forms.RichTextBox()
         Me.SecondLabel = New System.Windows.Forms.Label()
         Me.FirstLabel = New System.Windows.Forms.Label()
@@ -88,21 +88,22 @@ Partial Class Main
         Me.ChangeWebConfigButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ChangeCompatButton = New DevExpress.XtraEditors.SimpleButton()
         Me.HelpToolButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.PublicKeyTokenButton = New DevExpress.XtraBars.BarButtonItem()
         CType(Me.PathRepositoryEdit, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GroupTemplate, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupTemplate.SuspendLayout()
+        CType(Me.GroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox1.SuspendLayout()
         CType(Me.AssemblyPathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.UcbMtTemplateIdType.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.UcbStarTemplateIdType.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GroupModelItem, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupModelItem.SuspendLayout()
-        Me.MenuStrip3.SuspendLayout()
-        CType(Me.SqlXtraTabControl, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SqlXtraTabControl.SuspendLayout()
-        Me.tabqueryText.SuspendLayout()
-        Me.ctxtQuery.SuspendLayout()
-        Me.tabResults.SuspendLayout()
+        CType(Me.txtMobileClass.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtControlClass.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox2.SuspendLayout()
+        Me.MenuStrip1.SuspendLayout()
+        CType(Me.tc1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.tc1.SuspendLayout()
+        Me.tpBrowser.SuspendLayout()
+        Me.cms1.SuspendLayout()
+        Me.tpSafe.SuspendLayout()
         CType(Me.CompatBrowserPathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TargetFileEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SaveCompatCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -116,26 +117,26 @@ Partial Class Main
         '
         'GroupTemplate
         '
-        Me.GroupTemplate.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GroupBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupTemplate.Controls.Add(Me.PathLabelControl)
-        Me.GroupTemplate.Controls.Add(Me.AssemblyPathEdit)
-        Me.GroupTemplate.Controls.Add(Me.ResetCompatButton)
-        Me.GroupTemplate.Controls.Add(Me.GacInstallButton)
-        Me.GroupTemplate.Controls.Add(Me.UcbMtTemplateIdType)
-        Me.GroupTemplate.Controls.Add(Me.UcbStarTemplateIdType)
-        Me.GroupTemplate.Controls.Add(Me.LabelControl1)
-        Me.GroupTemplate.Controls.Add(Me.LabelControl2)
-        Me.GroupTemplate.Controls.Add(Me.UcbMT)
-        Me.GroupTemplate.Controls.Add(Me.LabelControl6)
-        Me.GroupTemplate.Controls.Add(Me.LabelControl3)
-        Me.GroupTemplate.Controls.Add(Me.UcbStarTemplate)
-        Me.GroupTemplate.Enabled = False
-        Me.GroupTemplate.Location = New System.Drawing.Point(6, 64)
-        Me.GroupTemplate.Name = "GroupTemplate"
-        Me.GroupTemplate.Size = New System.Drawing.Size(629, 102)
-        Me.GroupTemplate.TabIndex = 21
-        Me.GroupTemplate.Text = "XML Templates"
+        Me.GroupBox1.Controls.Add(Me.PathLabelControl)
+        Me.GroupBox1.Controls.Add(Me.AssemblyPathEdit)
+        Me.GroupBox1.Controls.Add(Me.ResetCompatButton)
+        Me.GroupBox1.Controls.Add(Me.GacInstallButton)
+        Me.GroupBox1.Controls.Add(Me.txtMobileClass)
+        Me.GroupBox1.Controls.Add(Me.txtControlClass)
+        Me.GroupBox1.Controls.Add(Me.LabelControl1)
+        Me.GroupBox1.Controls.Add(Me.Label6)
+        Me.GroupBox1.Controls.Add(Me.cboMobile)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Controls.Add(Me.Label3)
+        Me.GroupBox1.Controls.Add(Me.cboControl)
+        Me.GroupBox1.Enabled = False
+        Me.GroupBox1.Location = New System.Drawing.Point(6, 64)
+        Me.GroupBox1.Name = "GroupTemplate"
+        Me.GroupBox1.Size = New System.Drawing.Size(629, 102)
+        Me.GroupBox1.TabIndex = 21
+        Me.GroupBox1.Text = "XML Templates"
         '
         'PathLabelControl
         '
@@ -155,15 +156,15 @@ Partial Class Main
         '
         'BarManager1
         '
-        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1, Me.Bar3, Me.MainBar})
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1, Me.StatusBar1, Me.MainBar})
         Me.BarManager1.DockControls.Add(Me.barDockControlTop)
         Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
         Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
         Me.BarManager1.DockControls.Add(Me.DockControl)
         Me.BarManager1.Form = Me
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.miEdit, Me.miView, Me.miSQLQuery1, Me.miSQLQuery2, Me.miExit, Me.miRunXslt, Me.miRunXsltUsingTemplate, Me.miRunXsltUsingManualFilePath, Me.miImportCustomers, Me.miHelp, Me.miAbout, Me.FirstToolButton, Me.SecondToolButton, Me.ThirdToolButton, Me.FourthToolButton, Me.FifthToolButton, Me.StatusItem, Me.SixthToolButton, Me.SeventhToolButton, Me.EighthToolButton, Me.NinthToolButton, Me.HelpToolButton})
-        Me.BarManager1.MaxItemId = 26
-        Me.BarManager1.StatusBar = Me.Bar3
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.File, Me.barFileChoose, Me.barFileChooseControl, Me.barFileChooseAdapter, Me.BarButtonItem1, Me.barEdit, Me.barEditCombine, Me.barEditCopy, Me.barEditReset, Me.barHelp, Me.barHelpAbout, Me.FirstToolButton, Me.SecondToolButton, Me.ThirdToolButton, Me.FourthToolButton, Me.FifthToolButton, Me.StatusItem, Me.SixthToolButton, Me.SeventhToolButton, Me.EighthToolButton, Me.NinthToolButton, Me.HelpToolButton, Me.PublicKeyTokenButton})
+        Me.BarManager1.MaxItemId = 27
+        Me.BarManager1.StatusBar = Me.StatusBar1
         '
         'Bar1
         '
@@ -171,36 +172,36 @@ Partial Class Main
         Me.Bar1.DockCol = 0
         Me.Bar1.DockRow = 0
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.miEdit), New DevExpress.XtraBars.LinkPersistInfo(Me.miRunXslt), New DevExpress.XtraBars.LinkPersistInfo(Me.miHelp)})
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.File), New DevExpress.XtraBars.LinkPersistInfo(Me.barEdit), New DevExpress.XtraBars.LinkPersistInfo(Me.barHelp)})
         Me.Bar1.Text = "MainMenu"
         '
         'miEdit
         '
-        Me.miEdit.Caption = "File"
-        Me.miEdit.Id = 2
-        Me.miEdit.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.miView), New DevExpress.XtraBars.LinkPersistInfo(Me.EighthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.miExit, True)})
-        Me.miEdit.Name = "miEdit"
+        Me.File.Caption = "File"
+        Me.File.Id = 2
+        Me.File.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barFileChoose), New DevExpress.XtraBars.LinkPersistInfo(Me.EighthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.PublicKeyTokenButton), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem1, True)})
+        Me.File.Name = "miEdit"
         '
         'miView
         '
-        Me.miView.Caption = "Temp DB Install"
-        Me.miView.Id = 3
-        Me.miView.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.miSQLQuery1), New DevExpress.XtraBars.LinkPersistInfo(Me.miSQLQuery2)})
-        Me.miView.Name = "miView"
+        Me.barFileChoose.Caption = "Temp DB Install"
+        Me.barFileChoose.Id = 3
+        Me.barFileChoose.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barFileChooseControl), New DevExpress.XtraBars.LinkPersistInfo(Me.barFileChooseAdapter)})
+        Me.barFileChoose.Name = "miView"
         '
         'miSQLQuery1
         '
-        Me.miSQLQuery1.Caption = "Custom Schema"
-        Me.miSQLQuery1.Id = 4
-        Me.miSQLQuery1.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F2)
-        Me.miSQLQuery1.Name = "miSQLQuery1"
+        Me.barFileChooseControl.Caption = "Custom Schema"
+        Me.barFileChooseControl.Id = 4
+        Me.barFileChooseControl.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F2)
+        Me.barFileChooseControl.Name = "miSQLQuery1"
         '
         'miSQLQuery2
         '
-        Me.miSQLQuery2.Caption = "Load Data"
-        Me.miSQLQuery2.Id = 5
-        Me.miSQLQuery2.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F3)
-        Me.miSQLQuery2.Name = "miSQLQuery2"
+        Me.barFileChooseAdapter.Caption = "Load Data"
+        Me.barFileChooseAdapter.Id = 5
+        Me.barFileChooseAdapter.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F3)
+        Me.barFileChooseAdapter.Name = "miSQLQuery2"
         '
         'EighthToolButton
         '
@@ -210,50 +211,50 @@ Partial Class Main
         '
         'miExit
         '
-        Me.miExit.Caption = "Exit"
-        Me.miExit.Id = 6
-        Me.miExit.Name = "miExit"
+        Me.BarButtonItem1.Caption = "Exit"
+        Me.BarButtonItem1.Id = 6
+        Me.BarButtonItem1.Name = "miExit"
         '
         'miRunXslt
         '
-        Me.miRunXslt.Caption = "View"
-        Me.miRunXslt.Id = 7
-        Me.miRunXslt.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.miRunXsltUsingTemplate), New DevExpress.XtraBars.LinkPersistInfo(Me.miRunXsltUsingManualFilePath), New DevExpress.XtraBars.LinkPersistInfo(Me.miImportCustomers)})
-        Me.miRunXslt.Name = "miRunXslt"
+        Me.barEdit.Caption = "View"
+        Me.barEdit.Id = 7
+        Me.barEdit.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barEditCombine), New DevExpress.XtraBars.LinkPersistInfo(Me.barEditCopy), New DevExpress.XtraBars.LinkPersistInfo(Me.barEditReset)})
+        Me.barEdit.Name = "miRunXslt"
         '
         'miRunXsltUsingTemplate
         '
-        Me.miRunXsltUsingTemplate.Caption = "Run Xslt Using Template"
-        Me.miRunXsltUsingTemplate.Id = 8
-        Me.miRunXsltUsingTemplate.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F5)
-        Me.miRunXsltUsingTemplate.Name = "miRunXsltUsingTemplate"
+        Me.barEditCombine.Caption = "Run Xslt Using Template"
+        Me.barEditCombine.Id = 8
+        Me.barEditCombine.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F5)
+        Me.barEditCombine.Name = "miRunXsltUsingTemplate"
         '
         'miRunXsltUsingManualFilePath
         '
-        Me.miRunXsltUsingManualFilePath.Caption = "Copy"
-        Me.miRunXsltUsingManualFilePath.Id = 9
-        Me.miRunXsltUsingManualFilePath.ItemShortcut = New DevExpress.XtraBars.BarShortcut((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C))
-        Me.miRunXsltUsingManualFilePath.Name = "miRunXsltUsingManualFilePath"
+        Me.barEditCopy.Caption = "Copy"
+        Me.barEditCopy.Id = 9
+        Me.barEditCopy.ItemShortcut = New DevExpress.XtraBars.BarShortcut((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C))
+        Me.barEditCopy.Name = "miRunXsltUsingManualFilePath"
         '
         'miImportCustomers
         '
-        Me.miImportCustomers.Caption = "Run Updates"
-        Me.miImportCustomers.Id = 10
-        Me.miImportCustomers.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F12)
-        Me.miImportCustomers.Name = "miImportCustomers"
+        Me.barEditReset.Caption = "Run Updates"
+        Me.barEditReset.Id = 10
+        Me.barEditReset.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F12)
+        Me.barEditReset.Name = "miImportCustomers"
         '
         'miHelp
         '
-        Me.miHelp.Caption = "Help"
-        Me.miHelp.Id = 11
-        Me.miHelp.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.miAbout), New DevExpress.XtraBars.LinkPersistInfo(Me.NinthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.HelpToolButton)})
-        Me.miHelp.Name = "miHelp"
+        Me.barHelp.Caption = "Help"
+        Me.barHelp.Id = 11
+        Me.barHelp.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barHelpAbout), New DevExpress.XtraBars.LinkPersistInfo(Me.NinthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.HelpToolButton)})
+        Me.barHelp.Name = "miHelp"
         '
         'miAbout
         '
-        Me.miAbout.Caption = "About"
-        Me.miAbout.Id = 12
-        Me.miAbout.Name = "miAbout"
+        Me.barHelpAbout.Caption = "About"
+        Me.barHelpAbout.Id = 12
+        Me.barHelpAbout.Name = "miAbout"
         '
         'NinthToolButton
         '
@@ -264,16 +265,16 @@ Partial Class Main
         '
         'Bar3
         '
-        Me.Bar3.BarName = "Status bar"
-        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
-        Me.Bar3.DockCol = 0
-        Me.Bar3.DockRow = 0
-        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.StatusItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SixthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.SeventhToolButton)})
-        Me.Bar3.OptionsBar.AllowQuickCustomization = False
-        Me.Bar3.OptionsBar.DrawDragBorder = False
-        Me.Bar3.OptionsBar.UseWholeRow = True
-        Me.Bar3.Text = "Status bar"
+        Me.StatusBar1.BarName = "Status bar"
+        Me.StatusBar1.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.StatusBar1.DockCol = 0
+        Me.StatusBar1.DockRow = 0
+        Me.StatusBar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.StatusBar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.StatusItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SixthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.SeventhToolButton)})
+        Me.StatusBar1.OptionsBar.AllowQuickCustomization = False
+        Me.StatusBar1.OptionsBar.DrawDragBorder = False
+        Me.StatusBar1.OptionsBar.UseWholeRow = True
+        Me.StatusBar1.Text = "Status bar"
         '
         'StatusItem
         '
@@ -385,17 +386,17 @@ Partial Class Main
         '
         'UcbMtTemplateIdType
         '
-        Me.UcbMtTemplateIdType.Location = New System.Drawing.Point(431, 50)
-        Me.UcbMtTemplateIdType.Name = "UcbMtTemplateIdType"
-        Me.UcbMtTemplateIdType.Size = New System.Drawing.Size(191, 20)
-        Me.UcbMtTemplateIdType.TabIndex = 33
+        Me.txtMobileClass.Location = New System.Drawing.Point(431, 50)
+        Me.txtMobileClass.Name = "UcbMtTemplateIdType"
+        Me.txtMobileClass.Size = New System.Drawing.Size(191, 20)
+        Me.txtMobileClass.TabIndex = 33
         '
         'UcbStarTemplateIdType
         '
-        Me.UcbStarTemplateIdType.Location = New System.Drawing.Point(431, 25)
-        Me.UcbStarTemplateIdType.Name = "UcbStarTemplateIdType"
-        Me.UcbStarTemplateIdType.Size = New System.Drawing.Size(191, 20)
-        Me.UcbStarTemplateIdType.TabIndex = 32
+        Me.txtControlClass.Location = New System.Drawing.Point(431, 25)
+        Me.txtControlClass.Name = "UcbStarTemplateIdType"
+        Me.txtControlClass.Size = New System.Drawing.Size(191, 20)
+        Me.txtControlClass.TabIndex = 32
         '
         'LabelControl1
         '
@@ -407,136 +408,136 @@ Partial Class Main
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(352, 29)
-        Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.Size = New System.Drawing.Size(78, 13)
-        Me.LabelControl2.TabIndex = 30
-        Me.LabelControl2.Text = "Star Template ID"
+        Me.Label6.Location = New System.Drawing.Point(352, 29)
+        Me.Label6.Name = "LabelControl2"
+        Me.Label6.Size = New System.Drawing.Size(78, 13)
+        Me.Label6.TabIndex = 30
+        Me.Label6.Text = "Star Template ID"
         '
         'UcbMT
         '
-        Me.UcbMT.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.UcbMT.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.UcbMT.FormattingEnabled = True
-        Me.UcbMT.Location = New System.Drawing.Point(105, 50)
-        Me.UcbMT.Name = "UcbMT"
-        Me.UcbMT.Size = New System.Drawing.Size(241, 21)
-        Me.UcbMT.TabIndex = 28
+        Me.cboMobile.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboMobile.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cboMobile.FormattingEnabled = True
+        Me.cboMobile.Location = New System.Drawing.Point(105, 50)
+        Me.cboMobile.Name = "UcbMT"
+        Me.cboMobile.Size = New System.Drawing.Size(241, 21)
+        Me.cboMobile.TabIndex = 28
         '
         'LabelControl6
         '
-        Me.LabelControl6.Location = New System.Drawing.Point(7, 54)
-        Me.LabelControl6.Name = "LabelControl6"
-        Me.LabelControl6.Size = New System.Drawing.Size(87, 13)
-        Me.LabelControl6.TabIndex = 27
-        Me.LabelControl6.Text = "MT XML Template"
+        Me.Label4.Location = New System.Drawing.Point(7, 54)
+        Me.Label4.Name = "LabelControl6"
+        Me.Label4.Size = New System.Drawing.Size(87, 13)
+        Me.Label4.TabIndex = 27
+        Me.Label4.Text = "MT XML Template"
         '
         'LabelControl3
         '
-        Me.LabelControl3.Location = New System.Drawing.Point(8, 29)
-        Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.Size = New System.Drawing.Size(89, 13)
-        Me.LabelControl3.TabIndex = 26
-        Me.LabelControl3.Text = "STAR XML template"
+        Me.Label3.Location = New System.Drawing.Point(8, 29)
+        Me.Label3.Name = "LabelControl3"
+        Me.Label3.Size = New System.Drawing.Size(89, 13)
+        Me.Label3.TabIndex = 26
+        Me.Label3.Text = "STAR XML template"
         '
         'UcbStarTemplate
         '
-        Me.UcbStarTemplate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.UcbStarTemplate.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.UcbStarTemplate.FormattingEnabled = True
-        Me.UcbStarTemplate.Location = New System.Drawing.Point(105, 25)
-        Me.UcbStarTemplate.Name = "UcbStarTemplate"
-        Me.UcbStarTemplate.Size = New System.Drawing.Size(241, 21)
-        Me.UcbStarTemplate.TabIndex = 25
+        Me.cboControl.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboControl.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cboControl.FormattingEnabled = True
+        Me.cboControl.Location = New System.Drawing.Point(105, 25)
+        Me.cboControl.Name = "UcbStarTemplate"
+        Me.cboControl.Size = New System.Drawing.Size(241, 21)
+        Me.cboControl.TabIndex = 25
         '
         'GroupModelItem
         '
-        Me.GroupModelItem.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GroupBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupModelItem.Controls.Add(Me.LabelControl10)
-        Me.GroupModelItem.Controls.Add(Me.LabelControl9)
-        Me.GroupModelItem.Controls.Add(Me.LabelControl8)
-        Me.GroupModelItem.Controls.Add(Me.LabelControl7)
-        Me.GroupModelItem.Enabled = False
-        Me.GroupModelItem.Location = New System.Drawing.Point(6, 171)
-        Me.GroupModelItem.Name = "GroupModelItem"
-        Me.GroupModelItem.Size = New System.Drawing.Size(629, 65)
-        Me.GroupModelItem.TabIndex = 22
-        Me.GroupModelItem.Text = "Selected model item"
+        Me.GroupBox2.Controls.Add(Me.lblMobile)
+        Me.GroupBox2.Controls.Add(Me.Label2)
+        Me.GroupBox2.Controls.Add(Me.lblCtrl)
+        Me.GroupBox2.Controls.Add(Me.Label1)
+        Me.GroupBox2.Enabled = False
+        Me.GroupBox2.Location = New System.Drawing.Point(6, 171)
+        Me.GroupBox2.Name = "GroupModelItem"
+        Me.GroupBox2.Size = New System.Drawing.Size(629, 65)
+        Me.GroupBox2.TabIndex = 22
+        Me.GroupBox2.Text = "Selected model item"
         '
         'LabelControl10
         '
-        Me.LabelControl10.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.lblMobile.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LabelControl10.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
-        Me.LabelControl10.Location = New System.Drawing.Point(91, 44)
-        Me.LabelControl10.Name = "LabelControl10"
-        Me.LabelControl10.Size = New System.Drawing.Size(533, 13)
-        Me.LabelControl10.TabIndex = 10
+        Me.lblMobile.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblMobile.Location = New System.Drawing.Point(91, 44)
+        Me.lblMobile.Name = "LabelControl10"
+        Me.lblMobile.Size = New System.Drawing.Size(533, 13)
+        Me.lblMobile.TabIndex = 10
         '
         'LabelControl9
         '
-        Me.LabelControl9.Location = New System.Drawing.Point(6, 44)
-        Me.LabelControl9.Name = "LabelControl9"
-        Me.LabelControl9.Size = New System.Drawing.Size(76, 13)
-        Me.LabelControl9.TabIndex = 9
-        Me.LabelControl9.Text = "Mobile number"
+        Me.Label2.Location = New System.Drawing.Point(6, 44)
+        Me.Label2.Name = "LabelControl9"
+        Me.Label2.Size = New System.Drawing.Size(76, 13)
+        Me.Label2.TabIndex = 9
+        Me.Label2.Text = "Mobile number"
         '
         'LabelControl8
         '
-        Me.LabelControl8.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.lblCtrl.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LabelControl8.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
-        Me.LabelControl8.Location = New System.Drawing.Point(91, 28)
-        Me.LabelControl8.Name = "LabelControl8"
-        Me.LabelControl8.Size = New System.Drawing.Size(533, 13)
-        Me.LabelControl8.TabIndex = 8
+        Me.lblCtrl.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.lblCtrl.Location = New System.Drawing.Point(91, 28)
+        Me.lblCtrl.Name = "LabelControl8"
+        Me.lblCtrl.Size = New System.Drawing.Size(533, 13)
+        Me.lblCtrl.TabIndex = 8
         '
         'LabelControl7
         '
-        Me.LabelControl7.Location = New System.Drawing.Point(30, 28)
-        Me.LabelControl7.Name = "LabelControl7"
-        Me.LabelControl7.Size = New System.Drawing.Size(42, 13)
-        Me.LabelControl7.TabIndex = 7
-        Me.LabelControl7.Text = "Account"
+        Me.Label1.Location = New System.Drawing.Point(30, 28)
+        Me.Label1.Name = "LabelControl7"
+        Me.Label1.Size = New System.Drawing.Size(42, 13)
+        Me.Label1.TabIndex = 7
+        Me.Label1.Text = "Account"
         '
         'MenuStrip3
         '
-        Me.MenuStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EditToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.HelpToolStripMenuItem})
-        Me.MenuStrip3.Location = New System.Drawing.Point(0, 58)
-        Me.MenuStrip3.Name = "MenuStrip3"
-        Me.MenuStrip3.Size = New System.Drawing.Size(640, 24)
-        Me.MenuStrip3.TabIndex = 23
-        Me.MenuStrip3.Text = "MenuStrip3"
-        Me.MenuStrip3.Visible = False
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 58)
+        Me.MenuStrip1.Name = "MenuStrip3"
+        Me.MenuStrip1.Size = New System.Drawing.Size(640, 24)
+        Me.MenuStrip1.TabIndex = 23
+        Me.MenuStrip1.Text = "MenuStrip3"
+        Me.MenuStrip1.Visible = False
         '
-        'EditToolStripMenuItem
+        'FileToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TempDbInstallToolStripMenuItem, Me.ExitToolStripMenuItem})
-        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
-        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
-        Me.EditToolStripMenuItem.Text = "File"
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChooseToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
+        Me.FileToolStripMenuItem.Text = "File"
         '
         'TempDbInstallToolStripMenuItem
         '
-        Me.TempDbInstallToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SqlQuery1ToolStripMenuItem, Me.SqlQuery2ToolStripMenuItem})
-        Me.TempDbInstallToolStripMenuItem.Name = "TempDbInstallToolStripMenuItem"
-        Me.TempDbInstallToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
-        Me.TempDbInstallToolStripMenuItem.Text = "Temp DB Install"
+        Me.ChooseToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ControlDLLToolStripMenuItem, Me.AdapterDLLToolStripMenuItem})
+        Me.ChooseToolStripMenuItem.Name = "TempDbInstallToolStripMenuItem"
+        Me.ChooseToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
+        Me.ChooseToolStripMenuItem.Text = "Temp DB Install"
         '
         'SqlQuery1ToolStripMenuItem
         '
-        Me.SqlQuery1ToolStripMenuItem.Name = "SqlQuery1ToolStripMenuItem"
-        Me.SqlQuery1ToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F2
-        Me.SqlQuery1ToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
-        Me.SqlQuery1ToolStripMenuItem.Text = "Custom Schema"
+        Me.ControlDLLToolStripMenuItem.Name = "SqlQuery1ToolStripMenuItem"
+        Me.ControlDLLToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F2
+        Me.ControlDLLToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
+        Me.ControlDLLToolStripMenuItem.Text = "Custom Schema"
         '
         'SqlQuery2ToolStripMenuItem
         '
-        Me.SqlQuery2ToolStripMenuItem.Name = "SqlQuery2ToolStripMenuItem"
-        Me.SqlQuery2ToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F3
-        Me.SqlQuery2ToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
-        Me.SqlQuery2ToolStripMenuItem.Text = "Load Data"
+        Me.AdapterDLLToolStripMenuItem.Name = "SqlQuery2ToolStripMenuItem"
+        Me.AdapterDLLToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F3
+        Me.AdapterDLLToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
+        Me.AdapterDLLToolStripMenuItem.Text = "Load Data"
         '
         'ExitToolStripMenuItem
         '
@@ -544,19 +545,19 @@ Partial Class Main
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'OptionsToolStripMenuItem
+        'EditToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PasteInsertToolStripMenuItem, Me.CopyToolStripMenuItem, Me.RunUpdateToolStripMenuItem})
-        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
-        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.OptionsToolStripMenuItem.Text = "View"
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CombineToolStripMenuItem, Me.CopyToolStripMenuItem, Me.ResetToolStripMenuItem})
+        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
+        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.EditToolStripMenuItem.Text = "View"
         '
         'PasteInsertToolStripMenuItem
         '
-        Me.PasteInsertToolStripMenuItem.Name = "PasteInsertToolStripMenuItem"
-        Me.PasteInsertToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F4
-        Me.PasteInsertToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.PasteInsertToolStripMenuItem.Text = "Run Xslt Using Template"
+        Me.CombineToolStripMenuItem.Name = "PasteInsertToolStripMenuItem"
+        Me.CombineToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F4
+        Me.CombineToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.CombineToolStripMenuItem.Text = "Run Xslt Using Template"
         '
         'CopyToolStripMenuItem
         '
@@ -567,10 +568,10 @@ Partial Class Main
         '
         'RunUpdateToolStripMenuItem
         '
-        Me.RunUpdateToolStripMenuItem.Name = "RunUpdateToolStripMenuItem"
-        Me.RunUpdateToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F10
-        Me.RunUpdateToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.RunUpdateToolStripMenuItem.Text = "Run Updates"
+        Me.ResetToolStripMenuItem.Name = "RunUpdateToolStripMenuItem"
+        Me.ResetToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F10
+        Me.ResetToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.ResetToolStripMenuItem.Text = "Run Updates"
         '
         'HelpToolStripMenuItem
         '
@@ -587,51 +588,51 @@ Partial Class Main
         '
         'SqlXtraTabControl
         '
-        Me.SqlXtraTabControl.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.tc1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.SqlXtraTabControl.Location = New System.Drawing.Point(6, 241)
-        Me.SqlXtraTabControl.Name = "SqlXtraTabControl"
-        Me.SqlXtraTabControl.SelectedTabPage = Me.tabqueryText
-        Me.SqlXtraTabControl.Size = New System.Drawing.Size(634, 100)
-        Me.SqlXtraTabControl.TabIndex = 24
-        Me.SqlXtraTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.tabqueryText, Me.tabResults})
+        Me.tc1.Location = New System.Drawing.Point(6, 241)
+        Me.tc1.Name = "SqlXtraTabControl"
+        Me.tc1.SelectedTabPage = Me.tpBrowser
+        Me.tc1.Size = New System.Drawing.Size(634, 100)
+        Me.tc1.TabIndex = 24
+        Me.tc1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.tpBrowser, Me.tpSafe})
         '
         'tabqueryText
         '
-        Me.tabqueryText.ContextMenuStrip = Me.ctxtQuery
-        Me.tabqueryText.Controls.Add(Me.SourceTextBox)
-        Me.tabqueryText.Name = "tabqueryText"
-        Me.tabqueryText.Size = New System.Drawing.Size(628, 73)
-        Me.tabqueryText.Text = "Instructions"
+        Me.tpBrowser.ContextMenuStrip = Me.cms1
+        Me.tpBrowser.Controls.Add(Me.SourceTextBox)
+        Me.tpBrowser.Name = "tabqueryText"
+        Me.tpBrowser.Size = New System.Drawing.Size(628, 73)
+        Me.tpBrowser.Text = "Instructions"
         '
         'ctxtQuery
         '
-        Me.ctxtQuery.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsiCopy, Me.tsiPaste, Me.tsiCut})
-        Me.ctxtQuery.Name = "ctxtQuery"
-        Me.ctxtQuery.Size = New System.Drawing.Size(113, 70)
+        Me.cms1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmiCopy, Me.txmiPaste, Me.tsmiCut})
+        Me.cms1.Name = "ctxtQuery"
+        Me.cms1.Size = New System.Drawing.Size(113, 70)
         '
         'tsiCopy
         '
-        Me.tsiCopy.Name = "tsiCopy"
-        Me.tsiCopy.Size = New System.Drawing.Size(112, 22)
-        Me.tsiCopy.Text = "Copy"
+        Me.tsmiCopy.Name = "tsiCopy"
+        Me.tsmiCopy.Size = New System.Drawing.Size(112, 22)
+        Me.tsmiCopy.Text = "Copy"
         '
         'tsiPaste
         '
-        Me.tsiPaste.Name = "tsiPaste"
-        Me.tsiPaste.Size = New System.Drawing.Size(112, 22)
-        Me.tsiPaste.Text = "Paste"
+        Me.txmiPaste.Name = "tsiPaste"
+        Me.txmiPaste.Size = New System.Drawing.Size(112, 22)
+        Me.txmiPaste.Text = "Paste"
         '
         'tsiCut
         '
-        Me.tsiCut.Name = "tsiCut"
-        Me.tsiCut.Size = New System.Drawing.Size(112, 22)
-        Me.tsiCut.Text = "Cut"
+        Me.tsmiCut.Name = "tsiCut"
+        Me.tsmiCut.Size = New System.Drawing.Size(112, 22)
+        Me.tsmiCut.Text = "Cut"
         '
         'SourceTextBox
         '
-        Me.SourceTextBox.ContextMenuStrip = Me.ctxtQuery
+        Me.SourceTextBox.ContextMenuStrip = Me.cms1
         Me.SourceTextBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SourceTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SourceTextBox.Location = New System.Drawing.Point(0, 0)
@@ -642,15 +643,15 @@ Partial Class Main
         '
         'tabResults
         '
-        Me.tabResults.ContextMenuStrip = Me.ctxtQuery
-        Me.tabResults.Controls.Add(Me.TargetTextBox)
-        Me.tabResults.Name = "tabResults"
-        Me.tabResults.Size = New System.Drawing.Size(628, 73)
-        Me.tabResults.Text = "Instuctions after translation"
+        Me.tpSafe.ContextMenuStrip = Me.cms1
+        Me.tpSafe.Controls.Add(Me.TargetTextBox)
+        Me.tpSafe.Name = "tabResults"
+        Me.tpSafe.Size = New System.Drawing.Size(628, 73)
+        Me.tpSafe.Text = "Instuctions after translation"
         '
         'TargetTextBox
         '
-        Me.TargetTextBox.ContextMenuStrip = Me.ctxtQuery
+        Me.TargetTextBox.ContextMenuStrip = Me.cms1
         Me.TargetTextBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TargetTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TargetTextBox.Location = New System.Drawing.Point(0, 0)
@@ -767,6 +768,12 @@ Partial Class Main
         Me.HelpToolButton.Id = 25
         Me.HelpToolButton.Name = "BarButtonItem1"
         '
+        'PublicKeyTokenButton
+        '
+        Me.PublicKeyTokenButton.Caption = "Public Key Token"
+        Me.PublicKeyTokenButton.Id = 26
+        Me.PublicKeyTokenButton.Name = "PublicKeyTokenButton"
+        '
         'Main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -782,10 +789,10 @@ Partial Class Main
         Me.Controls.Add(Me.CompatBrowserPathEdit)
         Me.Controls.Add(Me.FirstLabel)
         Me.Controls.Add(Me.SecondLabel)
-        Me.Controls.Add(Me.SqlXtraTabControl)
-        Me.Controls.Add(Me.GroupTemplate)
-        Me.Controls.Add(Me.MenuStrip3)
-        Me.Controls.Add(Me.GroupModelItem)
+        Me.Controls.Add(Me.tc1)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.DockControl)
         Me.Controls.Add(Me.barDockControlBottom)
@@ -796,23 +803,23 @@ Partial Class Main
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Oscar to CSV convertor (Version 1)"
         CType(Me.PathRepositoryEdit, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GroupTemplate, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GroupTemplate.ResumeLayout(False)
-        Me.GroupTemplate.PerformLayout()
+        CType(Me.GroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
         CType(Me.AssemblyPathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.UcbMtTemplateIdType.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.UcbStarTemplateIdType.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GroupModelItem, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GroupModelItem.ResumeLayout(False)
-        Me.GroupModelItem.PerformLayout()
-        Me.MenuStrip3.ResumeLayout(False)
-        Me.MenuStrip3.PerformLayout()
-        CType(Me.SqlXtraTabControl, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.SqlXtraTabControl.ResumeLayout(False)
-        Me.tabqueryText.ResumeLayout(False)
-        Me.ctxtQuery.ResumeLayout(False)
-        Me.tabResults.ResumeLayout(False)
+        CType(Me.txtMobileClass.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtControlClass.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        CType(Me.tc1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.tc1.ResumeLayout(False)
+        Me.tpBrowser.ResumeLayout(False)
+        Me.cms1.ResumeLayout(False)
+        Me.tpSafe.ResumeLayout(False)
         CType(Me.CompatBrowserPathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TargetFileEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SaveCompatCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()

@@ -25,7 +25,7 @@ Public Class Settings
             ' The run command is enabled only when a path is stored and the option is on; this
             ' code never disables it.
             If .sGacUtilPath <> "" And .UseGacUtil = True Then
-                MainForm.miRunGacUtil.Enabled = True
+                Main.GacInstallButton.Enabled = True
             End If
 
         End With
