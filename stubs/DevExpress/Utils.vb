@@ -9,33 +9,20 @@ Namespace DevExpress.Utils
     End Enum
 
     Public Class TextOptions
-        Public Property WordWrap As WordWrap
+        Public Property WordWrap() As WordWrap
     End Class
 
     Public Class AppearanceOptions
-        Public Property UseForeColor As Boolean
+        Public Property UseForeColor() As Boolean
     End Class
 
     ''' <summary>
-    ''' Read by the owner whenever it draws or refreshes its links, so it holds no change events.
+    ''' Read by its owner whenever the owner refreshes, so it raises no change events.
     ''' </summary>
     Public Class AppearanceObject
-        Private ReadOnly _options As New AppearanceOptions()
-        Private ReadOnly _textOptions As New TextOptions()
-
-        Public Property ForeColor As Color
-
-        Public ReadOnly Property Options() As AppearanceOptions
-            Get
-                Return _options
-            End Get
-        End Property
-
-        Public ReadOnly Property TextOptions() As TextOptions
-            Get
-                Return _textOptions
-            End Get
-        End Property
+        Public Property ForeColor() As Color
+        Public ReadOnly Property Options() As New AppearanceOptions()
+        Public ReadOnly Property TextOptions() As New TextOptions()
     End Class
 
 End Namespace

@@ -35,37 +35,19 @@ Namespace DevExpress.XtraBars
     Public Class ItemClickEventArgs
         Inherits EventArgs
 
-        Private ReadOnly _item As BarItem
-
         Friend Sub New(ByVal item As BarItem)
-            _item = item
+            Me.Item = item
         End Sub
 
         Public ReadOnly Property Item() As BarItem
-            Get
-                Return _item
-            End Get
-        End Property
     End Class
 
     Public Class BarShortcut
-        Private ReadOnly _key As Keys
-
         Public Sub New(ByVal key As Keys)
-            _key = key
+            Me.Key = key
         End Sub
 
         Friend ReadOnly Property Key() As Keys
-            Get
-                Return _key
-            End Get
-        End Property
-
-        Friend ReadOnly Property DisplayText() As String
-            Get
-                Return New KeysConverter().ConvertToString(_key)
-            End Get
-        End Property
     End Class
 
     ''' <summary>
@@ -75,19 +57,15 @@ Namespace DevExpress.XtraBars
         Friend ReadOnly Item As BarItem
         Friend ReadOnly BeginGroup As Boolean
 
-        Public Sub New(ByVal item As BarItem)
-            Me.New(item, False)
-        End Sub
-
-        Public Sub New(ByVal item As BarItem, ByVal beginGroup As Boolean)
+        Public Sub New(ByVal item As BarItem, Optional ByVal beginGroup As Boolean = False)
             Me.Item = item
             Me.BeginGroup = beginGroup
         End Sub
     End Class
 
     ''' <summary>
-    ''' An item shown by one strip item (a link) per place it is linked into; every change of its
-    ''' state is copied to all its links at once. Each link's Tag is the item.
+    ''' An item is shown by one strip item (a link) for each place it is linked into, with the item
+    ''' as the link's Tag; every change of the item's state shows at once on all its links.
     ''' </summary>
     Public MustInherit Class BarItem
         Friend ReadOnly Links As New List(Of ToolStripItem)
@@ -161,15 +139,11 @@ Namespace DevExpress.XtraBars
         End Sub
 
         ''' <summary>
-        ''' Raised for a click on any link and for the shortcut; a disabled or hidden item ignores
+        ''' Runs for a click on any link and for the shortcut; a disabled or hidden item ignores
         ''' both, whatever the strip item does.
         ''' </summary>
-        Friend Sub PerformClick()
+        Friend Sub PerformClick(ByVal sender As Object, ByVal e As EventArgs)
             If CanClick Then RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
-        End Sub
-
-        Friend Sub OnLinkClick(ByVal sender As Object, ByVal e As EventArgs)
-            PerformClick()
         End Sub
     End Class
 
@@ -189,13 +163,13 @@ Namespace DevExpress.XtraBars
         End Property
 
         ''' <summary>
-        ''' A menu link shows the shortcut only as text: the form dispatches the key, never the strip.
+        ''' A menu link shows the shortcut as text only: the form dispatches the key, not the strip.
         ''' </summary>
         Friend Overrides Sub UpdateLink(ByVal link As ToolStripItem)
             MyBase.UpdateLink(link)
             Dim menuItem As ToolStripMenuItem = TryCast(link, ToolStripMenuItem)
             If menuItem IsNot Nothing AndAlso _itemShortcut IsNot Nothing Then
-                menuItem.ShortcutKeyDisplayString = _itemShortcut.DisplayText
+                menuItem.ShortcutKeyDisplayString = New KeysConverter().ConvertToString(_itemShortcut.Key)
             End If
         End Sub
     End Class
@@ -203,31 +177,18 @@ Namespace DevExpress.XtraBars
     Public Class BarSubItem
         Inherits BarItem
 
-        Private ReadOnly _linksPersistInfo As New List(Of LinkPersistInfo)
-
-        Public ReadOnly Property LinksPersistInfo() As List(Of LinkPersistInfo)
-            Get
-                Return _linksPersistInfo
-            End Get
-        End Property
+        Public ReadOnly Property LinksPersistInfo() As New List(Of LinkPersistInfo)
     End Class
 
     Public Class BarStaticItem
         Inherits BarItem
 
-        Private ReadOnly _appearance As New AppearanceObject()
-
-        Public ReadOnly Property Appearance() As AppearanceObject
-            Get
-                Return _appearance
-            End Get
-        End Property
-
+        Public ReadOnly Property Appearance() As New AppearanceObject()
         Public Property TextAlignment() As StringAlignment
 
         Friend Overrides Sub UpdateLink(ByVal link As ToolStripItem)
             MyBase.UpdateLink(link)
-            If _appearance.Options.UseForeColor Then link.ForeColor = _appearance.ForeColor
+            If Appearance.Options.UseForeColor Then link.ForeColor = Appearance.ForeColor
             Select Case TextAlignment
                 Case StringAlignment.Center
                     link.TextAlign = ContentAlignment.MiddleCenter
@@ -246,27 +207,14 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class Bar
-        Private ReadOnly _linksPersistInfo As New List(Of LinkPersistInfo)
-        Private ReadOnly _optionsBar As New BarOptions()
-
         Public Property BarName() As String = ""
         Public Property Text() As String = ""
         Public Property DockCol() As Integer
         Public Property DockRow() As Integer
         Public Property DockStyle() As BarDockStyle = BarDockStyle.Top
         Public Property CanDockStyle() As BarCanDockStyle = BarCanDockStyle.Top Or BarCanDockStyle.Bottom
-
-        Public ReadOnly Property LinksPersistInfo() As List(Of LinkPersistInfo)
-            Get
-                Return _linksPersistInfo
-            End Get
-        End Property
-
-        Public ReadOnly Property OptionsBar() As BarOptions
-            Get
-                Return _optionsBar
-            End Get
-        End Property
+        Public ReadOnly Property LinksPersistInfo() As New List(Of LinkPersistInfo)
+        Public ReadOnly Property OptionsBar() As New BarOptions()
     End Class
 
     ''' <summary>
@@ -291,30 +239,12 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Implements ISupportInitialize
 
-        Private ReadOnly _bars As New List(Of Bar)
-        Private ReadOnly _dockControls As New List(Of BarDockControl)
-        Private ReadOnly _items As New List(Of BarItem)
         Private _form As Control
         Private _built As Boolean
 
-        Public ReadOnly Property Bars() As List(Of Bar)
-            Get
-                Return _bars
-            End Get
-        End Property
-
-        Public ReadOnly Property DockControls() As List(Of BarDockControl)
-            Get
-                Return _dockControls
-            End Get
-        End Property
-
-        Public ReadOnly Property Items() As List(Of BarItem)
-            Get
-                Return _items
-            End Get
-        End Property
-
+        Public ReadOnly Property Bars() As New List(Of Bar)
+        Public ReadOnly Property DockControls() As New List(Of BarDockControl)
+        Public ReadOnly Property Items() As New List(Of BarItem)
         Public Property MaxItemId() As Integer
         Public Property StatusBar() As Bar
 
@@ -332,62 +262,66 @@ Namespace DevExpress.XtraBars
         Private Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
+        ''' <summary>
+        ''' The bar named MainMenu becomes a menu strip, the StatusBar a status strip and any other
+        ''' bar a tool strip. A later child of a dock control is docked above an earlier one, so the
+        ''' rows go in from the last to the first.
+        ''' </summary>
         Private Sub EndInit() Implements ISupportInitialize.EndInit
             If _built OrElse _form Is Nothing Then Return
             _built = True
-            ' A later child of a dock control is docked above an earlier one, so the rows go in
-            ' from the last to the first.
-            Dim ordered As New List(Of Bar)(_bars)
+            Dim ordered As New List(Of Bar)(Bars)
             ordered.Sort(Function(a, b) b.DockRow.CompareTo(a.DockRow))
             For Each bar As Bar In ordered
-                Dim bottom As Boolean = bar Is StatusBar OrElse bar.DockStyle = BarDockStyle.Bottom
-                Dim strip As ToolStrip = CreateStrip(bar)
+                Dim strip As ToolStrip
+                If bar Is StatusBar Then
+                    strip = CreateStatusStrip(bar)
+                ElseIf bar.BarName = "MainMenu" Then
+                    strip = New MenuStrip()
+                    AddLinks(strip.Items, bar.LinksPersistInfo, True)
+                Else
+                    strip = New ToolStrip()
+                    If Not bar.OptionsBar.DrawDragBorder Then strip.GripStyle = ToolStripGripStyle.Hidden
+                    AddLinks(strip.Items, bar.LinksPersistInfo, False)
+                End If
+                strip.Text = bar.Text
                 strip.Dock = System.Windows.Forms.DockStyle.Top
+                Dim bottom As Boolean = bar Is StatusBar OrElse bar.DockStyle = BarDockStyle.Bottom
                 FindDockControl(If(bottom, System.Windows.Forms.DockStyle.Bottom, System.Windows.Forms.DockStyle.Top)).Controls.Add(strip)
             Next
         End Sub
 
         Private Function FindDockControl(ByVal side As DockStyle) As BarDockControl
-            For Each dockControl As BarDockControl In _dockControls
+            For Each dockControl As BarDockControl In DockControls
                 If dockControl.Dock = side Then Return dockControl
             Next
             Dim created As New BarDockControl()
             created.Dock = side
-            _dockControls.Add(created)
+            DockControls.Add(created)
             _form.Controls.Add(created)
             Return created
         End Function
 
-        Private Function CreateStrip(ByVal bar As Bar) As ToolStrip
-            Dim strip As ToolStrip
-            If bar Is StatusBar Then
-                ' A status strip lays out in order, so right-aligned links go last, after a spring
-                ' that takes the free width unless a static item on the left springs already.
-                strip = New StatusStrip()
-                Dim left As New List(Of LinkPersistInfo)
-                Dim right As New List(Of LinkPersistInfo)
-                Dim springs As Boolean = False
-                For Each info As LinkPersistInfo In bar.LinksPersistInfo
-                    If info.Item.Alignment = BarItemLinkAlignment.Right Then
-                        right.Add(info)
-                    Else
-                        left.Add(info)
-                        springs = springs OrElse TypeOf info.Item Is BarStaticItem
-                    End If
-                Next
-                AddLinks(strip.Items, left, False)
-                If right.Count > 0 AndAlso Not springs Then strip.Items.Add(New ToolStripStatusLabel() With {.Spring = True})
-                AddLinks(strip.Items, right, False)
-            Else
-                If bar.BarName = "MainMenu" Then
-                    strip = New MenuStrip()
+        ''' <summary>
+        ''' A status strip lays out in order, so right-aligned links go last, after a spring that
+        ''' takes the free width unless a static item (which springs) stands on the left.
+        ''' </summary>
+        Private Function CreateStatusStrip(ByVal bar As Bar) As StatusStrip
+            Dim strip As New StatusStrip()
+            Dim left As New List(Of LinkPersistInfo)
+            Dim right As New List(Of LinkPersistInfo)
+            Dim springs As Boolean = False
+            For Each info As LinkPersistInfo In bar.LinksPersistInfo
+                If info.Item.Alignment = BarItemLinkAlignment.Right Then
+                    right.Add(info)
                 Else
-                    strip = New ToolStrip()
-                    If Not bar.OptionsBar.DrawDragBorder Then strip.GripStyle = ToolStripGripStyle.Hidden
+                    left.Add(info)
+                    springs = springs OrElse TypeOf info.Item Is BarStaticItem
                 End If
-                AddLinks(strip.Items, bar.LinksPersistInfo, TypeOf strip Is MenuStrip)
-            End If
-            strip.Text = bar.Text
+            Next
+            AddLinks(strip.Items, left, False)
+            If right.Count > 0 AndAlso Not springs Then strip.Items.Add(New ToolStripStatusLabel() With {.Spring = True})
+            AddLinks(strip.Items, right, False)
             Return strip
         End Function
 
@@ -400,15 +334,14 @@ Namespace DevExpress.XtraBars
 
         Private Function CreateLink(ByVal item As BarItem, ByVal asMenu As Boolean) As ToolStripItem
             Dim link As ToolStripItem
-            Dim subItem As BarSubItem = TryCast(item, BarSubItem)
-            If subItem IsNot Nothing Then
+            If TypeOf item Is BarSubItem Then
                 Dim dropDown As ToolStripDropDownItem
                 If asMenu Then
                     dropDown = New ToolStripMenuItem()
                 Else
                     dropDown = New ToolStripDropDownButton()
                 End If
-                AddLinks(dropDown.DropDownItems, subItem.LinksPersistInfo, True)
+                AddLinks(dropDown.DropDownItems, DirectCast(item, BarSubItem).LinksPersistInfo, True)
                 link = dropDown
             ElseIf TypeOf item Is BarStaticItem Then
                 link = New ToolStripStatusLabel() With {.Spring = True}
@@ -418,21 +351,21 @@ Namespace DevExpress.XtraBars
                 link = New ToolStripButton()
             End If
             link.Tag = item
-            AddHandler link.Click, AddressOf item.OnLinkClick
+            AddHandler link.Click, AddressOf item.PerformClick
             item.Links.Add(link)
             item.UpdateLink(link)
             Return link
         End Function
 
         ''' <summary>
-        ''' Called by the form before any control or menu sees the key: the first enabled, visible
-        ''' button whose shortcut it is runs its handler, and the key goes no further.
+        ''' Asked by the form before any control or menu strip sees the key: the first enabled,
+        ''' visible button with this shortcut runs its handler, and the key goes no further.
         ''' </summary>
         Friend Function ProcessShortcut(ByVal keyData As Keys) As Boolean
-            For Each item As BarItem In _items
+            For Each item As BarItem In Items
                 Dim button As BarButtonItem = TryCast(item, BarButtonItem)
                 If button IsNot Nothing AndAlso button.CanClick AndAlso button.ItemShortcut IsNot Nothing AndAlso button.ItemShortcut.Key = keyData Then
-                    button.PerformClick()
+                    button.PerformClick(Me, EventArgs.Empty)
                     Return True
                 End If
             Next

@@ -13,8 +13,8 @@ Namespace DevExpress.XtraEditors
     End Enum
 
     ''' <summary>
-    ''' A form that offers each key to its BarManager before anything else sees it, so that a bar
-    ''' item's shortcut runs its handler once and no other control or menu takes the same key.
+    ''' Offers each key to its BarManager before any control or menu strip sees it, so that a bar
+    ''' item's shortcut runs its handler once and nothing else takes the same key.
     ''' </summary>
     Public Class XtraForm
         Inherits Form
@@ -43,17 +43,19 @@ Namespace DevExpress.XtraEditors
     End Class
 
     ''' <summary>
-    ''' Sizes itself to its text unless AutoSizeMode is None, which keeps the size that was set.
+    ''' Sizes itself to its text unless AutoSizeMode is None, which keeps the size that was set;
+    ''' a label of fixed size wraps its text.
     ''' </summary>
     Public Class LabelControl
         Inherits Label
 
-        Private ReadOnly _appearance As New AppearanceObject()
         Private _autoSizeMode As LabelAutoSizeMode
 
         Public Sub New()
             AutoSize = True
         End Sub
+
+        Public ReadOnly Property Appearance() As New AppearanceObject()
 
         Public Property AutoSizeMode() As LabelAutoSizeMode
             Get
@@ -64,12 +66,6 @@ Namespace DevExpress.XtraEditors
                 AutoSize = value <> LabelAutoSizeMode.None
             End Set
         End Property
-
-        Public ReadOnly Property Appearance() As AppearanceObject
-            Get
-                Return _appearance
-            End Get
-        End Property
     End Class
 
     ''' <summary>
@@ -78,7 +74,6 @@ Namespace DevExpress.XtraEditors
     Public Class TextEdit
         Inherits TextBox
 
-        Private ReadOnly _properties As RepositoryItemTextEdit
         Private _toolTip As String = ""
         Private _toolTipTitle As String = ""
         Private _tip As System.Windows.Forms.ToolTip
@@ -86,15 +81,10 @@ Namespace DevExpress.XtraEditors
         Public Event EditValueChanged As EventHandler
 
         Public Sub New()
-            _properties = New RepositoryItemTextEdit(Me)
+            Properties = New RepositoryItemTextEdit(Me)
         End Sub
 
         Public ReadOnly Property Properties() As RepositoryItemTextEdit
-            Get
-                Return _properties
-            End Get
-        End Property
-
         Public Property MenuManager() As BarManager
 
         Public Property ToolTip() As String
@@ -135,20 +125,16 @@ Namespace DevExpress.XtraEditors
     Public Class CheckEdit
         Inherits CheckBox
 
-        Private ReadOnly _properties As RepositoryItemCheckEdit
         Private _raisedState As CheckState
         Private _toolTip As String = ""
         Private _tip As System.Windows.Forms.ToolTip
 
         Public Sub New()
-            _properties = New RepositoryItemCheckEdit(Me)
+            Properties = New RepositoryItemCheckEdit(Me)
         End Sub
 
         Public ReadOnly Property Properties() As RepositoryItemCheckEdit
-            Get
-                Return _properties
-            End Get
-        End Property
+        Public Property MenuManager() As BarManager
 
         Public Property EditValue() As Object
             Get
@@ -158,8 +144,6 @@ Namespace DevExpress.XtraEditors
                 Checked = value IsNot Nothing AndAlso Not Convert.IsDBNull(value) AndAlso CBool(value)
             End Set
         End Property
-
-        Public Property MenuManager() As BarManager
 
         Public Property ToolTip() As String
             Get
@@ -172,8 +156,8 @@ Namespace DevExpress.XtraEditors
         End Property
 
         ''' <summary>
-        ''' Some runtimes raise only CheckedChanged when code sets Checked, others raise both, so
-        ''' CheckStateChanged is raised from here too, and only once for each new state.
+        ''' Mono raises only CheckedChanged when code sets Checked, .NET raises both, so
+        ''' CheckStateChanged is raised from here too, once for each new state.
         ''' </summary>
         Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
             MyBase.OnCheckedChanged(e)

@@ -4,8 +4,8 @@
 Namespace DevExpress.XtraTab
 
     ''' <summary>
-    ''' A tab control whose pages are XtraTabPages. The designer names the selected page before it
-    ''' adds the pages, so a page not yet added is selected at EndInit.
+    ''' The designer names the selected page before it adds the pages, so a page that is not yet
+    ''' added is selected at EndInit.
     ''' </summary>
     Public Class XtraTabControl
         Inherits TabControl
@@ -18,11 +18,10 @@ Namespace DevExpress.XtraTab
                 Return TryCast(SelectedTab, XtraTabPage)
             End Get
             Set(ByVal value As XtraTabPage)
+                _pendingPage = value
                 If value IsNot Nothing AndAlso TabPages.Contains(value) Then
                     SelectedTab = value
                     _pendingPage = Nothing
-                Else
-                    _pendingPage = value
                 End If
             End Set
         End Property
