@@ -1,0 +1,228 @@
+Imports System.Reflection
+
+''' <summary>
+''' The main form's jobs, each run from its menu item, tool bar button, shortcut or button, and the
+''' rules they rest on.
+''' </summary>
+Public Class MainFormTests
+    Inherits FormTest
+
+    Private ReadOnly Program As Assembly = GetType(Main).Assembly
+    Private ReadOnly TestAssembly As Assembly = GetType(FormTest).Assembly
+
+    Private Sub LoadBoth(ByVal form As Main)
+        Answer(ChooseFile(Program.Location))
+        Press(form, Keys.F2)
+        Answer(ChooseFile(TestAssembly.Location))
+        Click(form, form.SecondToolButton)
+    End Sub
+
+    Private Shared Function TempFile(ByVal name As String, ByVal content As String) As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "AppTests")
+        Directory.CreateDirectory(folder)
+        Dim file As String = Path.Combine(folder, name)
+        IO.File.WriteAllText(file, content)
+        Return file
+    End Function
+
+    <Fact>
+    Public Sub LoadControlAssemblyListsEachNamespaceOnceAndUnlocksStepTwo()
+        Dim form As Main = OpenMain()
+        Click(form, form.FifthToolButton)
+        Assert.False(form.SecondToolButton.Enabled)
+        Answer(ChooseFile(Program.Location))
+        Press(form, Keys.F2)
+        Dim expected As IEnumerable(Of String) = Program.GetTypes().Select(Function(t) t.Namespace).Where(Function(n) n IsNot Nothing).Distinct()
+        Assert.Equal(expected, form.cboControl.Items.Cast(Of String)())
+        Assert.Equal(Program.GetName().ToString(), form.lblCtrl.Text)
+        Assert.True(form.SecondToolButton.Enabled)
+        Assert.True(form.GroupBox1.Enabled And form.GroupBox2.Enabled)
+        Assert.Equal(Path.GetDirectoryName(Program.Location), My.Settings.LastPath)
+    End Sub
+
+    <Fact>
+    Public Sub LoadAdapterAssemblySkipsTypesWithoutANamespace()
+        Dim form As Main = OpenMain()
+        Answer(ChooseFile(TestAssembly.Location))
+        Click(form, form.SecondToolButton)
+        Assert.Equal(New String() {"My"}, form.cboMobile.Items.Cast(Of String)())
+        Assert.Equal(TestAssembly.GetName().ToString(), form.lblMobile.Text)
+        Assert.Equal(TestAssembly.Location, form.AssemblyPathEdit.Text)
+        Assert.True(form.ThirdToolButton.Enabled)
+        Assert.Equal("", form.StatusItem.Caption)
+    End Sub
+
+    <Fact>
+    Public Sub CombineWritesBothEntriesFromTheChosenNamesAndRefusesWithoutANamespace()
+        Dim form As Main = OpenMain()
+        LoadBoth(form)
+        form.cboControl.SelectedItem = "MobileAdapterTool"
+        form.txtControlClass.Text = "GridAdapter"
+        Press(form, Keys.F5)
+        Assert.Equal(Hidden(8620), form.StatusItem.Caption)
+        Assert.Equal("", form.SourceTextBox.Text)
+        Assert.False(form.FourthToolButton.Enabled)
+
+        form.cboMobile.SelectedItem = "My"
+        form.txtMobileClass.Text = "MobileGrid"
+        Click(form, form.ThirdToolButton)
+        Assert.Contains("MobileAdapterTool" & Hidden(585) & "GridAdapter" & Hidden(8939) & form.lblCtrl.Text, form.SourceTextBox.Text)
+        Assert.Contains("My" & Hidden(585) & "MobileGrid" & Hidden(8939) & form.lblMobile.Text, form.SourceTextBox.Text)
+        Assert.Equal(Hidden(8987) & form.lblMobile.Text & Hidden(9034) & "My" & Hidden(9061), form.TargetTextBox.Text)
+        Assert.True(form.FourthToolButton.Enabled)
+        Assert.NotEqual(Color.Blue, form.SourceTextBox.ForeColor)
+
+        My.Settings.doColorCode = True
+        Press(form, Keys.F5)
+        Assert.Equal(Color.Blue, form.SourceTextBox.ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub CopyCutAndPasteGoThroughTheClipboard()
+        Dim form As Main = OpenMain()
+        form.SourceTextBox.Text = "adapter entry"
+        Press(form, Keys.Control Or Keys.C)
+        Assert.Equal("adapter entry", Clipboard.GetText())
+        Assert.Equal(Hidden(9407) & Hidden(9426), form.StatusItem.Caption)
+
+        Clipboard.SetText("other")
+        form.tsmiCut.PerformClick()
+        Assert.Equal("", form.SourceTextBox.Text)
+        Assert.Equal("adapter entry", Clipboard.GetText())
+
+        form.txmiPaste.PerformClick()
+        Assert.Equal("adapter entry", form.SourceTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ResetReturnsToTheStartingState()
+        Dim form As Main = OpenMain()
+        form.lblCtrl.Text = "Controls"
+        form.cboMobile.Items.Add("Adapters")
+        form.txtControlClass.Text = "GridAdapter"
+        form.SourceTextBox.Text = "entry"
+        form.AssemblyPathEdit.Text = "/tmp/Adapters.dll"
+        form.ThirdToolButton.Enabled = True
+        form.GroupBox1.Enabled = True
+        Press(form, Keys.F12)
+        Assert.Equal("", form.lblCtrl.Text & form.txtControlClass.Text & form.SourceTextBox.Text & form.AssemblyPathEdit.Text)
+        Assert.Empty(form.cboMobile.Items)
+        Assert.False(form.SecondToolButton.Enabled Or form.ThirdToolButton.Enabled Or form.GroupBox1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub PickedFilesGetTheTextBeforeTheirMarker()
+        Dim browser As String = TempFile("App.browser", "<browsers>" & Hidden(10310) & "</browsers>")
+        Dim webConfig As String = TempFile("web.config", "<configuration>" & Hidden(10485) & "</configuration>")
+        Dim form As Main = OpenMain()
+        Answer(ChooseFile(browser))
+        form.BrowseCompatButton.PerformClick()
+        Answer(ChooseFile(webConfig))
+        form.BrowseWebConfigButton.PerformClick()
+        Assert.Equal(browser, form.CompatBrowserPathEdit.Text)
+        Assert.Equal(webConfig, form.TargetFileEdit.Text)
+        Assert.False(form.ChangeCompatButton.Enabled)
+        form.SaveCompatCheck.Checked = True
+        form.SaveWebConfigCheck.Checked = True
+        Assert.True(form.ChangeCompatButton.Enabled And form.ChangeWebConfigButton.Enabled)
+
+        form.SourceTextBox.Text = "ADAPTER"
+        form.TargetTextBox.Text = "CONFIG"
+        form.ChangeCompatButton.PerformClick()
+        Assert.Equal(Hidden(10347), form.StatusItem.Caption)
+        form.ChangeWebConfigButton.PerformClick()
+        Assert.Equal(Hidden(10516), form.StatusItem.Caption)
+        Assert.Equal("<browsers>" & Hidden(10638) & "ADAPTER" & Hidden(10643) & Hidden(10310) & "</browsers>", IO.File.ReadAllText(browser))
+        Assert.Equal("<configuration>" & Hidden(10638) & "CONFIG" & Hidden(10643) & Hidden(10485) & "</configuration>", IO.File.ReadAllText(webConfig))
+    End Sub
+
+    <Fact>
+    Public Sub InsertRefusesEmptyTextAndLeavesAFileWithoutItsMarkerUnchanged()
+        Dim browser As String = TempFile("Plain.browser", "<browsers></browsers>")
+        Dim form As Main = OpenMain()
+        form.CompatBrowserPathEdit.Text = browser
+        form.SaveCompatCheck.Checked = True
+        form.SourceTextBox.Text = "   "
+        form.ChangeCompatButton.PerformClick()
+        Assert.Equal(Hidden(10219), form.StatusItem.Caption)
+
+        form.SourceTextBox.Text = "ADAPTER"
+        form.ChangeCompatButton.PerformClick()
+        Assert.StartsWith(Hidden(8461), form.StatusItem.Caption)
+        Assert.Contains(Hidden(10650), form.StatusItem.Caption)
+        Assert.Equal("<browsers></browsers>", IO.File.ReadAllText(browser))
+    End Sub
+
+    <Fact>
+    Public Sub TickedPathsAreSavedOnCloseAndReturnAtTheNextStart()
+        Dim form As Main = OpenMain()
+        form.CompatBrowserPathEdit.Text = "/srv/site/App.browser"
+        form.SaveCompatCheck.Checked = True
+        form.TargetFileEdit.Text = "/srv/site/web.config"
+        form.Close()
+        My.Settings.Reload()
+        Assert.Equal("/srv/site/App.browser", My.Settings.DefaultCompatBrowserPath)
+        Assert.Equal("", My.Settings.DefaultWebConfigPath)
+
+        Dim again As Main = OpenMain()
+        Assert.Equal("/srv/site/App.browser", again.CompatBrowserPathEdit.Text)
+        Assert.True(again.SaveCompatCheck.Checked And again.ChangeCompatButton.Enabled)
+        Assert.Equal("", again.TargetFileEdit.Text)
+
+        again.SaveCompatCheck.Checked = False
+        again.Close()
+        My.Settings.Reload()
+        Assert.True(My.Settings.SaveCompatBrowserPath)
+    End Sub
+
+    <Fact>
+    Public Sub GacButtonsRefuseWhileThePathOrTheOptionIsUnset()
+        Dim form As Main = OpenMain()
+        UnlockInputs(form)
+        form.ResetCompatButton.PerformClick()
+        Assert.Equal(Hidden(10710), form.StatusItem.Caption)
+        form.AssemblyPathEdit.Text = Program.Location
+        Assert.False(form.GacInstallButton.Enabled)
+        form.ResetCompatButton.PerformClick()
+        Assert.Equal(Hidden(10787), form.StatusItem.Caption)
+    End Sub
+
+    <Fact>
+    Public Sub FailedGacInstallShowsItsErrorAndInstallsNothing()
+        My.Settings.UseGacUtil = True
+        My.Settings.sGacUtilPath = "/usr/bin"
+        Dim form As Main = OpenMain()
+        UnlockInputs(form)
+        form.AssemblyPathEdit.Text = TestAssembly.Location
+        Assert.True(form.GacInstallButton.Enabled)
+        form.GacInstallButton.PerformClick()
+        Assert.StartsWith(Hidden(8461), form.StatusItem.Caption)
+        Assert.Contains(Hidden(11073), form.StatusItem.Caption)
+        form.ResetCompatButton.PerformClick()
+        Assert.Contains(Hidden(11207), form.StatusItem.Caption)
+        Using list As Process = Process.Start(New ProcessStartInfo("gacutil", "-l App.Tests") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Assert.Contains("Number of items = 0", list.StandardOutput.ReadToEnd())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PublicKeyTokenOfAChosenAssemblyIsShown()
+        Dim form As Main = OpenMain()
+        Dim signed As Assembly = GetType(FactAttribute).Assembly
+        Dim shown As String = Nothing
+        Answer(ChooseFile(signed.Location), Sub(box)
+                                                shown = MessageText(box)
+                                                box.Close()
+                                            End Sub)
+        Click(form, form.PublicKeyTokenButton)
+        Assert.Equal(String.Concat(signed.GetName().GetPublicKeyToken().Select(Function(b) String.Format(Hidden(8416), b))), shown)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheProgram()
+        Dim form As Main = OpenMain()
+        Click(form, form.BarButtonItem1)
+        Assert.True(form.IsDisposed)
+        Application.DoEvents()
+    End Sub
+End Class
