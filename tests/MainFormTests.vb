@@ -115,12 +115,14 @@ Public Class MainFormTests
         Dim browser As String = TempFile("App.browser", "<browsers>" & Hidden(10310) & "</browsers>")
         Dim webConfig As String = TempFile("web.config", "<configuration>" & Hidden(10485) & "</configuration>")
         Dim form As Main = OpenMain()
+        form.StatusItem.Caption = "earlier message"
         Answer(ChooseFile(browser))
         form.BrowseCompatButton.PerformClick()
         Answer(ChooseFile(webConfig))
         form.BrowseWebConfigButton.PerformClick()
         Assert.Equal(browser, form.CompatBrowserPathEdit.Text)
         Assert.Equal(webConfig, form.TargetFileEdit.Text)
+        Assert.Equal("", form.StatusItem.Caption)
         Assert.False(form.ChangeCompatButton.Enabled)
         form.SaveCompatCheck.Checked = True
         form.SaveWebConfigCheck.Checked = True
@@ -219,10 +221,14 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub ExitClosesTheProgram()
+    Public Sub ExitClosesTheProgramAndSavesTheTickedPath()
         Dim form As Main = OpenMain()
+        form.TargetFileEdit.Text = "/srv/site/web.config"
+        form.SaveWebConfigCheck.Checked = True
         Click(form, form.BarButtonItem1)
-        Assert.True(form.IsDisposed)
         Application.DoEvents()
+        Assert.True(form.IsDisposed)
+        My.Settings.Reload()
+        Assert.Equal("/srv/site/web.config", My.Settings.DefaultWebConfigPath)
     End Sub
 End Class

@@ -322,8 +322,24 @@ Namespace DevExpress.XtraBars
             AddLinks(strip.Items, left, False)
             If right.Count > 0 AndAlso Not springs Then strip.Items.Add(New ToolStripStatusLabel() With {.Spring = True})
             AddLinks(strip.Items, right, False)
+            AddHandler strip.SizeChanged, AddressOf FitStaticLinks
             Return strip
         End Function
+
+        ''' <summary>
+        ''' Mono's status strip neither stretches a spring item nor clips a text wider than the strip
+        ''' (it hides that item), so a static item takes the width that the other links leave.
+        ''' </summary>
+        Private Shared Sub FitStaticLinks(ByVal sender As Object, ByVal e As EventArgs)
+            Dim strip As StatusStrip = DirectCast(sender, StatusStrip)
+            Dim free As Integer = strip.DisplayRectangle.Width
+            For Each link As ToolStripItem In strip.Items
+                If link.Available AndAlso Not TypeOf link.Tag Is BarStaticItem Then free -= link.Width + link.Margin.Horizontal
+            Next
+            For Each link As ToolStripItem In strip.Items
+                If TypeOf link.Tag Is BarStaticItem Then link.Width = Math.Max(0, free - link.Margin.Horizontal)
+            Next
+        End Sub
 
         Private Sub AddLinks(ByVal target As ToolStripItemCollection, ByVal links As List(Of LinkPersistInfo), ByVal asMenu As Boolean)
             For Each info As LinkPersistInfo In links
@@ -344,7 +360,7 @@ Namespace DevExpress.XtraBars
                 AddLinks(dropDown.DropDownItems, DirectCast(item, BarSubItem).LinksPersistInfo, True)
                 link = dropDown
             ElseIf TypeOf item Is BarStaticItem Then
-                link = New ToolStripStatusLabel() With {.Spring = True}
+                link = New ToolStripStatusLabel() With {.AutoSize = False}
             ElseIf asMenu Then
                 link = New ToolStripMenuItem()
             Else

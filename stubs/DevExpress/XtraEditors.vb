@@ -25,6 +25,15 @@ Namespace DevExpress.XtraEditors
             If ShortcutManager IsNot Nothing AndAlso ShortcutManager.ProcessShortcut(keyData) Then Return True
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function
+
+        ''' <summary>
+        ''' Mono's Application.Exit raises FormClosing but never FormClosed, so the form raises it
+        ''' here when the program exits, as it is raised on .NET.
+        ''' </summary>
+        Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+            MyBase.OnFormClosing(e)
+            If e.CloseReason = CloseReason.ApplicationExitCall AndAlso Not e.Cancel Then OnFormClosed(New FormClosedEventArgs(e.CloseReason))
+        End Sub
     End Class
 
     Public Class GroupControl
