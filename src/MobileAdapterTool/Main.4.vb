@@ -248,7 +248,7 @@ Namespace MobileAdapterTool
                 ' The wrapper strings from the table go on both sides of the pasted text, and the
                 ' block lands immediately before the first occurrence of the marker, so the marker
                 ' stays in the file after the new block. If the marker is absent, IndexOf gives
-                ' -1, Insert throws, and the catch below hands it to the caller before WriteFile runs, leaving
+                ' -1, Insert throws, and the catch below passes it on before WriteFile runs, leaving
                 ' the file unchanged.
                 content = content.Insert(CInt(position), StringTable.GetString(10638) & insertText & StringTable.GetString(10643))
                 WriteFile(filePath, content)
