@@ -303,25 +303,12 @@ Namespace DevExpress.XtraBars
         End Function
 
         ''' <summary>
-        ''' A status strip lays out in order, so right-aligned links go last, after a spring that
-        ''' takes the free width unless a static item (which springs) stands on the left.
+        ''' A status strip lays out in order, so right-aligned links go last.
         ''' </summary>
         Private Function CreateStatusStrip(ByVal bar As Bar) As StatusStrip
             Dim strip As New StatusStrip()
-            Dim left As New List(Of LinkPersistInfo)
-            Dim right As New List(Of LinkPersistInfo)
-            Dim springs As Boolean = False
-            For Each info As LinkPersistInfo In bar.LinksPersistInfo
-                If info.Item.Alignment = BarItemLinkAlignment.Right Then
-                    right.Add(info)
-                Else
-                    left.Add(info)
-                    springs = springs OrElse TypeOf info.Item Is BarStaticItem
-                End If
-            Next
-            AddLinks(strip.Items, left, False)
-            If right.Count > 0 AndAlso Not springs Then strip.Items.Add(New ToolStripStatusLabel() With {.Spring = True})
-            AddLinks(strip.Items, right, False)
+            AddLinks(strip.Items, bar.LinksPersistInfo.FindAll(Function(info) info.Item.Alignment <> BarItemLinkAlignment.Right), False)
+            AddLinks(strip.Items, bar.LinksPersistInfo.FindAll(Function(info) info.Item.Alignment = BarItemLinkAlignment.Right), False)
             AddHandler strip.SizeChanged, AddressOf FitStaticLinks
             Return strip
         End Function
