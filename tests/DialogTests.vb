@@ -28,7 +28,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub TipOfTheDayShowsTipsFromItsFileAndSetsShowAtStartup()
+    Public Sub TipOfTheDayShowsTipsFromItsFileAndShowAtStartupLastsPastTheEnd()
         Dim tipsFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources", "TIPOFDAY.TXT")
         Dim tipLines As String() = IO.File.ReadAllLines(tipsFile)
         Dim form As Main = OpenMain()
@@ -45,6 +45,9 @@ Public Class DialogTests
         Click(form, form.HelpToolButton)
         Assert.Equal(2, tips.Count)
         Assert.All(tips, Sub(tip) Assert.Contains(tip, tipLines))
+        Dim onShutdown As Reflection.MethodInfo = GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        onShutdown.Invoke(Activator.CreateInstance(GetType(Main).Assembly.GetType("My.MyApplication"), True), Nothing)
+        My.Settings.Reload()
         Assert.True(My.Settings.ShowAtStartup)
     End Sub
 

@@ -71,8 +71,8 @@ Partial Public Class Main
             ' path therefore stores False.
             My.Settings.SaveCompatBrowserPath = SaveCompatCheck.Checked
             My.Settings.SaveWebConfigPath = SaveWebConfigCheck.Checked
-            ' Settings are written to disk only when at least one box is checked. Otherwise the
-            ' values assigned above last only for this session.
+            ' Settings are written to disk now when at least one box is checked. Otherwise the
+            ' values assigned above are saved with the other settings when the program ends.
             If SaveCompatCheck.Checked = True Or SaveWebConfigCheck.Checked = True Then
                 My.Settings.Save()
             End If

@@ -186,8 +186,12 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property Appearance() As New AppearanceObject()
         Public Property TextAlignment() As StringAlignment
 
+        ''' <summary>
+        ''' The link is one line high, so a caption of several lines shows on one, its breaks as spaces.
+        ''' </summary>
         Friend Overrides Sub UpdateLink(ByVal link As ToolStripItem)
             MyBase.UpdateLink(link)
+            link.Text = Caption.Replace(vbCrLf, " ").Replace(vbLf, " ").Replace(vbCr, " ")
             If Appearance.Options.UseForeColor Then link.ForeColor = Appearance.ForeColor
             Select Case TextAlignment
                 Case StringAlignment.Center
