@@ -45,8 +45,7 @@ Public Class DialogTests
         Click(form, form.HelpToolButton)
         Assert.Equal(2, tips.Count)
         Assert.All(tips, Sub(tip) Assert.Contains(tip, tipLines))
-        Dim onShutdown As Reflection.MethodInfo = GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        onShutdown.Invoke(Activator.CreateInstance(GetType(Main).Assembly.GetType("My.MyApplication"), True), Nothing)
+        EndProgram()
         My.Settings.Reload()
         Assert.True(My.Settings.ShowAtStartup)
     End Sub

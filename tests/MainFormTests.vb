@@ -153,6 +153,14 @@ Public Class MainFormTests
         Assert.StartsWith(Hidden(8461), form.StatusItem.Caption)
         Assert.Contains(Hidden(10650), form.StatusItem.Caption)
         Assert.Equal("<browsers></browsers>", IO.File.ReadAllText(browser))
+
+        form.TargetFileEdit.Text = TempFile("Locked.config", Hidden(10485))
+        form.SaveWebConfigCheck.Checked = True
+        form.TargetTextBox.Text = "CONFIG"
+        Using New FileStream(form.TargetFileEdit.Text, FileMode.Open, FileAccess.Read, FileShare.Read)
+            form.ChangeWebConfigButton.PerformClick()
+        End Using
+        Assert.Contains(Hidden(10687), form.StatusItem.Caption)
     End Sub
 
     <Fact>
@@ -173,8 +181,9 @@ Public Class MainFormTests
 
         again.SaveCompatCheck.Checked = False
         again.Close()
+        EndProgram()
         My.Settings.Reload()
-        Assert.True(My.Settings.SaveCompatBrowserPath)
+        Assert.False(My.Settings.SaveCompatBrowserPath)
     End Sub
 
     <Fact>
@@ -200,6 +209,10 @@ Public Class MainFormTests
         form.GacInstallButton.PerformClick()
         Assert.StartsWith(Hidden(8461), form.StatusItem.Caption)
         Assert.Contains(Hidden(11073), form.StatusItem.Caption)
+        form.AssemblyPathEdit.Text = Path.Combine(Path.GetTempPath(), "Missing.dll")
+        form.GacInstallButton.PerformClick()
+        Assert.Contains(Hidden(11244), form.StatusItem.Caption)
+        form.AssemblyPathEdit.Text = TestAssembly.Location
         form.ResetCompatButton.PerformClick()
         Assert.Contains(Hidden(11207), form.StatusItem.Caption)
         Using list As Process = Process.Start(New ProcessStartInfo("gacutil", "-l App.Tests") With {.UseShellExecute = False, .RedirectStandardOutput = True})

@@ -138,6 +138,12 @@ Friend Module UiDriver
         Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
     End Function
 
+    ''' <summary>Ends the program as My.Application does, raising its Shutdown.</summary>
+    Sub EndProgram()
+        Dim onShutdown As MethodInfo = GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.Instance Or BindingFlags.NonPublic)
+        onShutdown.Invoke(Activator.CreateInstance(GetType(Main).Assembly.GetType("My.MyApplication"), True), Nothing)
+    End Sub
+
     Function Hidden(ByVal id As Integer) As String
         Return StringTable.GetString(id)
     End Function

@@ -109,7 +109,7 @@ Partial Public Class Main
             End If
 
         Catch ex As Exception
-            BuildErrorMessage(ex, "Loading application")
+            StatusItem.Caption = BuildErrorMessage(ex, "Loading application")
         End Try
     End Sub
 
@@ -131,7 +131,7 @@ Partial Public Class Main
 
             End With
         Catch ex As Exception
-            Dim message As String = BuildErrorMessage(ex, "Setting configuration values from config file")
+            StatusItem.Caption = BuildErrorMessage(ex, "Setting configuration values from config file")
         End Try
 
     End Sub

@@ -244,6 +244,7 @@ Partial Public Class Main
         Try
             SecondToolButton.Enabled = False
             ThirdToolButton.Enabled = False
+            FourthToolButton.Enabled = False
             GroupBox1.Enabled = False
             GroupBox2.Enabled = False
             lblCtrl.Text = ""
@@ -351,7 +352,7 @@ Partial Public Class Main
                 ChangeColor(SourceTextBox, Color.Red, StringTable.GetString(9190))
                 ChangeColor(SourceTextBox, Color.Blue, StringTable.GetString(9213))
                 ChangeColor(SourceTextBox, Color.Red, StringTable.GetString(9216))
-                ChangeColor(SourceTextBox, Color.Blue, StringTable.GetString(9213))
+                ChangeColor(SourceTextBox, Color.Blue, StringTable.GetString(9213), SourceTextBox.SelectionStart)
 
                 TargetTextBox.SelectionStart = 0
                 TargetTextBox.ForeColor = Color.Blue
@@ -380,11 +381,11 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Find selects the first match of txt and SelectionColor colors that selection, so each call
-    ''' colors only one occurrence.
+    ''' Find selects the first match of txt from start on and SelectionColor colors that
+    ''' selection, so each call colors only one occurrence.
     ''' </summary>
-    Protected Sub ChangeColor(ByVal rtf As RichTextBox, ByVal col As Color, ByVal txt As String)
-        rtf.SelectionStart = rtf.Find(txt)
+    Protected Sub ChangeColor(ByVal rtf As RichTextBox, ByVal col As Color, ByVal txt As String, Optional ByVal start As Integer = 0)
+        rtf.SelectionStart = rtf.Find(txt, start, RichTextBoxFinds.None)
         rtf.SelectionColor = col
     End Sub
 

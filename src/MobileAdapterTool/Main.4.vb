@@ -351,6 +351,7 @@ Namespace MobileAdapterTool
                 Dim publisher As New System.EnterpriseServices.Internal.Publish()
                 publisher.GacInstall(AssemblyPath)
             Catch ex As FileNotFoundException
+                Throw New Exception(BuildErrorMessage(ex, StringTable.GetString(11244)), ex)
             Catch ex As Exception
                 Throw New Exception(BuildErrorMessage(ex, StringTable.GetString(11244)), ex)
             End Try

@@ -22,10 +22,11 @@ Public Class Settings
             .sGacUtilPath = GacUtilText.Text
             .Save()
 
-            ' The run command is enabled only when a path is stored and the option is on; this
-            ' code never disables it.
+            ' The run command is enabled only when a path is stored and the option is on.
             If .sGacUtilPath <> "" And .UseGacUtil = True Then
                 Main.GacInstallButton.Enabled = True
+            Else
+                Main.GacInstallButton.Enabled = False
             End If
 
         End With
@@ -57,11 +58,8 @@ Public Class Settings
         ColorsCheckBox.Checked = My.Settings.doColorCode
 
         GacUtilCheck.Checked = My.Settings.UseGacUtil
-        ' When the option is off the box stays empty, and OK then saves that empty text as the
-        ' path.
-        If GacUtilCheck.Checked = True Then
-            GacUtilText.Text = My.Settings.sGacUtilPath
-        End If
+        ' The stored path shows with the option off too, so OK keeps it.
+        GacUtilText.Text = My.Settings.sGacUtilPath
 
         'Hide/show default path
         Me.CheckDefaultPath()

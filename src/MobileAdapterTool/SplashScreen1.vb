@@ -34,7 +34,7 @@ Public NotInheritable Class SplashScreen1
             GoButton.Visible = False
             SplashTimer.Enabled = True
         End If
-        VersionLabel.Text = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.MinorRevision
+        VersionLabel.Text = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build
         'Copyright info is obtained by using the AssemblyCopyrightAttribute.
         CopyrightLabel.Text = My.Application.Info.Copyright
         ShowTrialMessage()

@@ -1,12 +1,13 @@
 ' Stand-in for System.EnterpriseServices.Internal.Publish (GacInstall, GacRemove only): Mono's
 ' throws NotImplementedException, so this one does the work through Mono's own gacutil and
-' throws when gacutil fails.
+' throws when gacutil fails, or FileNotFoundException for a file that is not there.
 Imports System.Diagnostics
 
 Namespace System.EnterpriseServices.Internal
     Public Class Publish
 
         Public Sub GacInstall(ByVal AssemblyPath As String)
+            If Not IO.File.Exists(AssemblyPath) Then Throw New IO.FileNotFoundException(Nothing, AssemblyPath)
             RunGacUtil("-i """ & AssemblyPath & """")
         End Sub
 
