@@ -350,8 +350,6 @@ Namespace MobileAdapterTool
                 ' is only checked by the callers and is not used here.
                 Dim publisher As New System.EnterpriseServices.Internal.Publish()
                 publisher.GacInstall(AssemblyPath)
-            Catch ex As FileNotFoundException
-                Throw New Exception(BuildErrorMessage(ex, StringTable.GetString(11244)), ex)
             Catch ex As Exception
                 Throw New Exception(BuildErrorMessage(ex, StringTable.GetString(11244)), ex)
             End Try
