@@ -9,7 +9,7 @@ Public Class DialogTests
         My.Settings.ShowSplashScreen = True
         Dim form As Main = OpenMain()
         UnlockInputs(form)
-        form.AssemblyPathEdit.Text = "/tmp/Adapters.dll"
+        form.txtMobilePath.Text = "/tmp/Adapters.dll"
         Dim shownSplash As Boolean
         Answer(Sub(dialog)
                    Dim options As Settings = DirectCast(dialog, Settings)
@@ -19,12 +19,12 @@ Public Class DialogTests
                    options.GacUtilText.Text = "/usr/bin"
                    options.OkButton.PerformClick()
                End Sub)
-        Click(form, form.EighthToolButton)
+        Click(form, form.barFileOptions)
         Assert.True(shownSplash)
         My.Settings.Reload()
         Assert.True(My.Settings.doColorCode And My.Settings.UseGacUtil)
         Assert.Equal("/usr/bin", My.Settings.sGacUtilPath)
-        Assert.True(form.GacInstallButton.Enabled)
+        Assert.True(form.btnInstall.Enabled)
     End Sub
 
     <Fact>
@@ -42,7 +42,7 @@ Public Class DialogTests
                    tipForm.LoadTipsAtStartup.Checked = True
                    tipForm.OkButton.PerformClick()
                End Sub)
-        Click(form, form.HelpToolButton)
+        Click(form, form.barHelpTips)
         Assert.Equal(2, tips.Count)
         Assert.All(tips, Sub(tip) Assert.Contains(tip, tipLines))
         EndProgram()

@@ -14,9 +14,9 @@ Public Class StartTests
         form.Show()
         Assert.True(My.Forms.SplashScreen1.Visible)
         Assert.Single(Application.OpenForms.OfType(Of frmTipsNew)())
-        Assert.Equal("/tmp/saved.browser", form.CompatBrowserPathEdit.Text)
-        Assert.True(form.ChangeCompatButton.Enabled)
-        Assert.False(form.ChangeWebConfigButton.Enabled)
+        Assert.Equal("/tmp/saved.browser", form.txtCompatBrowser.Text)
+        Assert.True(form.btnInsertCompatBrowser.Enabled)
+        Assert.False(form.btnInsertWebConfig.Enabled)
     End Sub
 
     <Fact>

@@ -11,55 +11,30 @@ Namespace MobileAdapterTool
 Partial Public Class Main
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents DockControl As DevExpress.XtraBars.BarDockControl
     Friend WithEvents MainBar As DevExpress.XtraBars.Bar
-    Friend WithEvents FirstToolButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents SecondToolButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ThirdToolButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents FourthToolButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents FifthToolButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents StatusItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents PathRepositoryEdit As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents SixthToolButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents SeventhToolButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents EighthToolButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents NinthToolButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents FirstLabel As System.Windows.Forms.Label
-    Friend WithEvents SecondLabel As System.Windows.Forms.Label
-    Friend WithEvents TargetFileEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents CompatBrowserPathEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents BrowseCompatButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents BrowseWebConfigButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SaveCompatCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents SaveWebConfigCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ChangeCompatButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ChangeWebConfigButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PathLabelControl As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents AssemblyPathEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ResetCompatButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GacInstallButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents HelpToolButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents PublicKeyTokenButton As DevExpress.XtraBars.BarButtonItem
 
     Private Sub SaveBrowserPathSettings(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
-            If SaveCompatCheck.Checked = True Then
-                If CompatBrowserPathEdit.Text <> "" Then
+            If chkCompatBrowser.Checked = True Then
+                If txtCompatBrowser.Text <> "" Then
                     ' The setting is rewritten only when the path differs from the stored one.
-                    If CompatBrowserPathEdit.Text <> My.Settings.DefaultCompatBrowserPath.ToString Then
-                        My.Settings.DefaultCompatBrowserPath = CompatBrowserPathEdit.Text
+                    If txtCompatBrowser.Text <> My.Settings.DefaultCompatBrowserPath.ToString Then
+                        My.Settings.DefaultCompatBrowserPath = txtCompatBrowser.Text
                         My.Settings.SaveCompatBrowserPath = True
                     End If
                 Else
                     My.Settings.DefaultCompatBrowserPath = My.Settings.DefaultPath
-                    SaveCompatCheck.Checked = False
+                    chkCompatBrowser.Checked = False
                     My.Settings.SaveCompatBrowserPath = False
                 End If
             End If
-            If SaveWebConfigCheck.Checked = True Then
-                If TargetFileEdit.Text <> "" Then
-                    If TargetFileEdit.Text <> My.Settings.DefaultWebConfigPath.ToString Then
-                        My.Settings.DefaultWebConfigPath = TargetFileEdit.Text
+            If chkWebConfig.Checked = True Then
+                If txtWebConfig.Text <> "" Then
+                    If txtWebConfig.Text <> My.Settings.DefaultWebConfigPath.ToString Then
+                        My.Settings.DefaultWebConfigPath = txtWebConfig.Text
                         My.Settings.SaveWebConfigPath = True
                     End If
                 Else
@@ -69,11 +44,11 @@ Partial Public Class Main
             End If
             ' These two lines override the flags set above. Unchecking the compat box on an empty
             ' path therefore stores False.
-            My.Settings.SaveCompatBrowserPath = SaveCompatCheck.Checked
-            My.Settings.SaveWebConfigPath = SaveWebConfigCheck.Checked
+            My.Settings.SaveCompatBrowserPath = chkCompatBrowser.Checked
+            My.Settings.SaveWebConfigPath = chkWebConfig.Checked
             ' Settings are written to disk now when at least one box is checked. Otherwise the
             ' values assigned above are saved with the other settings when the program ends.
-            If SaveCompatCheck.Checked = True Or SaveWebConfigCheck.Checked = True Then
+            If chkCompatBrowser.Checked = True Or chkWebConfig.Checked = True Then
                 My.Settings.Save()
             End If
         Catch ex As Exception
@@ -119,15 +94,15 @@ Partial Public Class Main
             With My.Settings
                 ' An empty stored path leaves the edit's current text unchanged instead of
                 ' blanking it.
-                If .DefaultCompatBrowserPath <> "" Then CompatBrowserPathEdit.Text = My.Settings.DefaultCompatBrowserPath
-                If .DefaultWebConfigPath <> "" Then TargetFileEdit.Text = My.Settings.DefaultWebConfigPath
-                SaveCompatCheck.Checked = .SaveCompatBrowserPath
-                SaveWebConfigCheck.Checked = .SaveWebConfigPath
+                If .DefaultCompatBrowserPath <> "" Then txtCompatBrowser.Text = My.Settings.DefaultCompatBrowserPath
+                If .DefaultWebConfigPath <> "" Then txtWebConfig.Text = My.Settings.DefaultWebConfigPath
+                chkCompatBrowser.Checked = .SaveCompatBrowserPath
+                chkWebConfig.Checked = .SaveWebConfigPath
 
                 ' The Change buttons follow the saved check state and are usable only while that
                 ' path is being remembered.
-                ChangeCompatButton.Enabled = SaveCompatCheck.Checked
-                ChangeWebConfigButton.Enabled = SaveWebConfigCheck.Checked
+                btnInsertCompatBrowser.Enabled = chkCompatBrowser.Checked
+                btnInsertWebConfig.Enabled = chkWebConfig.Checked
 
             End With
         Catch ex As Exception
@@ -152,7 +127,7 @@ Partial Public Class Main
 
             ' The caption is cleared only when both paths are filled. An earlier error message
             ' stays visible until then.
-            If Not CompatBrowserPathEdit.Text = "" And Not TargetFileEdit.Text = "" Then StatusItem.Caption = ""
+            If Not txtCompatBrowser.Text = "" And Not txtWebConfig.Text = "" Then StatusItem.Caption = ""
 
         Catch ex As Exception
 

@@ -66,7 +66,7 @@ Partial Public Class Main
 
 
 
-                    AssemblyPathEdit.Text = dialog.FileName
+                    txtMobilePath.Text = dialog.FileName
 
                     cboMobile.Items.Clear()
 
@@ -98,7 +98,7 @@ Partial Public Class Main
                             If nn.ToUpper.Contains(StringTable.GetString(8396)) Then
                             Else
                                 cboMobile.Items.Add(nn)
-                                AssemblyPathEdit.Text = dialog.FileName
+                                txtMobilePath.Text = dialog.FileName
                             End If
                         End If
                     End If
@@ -199,7 +199,7 @@ Partial Public Class Main
             ShowScanResult(lblCtrl, StringTable.GetString(8368))
 
 
-            SecondToolButton.Enabled = True
+            barBtnGetMobile.Enabled = True
             GroupBox1.Enabled = True
             GroupBox2.Enabled = True
 
@@ -217,7 +217,7 @@ Partial Public Class Main
 
             ShowScanResult(lblMobile, StringTable.GetString(8383))
 
-            ThirdToolButton.Enabled = True
+            barBtnCombine.Enabled = True
 
 
         Catch ex As Exception
@@ -242,22 +242,22 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ResetAllControls()
         Try
-            SecondToolButton.Enabled = False
-            ThirdToolButton.Enabled = False
-            FourthToolButton.Enabled = False
+            barBtnGetMobile.Enabled = False
+            barBtnCombine.Enabled = False
+            barBtnCopy.Enabled = False
             GroupBox1.Enabled = False
             GroupBox2.Enabled = False
             lblCtrl.Text = ""
             lblMobile.Text = ""
             ClearErrorLists()
             StatusItem.Caption = ""
-            SourceTextBox.Text = ""
-            TargetTextBox.Text = ""
+            Compat.Text = ""
+            Safe.Text = ""
             cboControl.Items.Clear()
             cboMobile.Items.Clear()
             txtControlClass.Text = ""
             txtMobileClass.Text = ""
-            AssemblyPathEdit.Text = ""
+            txtMobilePath.Text = ""
         Catch ex As Exception
             StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8556))
         End Try
@@ -283,7 +283,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub OnPublicKeyClick(ByVal sender As System.Object, _
-                                           ByVal e As System.EventArgs) Handles CompatBrowserPathEdit.EditValueChanged, TargetFileEdit.EditValueChanged
+                                           ByVal e As System.EventArgs) Handles txtCompatBrowser.EditValueChanged, txtWebConfig.EditValueChanged
         UpdateStatusCaption()
     End Sub
 
@@ -316,14 +316,14 @@ Partial Public Class Main
 
             ' The alias part is only added when an alias was typed, so an empty box leaves no
             ' separator behind.
-            SourceTextBox.Text = _
+            Compat.Text = _
                 StringTable.GetString(8890) + _
                 cboControl.Text & _
                 IIf(txtControlClass.Text <> "", StringTable.GetString(585) + txtControlClass.Text, "") & _
                  StringTable.GetString(8939) & lblCtrl.Text & """"c & _
                  StringTable.GetString(8944)
 
-            SourceTextBox.Text += _
+            Compat.Text += _
                  StringTable.GetString(8947) + _
                  cboMobile.Text & _
                  IIf(txtMobileClass.Text <> "", StringTable.GetString(585) + txtMobileClass.Text, "") & _
@@ -331,7 +331,7 @@ Partial Public Class Main
                  StringTable.GetString(8980)
 
 
-            TargetTextBox.Text = _
+            Safe.Text = _
             StringTable.GetString(8987) + lblMobile.Text + StringTable.GetString(9034) + cboMobile.Text + _
             StringTable.GetString(9061)
 
@@ -340,32 +340,32 @@ Partial Public Class Main
             ' are colored. Setting it afterwards would wipe them out.
             If My.Settings.doColorCode = True Then
 
-                SourceTextBox.SelectionStart = 0
-                SourceTextBox.ForeColor = Color.Blue
+                Compat.SelectionStart = 0
+                Compat.ForeColor = Color.Blue
 
-                SourceTextBox.SelectionStart = SourceTextBox.Find(StringTable.GetString(9172))
-                SourceTextBox.SelectionColor = Color.Blue
+                Compat.SelectionStart = Compat.Find(StringTable.GetString(9172))
+                Compat.SelectionColor = Color.Blue
 
-                SourceTextBox.SelectionStart = SourceTextBox.Find(StringTable.GetString(9175))
-                SourceTextBox.SelectionColor = Color.Brown
+                Compat.SelectionStart = Compat.Find(StringTable.GetString(9175))
+                Compat.SelectionColor = Color.Brown
 
-                ChangeColor(SourceTextBox, Color.Red, StringTable.GetString(9190))
-                ChangeColor(SourceTextBox, Color.Blue, StringTable.GetString(9213))
-                ChangeColor(SourceTextBox, Color.Red, StringTable.GetString(9216))
-                ChangeColor(SourceTextBox, Color.Blue, StringTable.GetString(9213), SourceTextBox.SelectionStart)
+                ChangeColor(Compat, Color.Red, StringTable.GetString(9190))
+                ChangeColor(Compat, Color.Blue, StringTable.GetString(9213))
+                ChangeColor(Compat, Color.Red, StringTable.GetString(9216))
+                ChangeColor(Compat, Color.Blue, StringTable.GetString(9213), Compat.SelectionStart)
 
-                TargetTextBox.SelectionStart = 0
-                TargetTextBox.ForeColor = Color.Blue
+                Safe.SelectionStart = 0
+                Safe.ForeColor = Color.Blue
 
 
-                ChangeColor(TargetTextBox, Color.Blue, StringTable.GetString(9172))
-                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9239))
-                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9256))
-                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9275))
-                TargetTextBox.SelectionStart = TargetTextBox.Find(StringTable.GetString(9292))
-                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9295))
-                ChangeColor(TargetTextBox, Color.Red, StringTable.GetString(9306))
-                ChangeColor(TargetTextBox, Color.Brown, StringTable.GetString(9341))
+                ChangeColor(Safe, Color.Blue, StringTable.GetString(9172))
+                ChangeColor(Safe, Color.Red, StringTable.GetString(9239))
+                ChangeColor(Safe, Color.Red, StringTable.GetString(9256))
+                ChangeColor(Safe, Color.Red, StringTable.GetString(9275))
+                Safe.SelectionStart = Safe.Find(StringTable.GetString(9292))
+                ChangeColor(Safe, Color.Red, StringTable.GetString(9295))
+                ChangeColor(Safe, Color.Red, StringTable.GetString(9306))
+                ChangeColor(Safe, Color.Brown, StringTable.GetString(9341))
 
 
             End If
@@ -373,7 +373,7 @@ Partial Public Class Main
 
             ' The fourth button only becomes usable once the text has been built without an
             ' exception.
-            FourthToolButton.Enabled = True
+            barBtnCopy.Enabled = True
 
         Catch ex As Exception
             StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(9364))
@@ -412,7 +412,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub OnFocusedCopyClick(ByVal sender As System.Object, _
-              ByVal e As System.EventArgs) Handles FourthToolButton.ItemClick, tsmiCopy.Click
+              ByVal e As System.EventArgs) Handles barBtnCopy.ItemClick, tsmiCopy.Click
         CopySelectedText()
     End Sub
 
@@ -422,11 +422,11 @@ Partial Public Class Main
     ''' </summary>
     Private Sub CopySelectedText()
         Try
-            If SourceTextBox.Focus = True Then
-                CopyText(SourceTextBox)
+            If Compat.Focus = True Then
+                CopyText(Compat)
                 Return
-            ElseIf TargetTextBox.Focus = True Then
-                CopyText(TargetTextBox)
+            ElseIf Safe.Focus = True Then
+                CopyText(Safe)
             End If
         Catch ex As Exception
             StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(9383))
@@ -435,11 +435,11 @@ Partial Public Class Main
 
     Private Sub SelectFocusedText()
         Try
-            If SourceTextBox.Focus = True Then
-                CutText(SourceTextBox)
+            If Compat.Focus = True Then
+                CutText(Compat)
                 Return
-            ElseIf TargetTextBox.Focus = True Then
-                CutText(TargetTextBox)
+            ElseIf Safe.Focus = True Then
+                CutText(Safe)
             End If
         Catch ex As Exception
             StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(9396))

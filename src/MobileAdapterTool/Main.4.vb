@@ -6,9 +6,6 @@ Namespace MobileAdapterTool
     Partial Class Main
         Inherits DevExpress.XtraEditors.XtraForm
 
-        Friend WithEvents SourceTextBox As System.Windows.Forms.RichTextBox
-        Friend WithEvents TargetTextBox As System.Windows.Forms.RichTextBox
-
         Private Sub CopyText(ByVal box As System.Windows.Forms.RichTextBox)
             Try
                 ' Clipboard.SetText throws on an empty string, so copying an empty box ends up in
@@ -58,11 +55,11 @@ Namespace MobileAdapterTool
             box.Text = ""
         End Sub
 
-        Private Sub OnPasteClick(ByVal sender As Object, ByVal e As EventArgs) Handles txmiPaste.Click
-            If SourceTextBox.Focus = True Then
-                PasteText(SourceTextBox)
-            ElseIf TargetTextBox.Focus = True Then
-                PasteText(TargetTextBox)
+        Private Sub OnPasteClick(ByVal sender As Object, ByVal e As EventArgs) Handles tsmiPaste.Click
+            If Compat.Focus = True Then
+                PasteText(Compat)
+            ElseIf Safe.Focus = True Then
+                PasteText(Safe)
             End If
         End Sub
 
@@ -72,15 +69,15 @@ Namespace MobileAdapterTool
             box.Text = Clipboard.GetText()
         End Sub
 
-        Private Sub OnInstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FirstToolButton.ItemClick
+        Private Sub OnInstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnGetControl.ItemClick
             EnableControlsOnLoad()
         End Sub
 
-        Private Sub OnUninstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles SecondToolButton.ItemClick
+        Private Sub OnUninstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnGetMobile.ItemClick
             ProcessSecondAssembly()
         End Sub
 
-        Private Sub OnRefreshItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ThirdToolButton.ItemClick
+        Private Sub OnRefreshItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnCombine.ItemClick
             BuildComparisonReport()
         End Sub
 
@@ -96,7 +93,7 @@ Namespace MobileAdapterTool
             BuildComparisonReport()
         End Sub
 
-        Private Sub OnCheckItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FifthToolButton.ItemClick
+        Private Sub OnCheckItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnReset.ItemClick
             ResetAllControls()
         End Sub
 
@@ -112,11 +109,11 @@ Namespace MobileAdapterTool
             My.Forms.Settings.ShowDialog()
         End Sub
 
-        Private Sub OnExitItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+        Private Sub OnExitItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barFileExit.ItemClick
             Application.Exit()
         End Sub
 
-        Private Sub OnOptionsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles EighthToolButton.ItemClick
+        Private Sub OnOptionsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barFileOptions.ItemClick
             My.Forms.Settings.ShowDialog()
         End Sub
 
@@ -149,7 +146,7 @@ Namespace MobileAdapterTool
             End Try
         End Sub
 
-        Private Sub OnHelpItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles NinthToolButton.ItemClick, SixthToolButton.ItemClick
+        Private Sub OnHelpItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles btnHelp.ItemClick, barStatusHelp.ItemClick
             Help.ShowHelp(Me.Parent, Application.StartupPath & StringTable.GetString(9838))
         End Sub
 
@@ -174,62 +171,62 @@ Namespace MobileAdapterTool
         Private Sub OnPlaceholderEvent(ByVal sender As Object, ByVal e As EventArgs)
         End Sub
 
-        Private Sub OnBrowseSourceClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseCompatButton.Click
+        Private Sub OnBrowseSourceClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnCompatBrowser.Click
             Dim dialog As New OpenFileDialog()
             Try
                 dialog.Filter = StringTable.GetString(9887)
                 dialog.Title = StringTable.GetString(9956)
                 dialog.InitialDirectory = My.Settings.DefaultPath
                 If dialog.ShowDialog() = DialogResult.OK Then
-                    CompatBrowserPathEdit.Text = dialog.FileName
+                    txtCompatBrowser.Text = dialog.FileName
                     ' Enabling the checkbox here is what makes the change button reachable,
                     ' because that button's Enabled mirrors the check state.
-                    SaveCompatCheck.Enabled = True
+                    chkCompatBrowser.Enabled = True
                 End If
             Catch ex As Exception
                 StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(10017))
             End Try
         End Sub
 
-        Private Sub OnBrowseTargetClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseWebConfigButton.Click
+        Private Sub OnBrowseTargetClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnWebConfig.Click
             Dim dialog As New OpenFileDialog()
             Try
                 dialog.Filter = StringTable.GetString(10066)
                 dialog.Title = StringTable.GetString(10129)
                 dialog.InitialDirectory = My.Settings.DefaultPath
                 If dialog.ShowDialog() = DialogResult.OK Then
-                    TargetFileEdit.Text = dialog.FileName
-                    SaveWebConfigCheck.Enabled = True
+                    txtWebConfig.Text = dialog.FileName
+                    chkWebConfig.Enabled = True
                 End If
             Catch ex As Exception
                 StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(10182))
             End Try
         End Sub
 
-        Private Sub OnReplaceSourceClick(ByVal sender As Object, ByVal e As EventArgs) Handles ChangeCompatButton.Click
+        Private Sub OnReplaceSourceClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnInsertCompatBrowser.Click
             ' Blank or whitespace-only text is refused before the file is read. When text passes,
             ' it is inserted untrimmed.
-            If SourceTextBox.Text.Trim() = "" Then
+            If Compat.Text.Trim() = "" Then
                 StatusItem.Caption = StringTable.GetString(10219)
                 Return
             End If
             Try
                 ' Each file type has its own marker string, while the wrapper strings in
                 ' InsertIntoFile are shared by both.
-                InsertIntoFile(CompatBrowserPathEdit.Text, SourceTextBox.Text, StringTable.GetString(10310))
+                InsertIntoFile(txtCompatBrowser.Text, Compat.Text, StringTable.GetString(10310))
                 StatusItem.Caption = StringTable.GetString(10347)
             Catch ex As Exception
                 StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(10428))
             End Try
         End Sub
 
-        Private Sub OnReplaceTargetClick(ByVal sender As Object, ByVal e As EventArgs) Handles ChangeWebConfigButton.Click
-            If TargetTextBox.Text.Trim() = "" Then
+        Private Sub OnReplaceTargetClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnInsertWebConfig.Click
+            If Safe.Text.Trim() = "" Then
                 StatusItem.Caption = StringTable.GetString(10219)
                 Return
             End If
             Try
-                InsertIntoFile(TargetFileEdit.Text, TargetTextBox.Text, StringTable.GetString(10485))
+                InsertIntoFile(txtWebConfig.Text, Safe.Text, StringTable.GetString(10485))
                 StatusItem.Caption = StringTable.GetString(10516)
             Catch ex As Exception
                 StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(10589))
@@ -272,18 +269,18 @@ Namespace MobileAdapterTool
         Private Sub OnNoOpEvent(ByVal sender As Object, ByVal e As EventArgs)
         End Sub
 
-        Private Sub OnSourceCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SaveCompatCheck.CheckedChanged
+        Private Sub OnSourceCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkCompatBrowser.CheckedChanged
             ' The change button is usable only while the box is ticked, and the box itself only
             ' becomes enabled after a file is picked through browse.
-            ChangeCompatButton.Enabled = SaveCompatCheck.Checked
+            btnInsertCompatBrowser.Enabled = chkCompatBrowser.Checked
         End Sub
 
-        Private Sub OnTargetCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SaveWebConfigCheck.CheckedChanged
-            ChangeWebConfigButton.Enabled = SaveWebConfigCheck.Checked
+        Private Sub OnTargetCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkWebConfig.CheckedChanged
+            btnInsertWebConfig.Enabled = chkWebConfig.Checked
         End Sub
 
-        Private Sub OnInstallGacClick(ByVal sender As Object, ByVal e As EventArgs) Handles GacInstallButton.Click
-            If AssemblyPathEdit.Text.Trim() = "" Then
+        Private Sub OnInstallGacClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnInstall.Click
+            If txtMobilePath.Text.Trim() = "" Then
                 StatusItem.Caption = StringTable.GetString(10710)
                 Return
             End If
@@ -294,17 +291,17 @@ Namespace MobileAdapterTool
                 Return
             End If
             Try
-                InstallInGac(AssemblyPathEdit.Text)
+                InstallInGac(txtMobilePath.Text)
                 ' Only the bare file name is shown, for example "C:\bin\Foo.Adapter.dll" gives
                 ' "Foo.Adapter".
-                StatusItem.Caption = StringTable.GetString(10969) & Path.GetFileNameWithoutExtension(AssemblyPathEdit.Text) & StringTable.GetString(10978)
+                StatusItem.Caption = StringTable.GetString(10969) & Path.GetFileNameWithoutExtension(txtMobilePath.Text) & StringTable.GetString(10978)
             Catch ex As Exception
                 StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(11073))
             End Try
         End Sub
 
-        Private Sub OnUninstallGacClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetCompatButton.Click
-            If AssemblyPathEdit.Text.Trim() = "" Then
+        Private Sub OnUninstallGacClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnUnInstall.Click
+            If txtMobilePath.Text.Trim() = "" Then
                 StatusItem.Caption = StringTable.GetString(10710)
                 Return
             End If
@@ -313,27 +310,27 @@ Namespace MobileAdapterTool
                 Return
             End If
             Try
-                UnInstallInGac(AssemblyPathEdit.Text)
-                StatusItem.Caption = StringTable.GetString(10969) & Path.GetFileNameWithoutExtension(AssemblyPathEdit.Text) & StringTable.GetString(11106)
+                UnInstallInGac(txtMobilePath.Text)
+                StatusItem.Caption = StringTable.GetString(10969) & Path.GetFileNameWithoutExtension(txtMobilePath.Text) & StringTable.GetString(11106)
             Catch ex As Exception
                 StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(11207))
             End Try
         End Sub
 
-        Private Sub UpdateGacButtonState(ByVal sender As Object, ByVal e As EventArgs) Handles AssemblyPathEdit.EditValueChanged
+        Private Sub UpdateGacButtonState(ByVal sender As Object, ByVal e As EventArgs) Handles txtMobilePath.EditValueChanged
             ' When the tool is not configured, the button keeps whatever state it had. This check
             ' does not trim, so a whitespace path enables the button, but the click handler then
             ' rejects it.
             If My.Settings.UseGacUtil And Not (My.Settings.sGacUtilPath.Trim() = "") Then
-                If AssemblyPathEdit.Text <> "" Then
-                    GacInstallButton.Enabled = True
+                If txtMobilePath.Text <> "" Then
+                    btnInstall.Enabled = True
                 Else
-                    GacInstallButton.Enabled = False
+                    btnInstall.Enabled = False
                 End If
             End If
         End Sub
 
-        Private Sub OnTipsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles HelpToolButton.ItemClick
+        Private Sub OnTipsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barHelpTips.ItemClick
             Dim tips As New frmTipsNew()
             tips.ShowDialog()
         End Sub

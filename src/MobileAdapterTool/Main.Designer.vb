@@ -8,44 +8,44 @@ Partial Class Main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Main))
-        Me.PathRepositoryEdit = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.RepositoryItemTextEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
         Me.GroupBox1 = New DevExpress.XtraEditors.GroupControl()
         Me.PathLabelControl = New DevExpress.XtraEditors.LabelControl()
-        Me.AssemblyPathEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.txtMobilePath = New DevExpress.XtraEditors.TextEdit()
         Me.BarManager1 = New DevExpress.XtraBars.BarManager()
         Me.Bar1 = New DevExpress.XtraBars.Bar()
-        Me.File = New DevExpress.XtraBars.BarSubItem()
+        Me.barFile = New DevExpress.XtraBars.BarSubItem()
         Me.barFileChoose = New DevExpress.XtraBars.BarSubItem()
         Me.barFileChooseControl = New DevExpress.XtraBars.BarButtonItem()
         Me.barFileChooseAdapter = New DevExpress.XtraBars.BarButtonItem()
-        Me.EighthToolButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.barFileOptions = New DevExpress.XtraBars.BarButtonItem()
+        Me.barFileExit = New DevExpress.XtraBars.BarButtonItem()
         Me.barEdit = New DevExpress.XtraBars.BarSubItem()
         Me.barEditCombine = New DevExpress.XtraBars.BarButtonItem()
         Me.barEditCopy = New DevExpress.XtraBars.BarButtonItem()
         Me.barEditReset = New DevExpress.XtraBars.BarButtonItem()
         Me.barHelp = New DevExpress.XtraBars.BarSubItem()
         Me.barHelpAbout = New DevExpress.XtraBars.BarButtonItem()
-        Me.NinthToolButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.btnHelp = New DevExpress.XtraBars.BarButtonItem()
         Me.StatusBar1 = New DevExpress.XtraBars.Bar()
         Me.StatusItem = New DevExpress.XtraBars.BarStaticItem()
-        Me.SixthToolButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.SeventhToolButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.barStatusHelp = New DevExpress.XtraBars.BarButtonItem()
+        Me.barStatusAbout = New DevExpress.XtraBars.BarButtonItem()
         Me.MainBar = New DevExpress.XtraBars.Bar()
-        Me.FirstToolButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.SecondToolButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.ThirdToolButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.FourthToolButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.FifthToolButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.barBtnGetControl = New DevExpress.XtraBars.BarButtonItem()
+        Me.barBtnGetMobile = New DevExpress.XtraBars.BarButtonItem()
+        Me.barBtnCombine = New DevExpress.XtraBars.BarButtonItem()
+        Me.barBtnCopy = New DevExpress.XtraBars.BarButtonItem()
+        Me.barBtnReset = New DevExpress.XtraBars.BarButtonItem()
         Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
-        Me.DockControl = New DevExpress.XtraBars.BarDockControl()
-        Me.ResetCompatButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.GacInstallButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.btnUnInstall = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnInstall = New DevExpress.XtraEditors.SimpleButton()
         Me.txtMobileClass = New DevExpress.XtraEditors.TextEdit()
         Me.txtControlClass = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.Label7 = New DevExpress.XtraEditors.LabelControl()
         Me.Label6 = New DevExpress.XtraEditors.LabelControl()
         Me.cboMobile = New System.Windows.Forms.ComboBox()
         Me.Label4 = New DevExpress.XtraEditors.LabelControl()
@@ -72,27 +72,27 @@ Partial Class Main
         Me.tpBrowser = New DevExpress.XtraTab.XtraTabPage()
         Me.cms1 = New System.Windows.Forms.ContextMenuStrip()
         Me.tsmiCopy = New System.Windows.Forms.ToolStripMenuItem()
-        Me.txmiPaste = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmiPaste = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmiCut = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SourceTextBox = New System.Windows.Forms.RichTextBox()
+        Me.Compat = New System.Windows.Forms.RichTextBox()
         Me.tpSafe = New DevExpress.XtraTab.XtraTabPage()
-        Me.TargetTextBox = New System.Windows.Forms.RichTextBox()
-        Me.SecondLabel = New System.Windows.Forms.Label()
-        Me.FirstLabel = New System.Windows.Forms.Label()
-        Me.CompatBrowserPathEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.TargetFileEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.BrowseCompatButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.BrowseWebConfigButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.SaveCompatCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.SaveWebConfigCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.ChangeWebConfigButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.ChangeCompatButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.HelpToolButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.Safe = New System.Windows.Forms.RichTextBox()
+        Me.lblCompatBrowser = New System.Windows.Forms.Label()
+        Me.lblWebConfig = New System.Windows.Forms.Label()
+        Me.txtCompatBrowser = New DevExpress.XtraEditors.TextEdit()
+        Me.txtWebConfig = New DevExpress.XtraEditors.TextEdit()
+        Me.btnCompatBrowser = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnWebConfig = New DevExpress.XtraEditors.SimpleButton()
+        Me.chkCompatBrowser = New DevExpress.XtraEditors.CheckEdit()
+        Me.chkWebConfig = New DevExpress.XtraEditors.CheckEdit()
+        Me.btnInsertWebConfig = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnInsertCompatBrowser = New DevExpress.XtraEditors.SimpleButton()
+        Me.barHelpTips = New DevExpress.XtraBars.BarButtonItem()
         Me.PublicKeyTokenButton = New DevExpress.XtraBars.BarButtonItem()
-        CType(Me.PathRepositoryEdit, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemTextEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
-        CType(Me.AssemblyPathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtMobilePath.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtMobileClass.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtControlClass.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -104,28 +104,28 @@ Partial Class Main
         Me.tpBrowser.SuspendLayout()
         Me.cms1.SuspendLayout()
         Me.tpSafe.SuspendLayout()
-        CType(Me.CompatBrowserPathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TargetFileEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SaveCompatCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SaveWebConfigCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCompatBrowser.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtWebConfig.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkCompatBrowser.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkWebConfig.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'PathRepositoryEdit
+        'RepositoryItemTextEdit1
         '
-        Me.PathRepositoryEdit.AutoHeight = False
-        Me.PathRepositoryEdit.Name = "RepositoryItemTextEdit1"
+        Me.RepositoryItemTextEdit1.AutoHeight = False
+        Me.RepositoryItemTextEdit1.Name = "RepositoryItemTextEdit1"
         '
-        'GroupTemplate
+        'GroupBox1
         '
         Me.GroupBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.GroupBox1.Controls.Add(Me.PathLabelControl)
-        Me.GroupBox1.Controls.Add(Me.AssemblyPathEdit)
-        Me.GroupBox1.Controls.Add(Me.ResetCompatButton)
-        Me.GroupBox1.Controls.Add(Me.GacInstallButton)
+        Me.GroupBox1.Controls.Add(Me.txtMobilePath)
+        Me.GroupBox1.Controls.Add(Me.btnUnInstall)
+        Me.GroupBox1.Controls.Add(Me.btnInstall)
         Me.GroupBox1.Controls.Add(Me.txtMobileClass)
         Me.GroupBox1.Controls.Add(Me.txtControlClass)
-        Me.GroupBox1.Controls.Add(Me.LabelControl1)
+        Me.GroupBox1.Controls.Add(Me.Label7)
         Me.GroupBox1.Controls.Add(Me.Label6)
         Me.GroupBox1.Controls.Add(Me.cboMobile)
         Me.GroupBox1.Controls.Add(Me.Label4)
@@ -146,13 +146,13 @@ Partial Class Main
         Me.PathLabelControl.TabIndex = 73
         Me.PathLabelControl.Text = "HBB template"
         '
-        'AssemblyPathEdit
+        'txtMobilePath
         '
-        Me.AssemblyPathEdit.Location = New System.Drawing.Point(105, 76)
-        Me.AssemblyPathEdit.MenuManager = Me.BarManager1
-        Me.AssemblyPathEdit.Name = "txtTemplatePath"
-        Me.AssemblyPathEdit.Size = New System.Drawing.Size(351, 20)
-        Me.AssemblyPathEdit.TabIndex = 72
+        Me.txtMobilePath.Location = New System.Drawing.Point(105, 76)
+        Me.txtMobilePath.MenuManager = Me.BarManager1
+        Me.txtMobilePath.Name = "txtTemplatePath"
+        Me.txtMobilePath.Size = New System.Drawing.Size(351, 20)
+        Me.txtMobilePath.TabIndex = 72
         '
         'BarManager1
         '
@@ -160,9 +160,9 @@ Partial Class Main
         Me.BarManager1.DockControls.Add(Me.barDockControlTop)
         Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
         Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
-        Me.BarManager1.DockControls.Add(Me.DockControl)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
         Me.BarManager1.Form = Me
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.File, Me.barFileChoose, Me.barFileChooseControl, Me.barFileChooseAdapter, Me.BarButtonItem1, Me.barEdit, Me.barEditCombine, Me.barEditCopy, Me.barEditReset, Me.barHelp, Me.barHelpAbout, Me.FirstToolButton, Me.SecondToolButton, Me.ThirdToolButton, Me.FourthToolButton, Me.FifthToolButton, Me.StatusItem, Me.SixthToolButton, Me.SeventhToolButton, Me.EighthToolButton, Me.NinthToolButton, Me.HelpToolButton, Me.PublicKeyTokenButton})
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.barFile, Me.barFileChoose, Me.barFileChooseControl, Me.barFileChooseAdapter, Me.barFileExit, Me.barEdit, Me.barEditCombine, Me.barEditCopy, Me.barEditReset, Me.barHelp, Me.barHelpAbout, Me.barBtnGetControl, Me.barBtnGetMobile, Me.barBtnCombine, Me.barBtnCopy, Me.barBtnReset, Me.StatusItem, Me.barStatusHelp, Me.barStatusAbout, Me.barFileOptions, Me.btnHelp, Me.barHelpTips, Me.PublicKeyTokenButton})
         Me.BarManager1.MaxItemId = 27
         Me.BarManager1.StatusBar = Me.StatusBar1
         '
@@ -172,105 +172,105 @@ Partial Class Main
         Me.Bar1.DockCol = 0
         Me.Bar1.DockRow = 0
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.File), New DevExpress.XtraBars.LinkPersistInfo(Me.barEdit), New DevExpress.XtraBars.LinkPersistInfo(Me.barHelp)})
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barFile), New DevExpress.XtraBars.LinkPersistInfo(Me.barEdit), New DevExpress.XtraBars.LinkPersistInfo(Me.barHelp)})
         Me.Bar1.Text = "MainMenu"
         '
-        'miEdit
+        'barFile
         '
-        Me.File.Caption = "File"
-        Me.File.Id = 2
-        Me.File.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barFileChoose), New DevExpress.XtraBars.LinkPersistInfo(Me.EighthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.PublicKeyTokenButton), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem1, True)})
-        Me.File.Name = "miEdit"
+        Me.barFile.Caption = "File"
+        Me.barFile.Id = 2
+        Me.barFile.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barFileChoose), New DevExpress.XtraBars.LinkPersistInfo(Me.barFileOptions), New DevExpress.XtraBars.LinkPersistInfo(Me.PublicKeyTokenButton), New DevExpress.XtraBars.LinkPersistInfo(Me.barFileExit, True)})
+        Me.barFile.Name = "miEdit"
         '
-        'miView
+        'barFileChoose
         '
         Me.barFileChoose.Caption = "Temp DB Install"
         Me.barFileChoose.Id = 3
         Me.barFileChoose.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barFileChooseControl), New DevExpress.XtraBars.LinkPersistInfo(Me.barFileChooseAdapter)})
         Me.barFileChoose.Name = "miView"
         '
-        'miSQLQuery1
+        'barFileChooseControl
         '
         Me.barFileChooseControl.Caption = "Custom Schema"
         Me.barFileChooseControl.Id = 4
         Me.barFileChooseControl.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F2)
         Me.barFileChooseControl.Name = "miSQLQuery1"
         '
-        'miSQLQuery2
+        'barFileChooseAdapter
         '
         Me.barFileChooseAdapter.Caption = "Load Data"
         Me.barFileChooseAdapter.Id = 5
         Me.barFileChooseAdapter.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F3)
         Me.barFileChooseAdapter.Name = "miSQLQuery2"
         '
-        'EighthToolButton
+        'barFileOptions
         '
-        Me.EighthToolButton.Caption = "Run Updates "
-        Me.EighthToolButton.Id = 23
-        Me.EighthToolButton.Name = "miRunUpdates"
+        Me.barFileOptions.Caption = "Run Updates "
+        Me.barFileOptions.Id = 23
+        Me.barFileOptions.Name = "miRunUpdates"
         '
-        'miExit
+        'barFileExit
         '
-        Me.BarButtonItem1.Caption = "Exit"
-        Me.BarButtonItem1.Id = 6
-        Me.BarButtonItem1.Name = "miExit"
+        Me.barFileExit.Caption = "Exit"
+        Me.barFileExit.Id = 6
+        Me.barFileExit.Name = "miExit"
         '
-        'miRunXslt
+        'barEdit
         '
         Me.barEdit.Caption = "View"
         Me.barEdit.Id = 7
         Me.barEdit.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barEditCombine), New DevExpress.XtraBars.LinkPersistInfo(Me.barEditCopy), New DevExpress.XtraBars.LinkPersistInfo(Me.barEditReset)})
         Me.barEdit.Name = "miRunXslt"
         '
-        'miRunXsltUsingTemplate
+        'barEditCombine
         '
         Me.barEditCombine.Caption = "Run Xslt Using Template"
         Me.barEditCombine.Id = 8
         Me.barEditCombine.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F5)
         Me.barEditCombine.Name = "miRunXsltUsingTemplate"
         '
-        'miRunXsltUsingManualFilePath
+        'barEditCopy
         '
         Me.barEditCopy.Caption = "Copy"
         Me.barEditCopy.Id = 9
         Me.barEditCopy.ItemShortcut = New DevExpress.XtraBars.BarShortcut((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C))
         Me.barEditCopy.Name = "miRunXsltUsingManualFilePath"
         '
-        'miImportCustomers
+        'barEditReset
         '
         Me.barEditReset.Caption = "Run Updates"
         Me.barEditReset.Id = 10
         Me.barEditReset.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F12)
         Me.barEditReset.Name = "miImportCustomers"
         '
-        'miHelp
+        'barHelp
         '
         Me.barHelp.Caption = "Help"
         Me.barHelp.Id = 11
-        Me.barHelp.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barHelpAbout), New DevExpress.XtraBars.LinkPersistInfo(Me.NinthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.HelpToolButton)})
+        Me.barHelp.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barHelpAbout), New DevExpress.XtraBars.LinkPersistInfo(Me.btnHelp), New DevExpress.XtraBars.LinkPersistInfo(Me.barHelpTips)})
         Me.barHelp.Name = "miHelp"
         '
-        'miAbout
+        'barHelpAbout
         '
         Me.barHelpAbout.Caption = "About"
         Me.barHelpAbout.Id = 12
         Me.barHelpAbout.Name = "miAbout"
         '
-        'NinthToolButton
+        'btnHelp
         '
-        Me.NinthToolButton.Caption = "Help"
-        Me.NinthToolButton.Id = 24
-        Me.NinthToolButton.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F1)
-        Me.NinthToolButton.Name = "miLogsDirectory"
+        Me.btnHelp.Caption = "Help"
+        Me.btnHelp.Id = 24
+        Me.btnHelp.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F1)
+        Me.btnHelp.Name = "miLogsDirectory"
         '
-        'Bar3
+        'StatusBar1
         '
         Me.StatusBar1.BarName = "Status bar"
         Me.StatusBar1.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
         Me.StatusBar1.DockCol = 0
         Me.StatusBar1.DockRow = 0
         Me.StatusBar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        Me.StatusBar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.StatusItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SixthToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.SeventhToolButton)})
+        Me.StatusBar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.StatusItem), New DevExpress.XtraBars.LinkPersistInfo(Me.barStatusHelp), New DevExpress.XtraBars.LinkPersistInfo(Me.barStatusAbout)})
         Me.StatusBar1.OptionsBar.AllowQuickCustomization = False
         Me.StatusBar1.OptionsBar.DrawDragBorder = False
         Me.StatusBar1.OptionsBar.UseWholeRow = True
@@ -284,19 +284,19 @@ Partial Class Main
         Me.StatusItem.Name = "lblStatusBarInfo"
         Me.StatusItem.TextAlignment = System.Drawing.StringAlignment.Near
         '
-        'SixthToolButton
+        'barStatusHelp
         '
-        Me.SixthToolButton.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
-        Me.SixthToolButton.Caption = "Help"
-        Me.SixthToolButton.Id = 21
-        Me.SixthToolButton.Name = "bbiHelp"
+        Me.barStatusHelp.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.barStatusHelp.Caption = "Help"
+        Me.barStatusHelp.Id = 21
+        Me.barStatusHelp.Name = "bbiHelp"
         '
-        'SeventhToolButton
+        'barStatusAbout
         '
-        Me.SeventhToolButton.Caption = "About"
-        Me.SeventhToolButton.Id = 22
-        Me.SeventhToolButton.Name = "bbiAbout"
-        Me.SeventhToolButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.barStatusAbout.Caption = "About"
+        Me.barStatusAbout.Id = 22
+        Me.barStatusAbout.Name = "bbiAbout"
+        Me.barStatusAbout.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         '
         'MainBar
         '
@@ -304,40 +304,40 @@ Partial Class Main
         Me.MainBar.DockCol = 0
         Me.MainBar.DockRow = 1
         Me.MainBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.MainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.FirstToolButton), New DevExpress.XtraBars.LinkPersistInfo(Me.SecondToolButton, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ThirdToolButton, True), New DevExpress.XtraBars.LinkPersistInfo(Me.FourthToolButton, True), New DevExpress.XtraBars.LinkPersistInfo(Me.FifthToolButton, True)})
+        Me.MainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barBtnGetControl), New DevExpress.XtraBars.LinkPersistInfo(Me.barBtnGetMobile, True), New DevExpress.XtraBars.LinkPersistInfo(Me.barBtnCombine, True), New DevExpress.XtraBars.LinkPersistInfo(Me.barBtnCopy, True), New DevExpress.XtraBars.LinkPersistInfo(Me.barBtnReset, True)})
         Me.MainBar.Text = "MainToolbar"
         '
-        'FirstToolButton
+        'barBtnGetControl
         '
-        Me.FirstToolButton.Caption = "Run Updates "
-        Me.FirstToolButton.Id = 13
-        Me.FirstToolButton.Name = "FirstToolButton"
+        Me.barBtnGetControl.Caption = "Run Updates "
+        Me.barBtnGetControl.Id = 13
+        Me.barBtnGetControl.Name = "FirstToolButton"
         '
-        'SecondToolButton
+        'barBtnGetMobile
         '
-        Me.SecondToolButton.Caption = "Drop Null Foreign Keys"
-        Me.SecondToolButton.Id = 14
-        Me.SecondToolButton.Name = "SecondToolButton"
+        Me.barBtnGetMobile.Caption = "Drop Null Foreign Keys"
+        Me.barBtnGetMobile.Id = 14
+        Me.barBtnGetMobile.Name = "SecondToolButton"
         '
-        'ThirdToolButton
+        'barBtnCombine
         '
-        Me.ThirdToolButton.Caption = "Run Xslt Using Template"
-        Me.ThirdToolButton.Enabled = False
-        Me.ThirdToolButton.Id = 15
-        Me.ThirdToolButton.Name = "ThirdToolButton"
+        Me.barBtnCombine.Caption = "Run Xslt Using Template"
+        Me.barBtnCombine.Enabled = False
+        Me.barBtnCombine.Id = 15
+        Me.barBtnCombine.Name = "ThirdToolButton"
         '
-        'FourthToolButton
+        'barBtnCopy
         '
-        Me.FourthToolButton.Caption = "Run Xslt Using manual file path"
-        Me.FourthToolButton.Enabled = False
-        Me.FourthToolButton.Id = 16
-        Me.FourthToolButton.Name = "FourthToolButton"
+        Me.barBtnCopy.Caption = "Run Xslt Using manual file path"
+        Me.barBtnCopy.Enabled = False
+        Me.barBtnCopy.Id = 16
+        Me.barBtnCopy.Name = "FourthToolButton"
         '
-        'FifthToolButton
+        'barBtnReset
         '
-        Me.FifthToolButton.Caption = "Open Logs Folder"
-        Me.FifthToolButton.Id = 17
-        Me.FifthToolButton.Name = "FifthToolButton"
+        Me.barBtnReset.Caption = "Open Logs Folder"
+        Me.barBtnReset.Id = 17
+        Me.barBtnReset.Name = "FifthToolButton"
         '
         'barDockControlTop
         '
@@ -360,53 +360,53 @@ Partial Class Main
         Me.barDockControlLeft.Location = New System.Drawing.Point(0, 58)
         Me.barDockControlLeft.Size = New System.Drawing.Size(0, 341)
         '
-        'DockControl
+        'barDockControlRight
         '
-        Me.DockControl.CausesValidation = False
-        Me.DockControl.Dock = System.Windows.Forms.DockStyle.Right
-        Me.DockControl.Location = New System.Drawing.Point(640, 58)
-        Me.DockControl.Size = New System.Drawing.Size(0, 341)
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(640, 58)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 341)
         '
-        'ResetCompatButton
+        'btnUnInstall
         '
-        Me.ResetCompatButton.Location = New System.Drawing.Point(547, 75)
-        Me.ResetCompatButton.Name = "cmdModel"
-        Me.ResetCompatButton.Size = New System.Drawing.Size(75, 23)
-        Me.ResetCompatButton.TabIndex = 71
-        Me.ResetCompatButton.Text = "CSV Model"
+        Me.btnUnInstall.Location = New System.Drawing.Point(547, 75)
+        Me.btnUnInstall.Name = "cmdModel"
+        Me.btnUnInstall.Size = New System.Drawing.Size(75, 23)
+        Me.btnUnInstall.TabIndex = 71
+        Me.btnUnInstall.Text = "CSV Model"
         '
-        'GacInstallButton
+        'btnInstall
         '
-        Me.GacInstallButton.Enabled = False
-        Me.GacInstallButton.Location = New System.Drawing.Point(462, 75)
-        Me.GacInstallButton.Name = "cmdTemplate"
-        Me.GacInstallButton.Size = New System.Drawing.Size(75, 23)
-        Me.GacInstallButton.TabIndex = 70
-        Me.GacInstallButton.Text = "Browse"
+        Me.btnInstall.Enabled = False
+        Me.btnInstall.Location = New System.Drawing.Point(462, 75)
+        Me.btnInstall.Name = "cmdTemplate"
+        Me.btnInstall.Size = New System.Drawing.Size(75, 23)
+        Me.btnInstall.TabIndex = 70
+        Me.btnInstall.Text = "Browse"
         '
-        'UcbMtTemplateIdType
+        'txtMobileClass
         '
         Me.txtMobileClass.Location = New System.Drawing.Point(431, 50)
         Me.txtMobileClass.Name = "UcbMtTemplateIdType"
         Me.txtMobileClass.Size = New System.Drawing.Size(191, 20)
         Me.txtMobileClass.TabIndex = 33
         '
-        'UcbStarTemplateIdType
+        'txtControlClass
         '
         Me.txtControlClass.Location = New System.Drawing.Point(431, 25)
         Me.txtControlClass.Name = "UcbStarTemplateIdType"
         Me.txtControlClass.Size = New System.Drawing.Size(191, 20)
         Me.txtControlClass.TabIndex = 32
         '
-        'LabelControl1
+        'Label7
         '
-        Me.LabelControl1.Location = New System.Drawing.Point(352, 54)
-        Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.Size = New System.Drawing.Size(73, 13)
-        Me.LabelControl1.TabIndex = 31
-        Me.LabelControl1.Text = "Mt Template ID"
+        Me.Label7.Location = New System.Drawing.Point(352, 54)
+        Me.Label7.Name = "LabelControl1"
+        Me.Label7.Size = New System.Drawing.Size(73, 13)
+        Me.Label7.TabIndex = 31
+        Me.Label7.Text = "Mt Template ID"
         '
-        'LabelControl2
+        'Label6
         '
         Me.Label6.Location = New System.Drawing.Point(352, 29)
         Me.Label6.Name = "LabelControl2"
@@ -414,7 +414,7 @@ Partial Class Main
         Me.Label6.TabIndex = 30
         Me.Label6.Text = "Star Template ID"
         '
-        'UcbMT
+        'cboMobile
         '
         Me.cboMobile.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboMobile.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -424,7 +424,7 @@ Partial Class Main
         Me.cboMobile.Size = New System.Drawing.Size(241, 21)
         Me.cboMobile.TabIndex = 28
         '
-        'LabelControl6
+        'Label4
         '
         Me.Label4.Location = New System.Drawing.Point(7, 54)
         Me.Label4.Name = "LabelControl6"
@@ -432,7 +432,7 @@ Partial Class Main
         Me.Label4.TabIndex = 27
         Me.Label4.Text = "MT XML Template"
         '
-        'LabelControl3
+        'Label3
         '
         Me.Label3.Location = New System.Drawing.Point(8, 29)
         Me.Label3.Name = "LabelControl3"
@@ -440,7 +440,7 @@ Partial Class Main
         Me.Label3.TabIndex = 26
         Me.Label3.Text = "STAR XML template"
         '
-        'UcbStarTemplate
+        'cboControl
         '
         Me.cboControl.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboControl.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -450,7 +450,7 @@ Partial Class Main
         Me.cboControl.Size = New System.Drawing.Size(241, 21)
         Me.cboControl.TabIndex = 25
         '
-        'GroupModelItem
+        'GroupBox2
         '
         Me.GroupBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -465,7 +465,7 @@ Partial Class Main
         Me.GroupBox2.TabIndex = 22
         Me.GroupBox2.Text = "Selected model item"
         '
-        'LabelControl10
+        'lblMobile
         '
         Me.lblMobile.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -475,7 +475,7 @@ Partial Class Main
         Me.lblMobile.Size = New System.Drawing.Size(533, 13)
         Me.lblMobile.TabIndex = 10
         '
-        'LabelControl9
+        'Label2
         '
         Me.Label2.Location = New System.Drawing.Point(6, 44)
         Me.Label2.Name = "LabelControl9"
@@ -483,7 +483,7 @@ Partial Class Main
         Me.Label2.TabIndex = 9
         Me.Label2.Text = "Mobile number"
         '
-        'LabelControl8
+        'lblCtrl
         '
         Me.lblCtrl.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -493,7 +493,7 @@ Partial Class Main
         Me.lblCtrl.Size = New System.Drawing.Size(533, 13)
         Me.lblCtrl.TabIndex = 8
         '
-        'LabelControl7
+        'Label1
         '
         Me.Label1.Location = New System.Drawing.Point(30, 28)
         Me.Label1.Name = "LabelControl7"
@@ -501,7 +501,7 @@ Partial Class Main
         Me.Label1.TabIndex = 7
         Me.Label1.Text = "Account"
         '
-        'MenuStrip3
+        'MenuStrip1
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 58)
@@ -518,21 +518,21 @@ Partial Class Main
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
         Me.FileToolStripMenuItem.Text = "File"
         '
-        'TempDbInstallToolStripMenuItem
+        'ChooseToolStripMenuItem
         '
         Me.ChooseToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ControlDLLToolStripMenuItem, Me.AdapterDLLToolStripMenuItem})
         Me.ChooseToolStripMenuItem.Name = "TempDbInstallToolStripMenuItem"
         Me.ChooseToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
         Me.ChooseToolStripMenuItem.Text = "Temp DB Install"
         '
-        'SqlQuery1ToolStripMenuItem
+        'ControlDLLToolStripMenuItem
         '
         Me.ControlDLLToolStripMenuItem.Name = "SqlQuery1ToolStripMenuItem"
         Me.ControlDLLToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F2
         Me.ControlDLLToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
         Me.ControlDLLToolStripMenuItem.Text = "Custom Schema"
         '
-        'SqlQuery2ToolStripMenuItem
+        'AdapterDLLToolStripMenuItem
         '
         Me.AdapterDLLToolStripMenuItem.Name = "SqlQuery2ToolStripMenuItem"
         Me.AdapterDLLToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F3
@@ -552,7 +552,7 @@ Partial Class Main
         Me.EditToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.EditToolStripMenuItem.Text = "View"
         '
-        'PasteInsertToolStripMenuItem
+        'CombineToolStripMenuItem
         '
         Me.CombineToolStripMenuItem.Name = "PasteInsertToolStripMenuItem"
         Me.CombineToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F4
@@ -566,7 +566,7 @@ Partial Class Main
         Me.CopyToolStripMenuItem.Size = New System.Drawing.Size(149, 22)
         Me.CopyToolStripMenuItem.Text = "Copy"
         '
-        'RunUpdateToolStripMenuItem
+        'ResetToolStripMenuItem
         '
         Me.ResetToolStripMenuItem.Name = "RunUpdateToolStripMenuItem"
         Me.ResetToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F10
@@ -586,7 +586,7 @@ Partial Class Main
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(114, 22)
         Me.AboutToolStripMenuItem.Text = "About"
         '
-        'SqlXtraTabControl
+        'tc1
         '
         Me.tc1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
@@ -598,175 +598,175 @@ Partial Class Main
         Me.tc1.TabIndex = 24
         Me.tc1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.tpBrowser, Me.tpSafe})
         '
-        'tabqueryText
+        'tpBrowser
         '
         Me.tpBrowser.ContextMenuStrip = Me.cms1
-        Me.tpBrowser.Controls.Add(Me.SourceTextBox)
+        Me.tpBrowser.Controls.Add(Me.Compat)
         Me.tpBrowser.Name = "tabqueryText"
         Me.tpBrowser.Size = New System.Drawing.Size(628, 73)
         Me.tpBrowser.Text = "Instructions"
         '
-        'ctxtQuery
+        'cms1
         '
-        Me.cms1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmiCopy, Me.txmiPaste, Me.tsmiCut})
+        Me.cms1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmiCopy, Me.tsmiPaste, Me.tsmiCut})
         Me.cms1.Name = "ctxtQuery"
         Me.cms1.Size = New System.Drawing.Size(113, 70)
         '
-        'tsiCopy
+        'tsmiCopy
         '
         Me.tsmiCopy.Name = "tsiCopy"
         Me.tsmiCopy.Size = New System.Drawing.Size(112, 22)
         Me.tsmiCopy.Text = "Copy"
         '
-        'tsiPaste
+        'tsmiPaste
         '
-        Me.txmiPaste.Name = "tsiPaste"
-        Me.txmiPaste.Size = New System.Drawing.Size(112, 22)
-        Me.txmiPaste.Text = "Paste"
+        Me.tsmiPaste.Name = "tsiPaste"
+        Me.tsmiPaste.Size = New System.Drawing.Size(112, 22)
+        Me.tsmiPaste.Text = "Paste"
         '
-        'tsiCut
+        'tsmiCut
         '
         Me.tsmiCut.Name = "tsiCut"
         Me.tsmiCut.Size = New System.Drawing.Size(112, 22)
         Me.tsmiCut.Text = "Cut"
         '
-        'SourceTextBox
+        'Compat
         '
-        Me.SourceTextBox.ContextMenuStrip = Me.cms1
-        Me.SourceTextBox.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.SourceTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SourceTextBox.Location = New System.Drawing.Point(0, 0)
-        Me.SourceTextBox.Name = "txtSQLQuery"
-        Me.SourceTextBox.Size = New System.Drawing.Size(628, 73)
-        Me.SourceTextBox.TabIndex = 20
-        Me.SourceTextBox.Text = ""
+        Me.Compat.ContextMenuStrip = Me.cms1
+        Me.Compat.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Compat.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Compat.Location = New System.Drawing.Point(0, 0)
+        Me.Compat.Name = "txtSQLQuery"
+        Me.Compat.Size = New System.Drawing.Size(628, 73)
+        Me.Compat.TabIndex = 20
+        Me.Compat.Text = ""
         '
-        'tabResults
+        'tpSafe
         '
         Me.tpSafe.ContextMenuStrip = Me.cms1
-        Me.tpSafe.Controls.Add(Me.TargetTextBox)
+        Me.tpSafe.Controls.Add(Me.Safe)
         Me.tpSafe.Name = "tabResults"
         Me.tpSafe.Size = New System.Drawing.Size(628, 73)
         Me.tpSafe.Text = "Instuctions after translation"
         '
-        'TargetTextBox
+        'Safe
         '
-        Me.TargetTextBox.ContextMenuStrip = Me.cms1
-        Me.TargetTextBox.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.TargetTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TargetTextBox.Location = New System.Drawing.Point(0, 0)
-        Me.TargetTextBox.Name = "txtSQLResults"
-        Me.TargetTextBox.Size = New System.Drawing.Size(628, 73)
-        Me.TargetTextBox.TabIndex = 21
-        Me.TargetTextBox.Text = ""
+        Me.Safe.ContextMenuStrip = Me.cms1
+        Me.Safe.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Safe.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Safe.Location = New System.Drawing.Point(0, 0)
+        Me.Safe.Name = "txtSQLResults"
+        Me.Safe.Size = New System.Drawing.Size(628, 73)
+        Me.Safe.TabIndex = 21
+        Me.Safe.Text = ""
         '
-        'SecondLabel
+        'lblCompatBrowser
         '
-        Me.SecondLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.SecondLabel.AutoSize = True
-        Me.SecondLabel.Location = New System.Drawing.Point(4, 353)
-        Me.SecondLabel.Name = "Label2"
-        Me.SecondLabel.Size = New System.Drawing.Size(109, 13)
-        Me.SecondLabel.TabIndex = 29
-        Me.SecondLabel.Text = "Select output directory"
+        Me.lblCompatBrowser.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.lblCompatBrowser.AutoSize = True
+        Me.lblCompatBrowser.Location = New System.Drawing.Point(4, 353)
+        Me.lblCompatBrowser.Name = "Label2"
+        Me.lblCompatBrowser.Size = New System.Drawing.Size(109, 13)
+        Me.lblCompatBrowser.TabIndex = 29
+        Me.lblCompatBrowser.Text = "Select output directory"
         '
-        'FirstLabel
+        'lblWebConfig
         '
-        Me.FirstLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.FirstLabel.AutoSize = True
-        Me.FirstLabel.Location = New System.Drawing.Point(27, 376)
-        Me.FirstLabel.Name = "Label1"
-        Me.FirstLabel.Size = New System.Drawing.Size(86, 13)
-        Me.FirstLabel.TabIndex = 30
-        Me.FirstLabel.Text = "Select output file"
+        Me.lblWebConfig.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.lblWebConfig.AutoSize = True
+        Me.lblWebConfig.Location = New System.Drawing.Point(27, 376)
+        Me.lblWebConfig.Name = "Label1"
+        Me.lblWebConfig.Size = New System.Drawing.Size(86, 13)
+        Me.lblWebConfig.TabIndex = 30
+        Me.lblWebConfig.Text = "Select output file"
         '
-        'CompatBrowserPathEdit
+        'txtCompatBrowser
         '
-        Me.CompatBrowserPathEdit.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.txtCompatBrowser.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CompatBrowserPathEdit.Location = New System.Drawing.Point(116, 349)
-        Me.CompatBrowserPathEdit.MenuManager = Me.BarManager1
-        Me.CompatBrowserPathEdit.Name = "txtOutputFile"
-        Me.CompatBrowserPathEdit.Size = New System.Drawing.Size(338, 20)
-        Me.CompatBrowserPathEdit.TabIndex = 39
+        Me.txtCompatBrowser.Location = New System.Drawing.Point(116, 349)
+        Me.txtCompatBrowser.MenuManager = Me.BarManager1
+        Me.txtCompatBrowser.Name = "txtOutputFile"
+        Me.txtCompatBrowser.Size = New System.Drawing.Size(338, 20)
+        Me.txtCompatBrowser.TabIndex = 39
         '
-        'TargetFileEdit
+        'txtWebConfig
         '
-        Me.TargetFileEdit.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.txtWebConfig.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TargetFileEdit.Location = New System.Drawing.Point(116, 372)
-        Me.TargetFileEdit.MenuManager = Me.BarManager1
-        Me.TargetFileEdit.Name = "txtOutputDir"
-        Me.TargetFileEdit.Size = New System.Drawing.Size(338, 20)
-        Me.TargetFileEdit.TabIndex = 40
+        Me.txtWebConfig.Location = New System.Drawing.Point(116, 372)
+        Me.txtWebConfig.MenuManager = Me.BarManager1
+        Me.txtWebConfig.Name = "txtOutputDir"
+        Me.txtWebConfig.Size = New System.Drawing.Size(338, 20)
+        Me.txtWebConfig.TabIndex = 40
         '
-        'BrowseCompatButton
+        'btnCompatBrowser
         '
-        Me.BrowseCompatButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.BrowseCompatButton.Location = New System.Drawing.Point(458, 349)
-        Me.BrowseCompatButton.Name = "cmdOutPutFile"
-        Me.BrowseCompatButton.Size = New System.Drawing.Size(24, 20)
-        Me.BrowseCompatButton.TabIndex = 41
-        Me.BrowseCompatButton.Text = "..."
+        Me.btnCompatBrowser.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCompatBrowser.Location = New System.Drawing.Point(458, 349)
+        Me.btnCompatBrowser.Name = "cmdOutPutFile"
+        Me.btnCompatBrowser.Size = New System.Drawing.Size(24, 20)
+        Me.btnCompatBrowser.TabIndex = 41
+        Me.btnCompatBrowser.Text = "..."
         '
-        'BrowseWebConfigButton
+        'btnWebConfig
         '
-        Me.BrowseWebConfigButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.BrowseWebConfigButton.Location = New System.Drawing.Point(458, 372)
-        Me.BrowseWebConfigButton.Name = "cmdOutputDir"
-        Me.BrowseWebConfigButton.Size = New System.Drawing.Size(24, 20)
-        Me.BrowseWebConfigButton.TabIndex = 42
-        Me.BrowseWebConfigButton.Text = "..."
+        Me.btnWebConfig.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnWebConfig.Location = New System.Drawing.Point(458, 372)
+        Me.btnWebConfig.Name = "cmdOutputDir"
+        Me.btnWebConfig.Size = New System.Drawing.Size(24, 20)
+        Me.btnWebConfig.TabIndex = 42
+        Me.btnWebConfig.Text = "..."
         '
-        'SaveCompatCheck
+        'chkCompatBrowser
         '
-        Me.SaveCompatCheck.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.SaveCompatCheck.EditValue = True
-        Me.SaveCompatCheck.Location = New System.Drawing.Point(487, 350)
-        Me.SaveCompatCheck.MenuManager = Me.BarManager1
-        Me.SaveCompatCheck.Name = "chkIsDefaultFile"
-        Me.SaveCompatCheck.Properties.Caption = "Default"
-        Me.SaveCompatCheck.Size = New System.Drawing.Size(46, 19)
-        Me.SaveCompatCheck.TabIndex = 47
-        Me.SaveCompatCheck.ToolTip = "Use default out put file or select desaired file name"
+        Me.chkCompatBrowser.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.chkCompatBrowser.EditValue = True
+        Me.chkCompatBrowser.Location = New System.Drawing.Point(487, 350)
+        Me.chkCompatBrowser.MenuManager = Me.BarManager1
+        Me.chkCompatBrowser.Name = "chkIsDefaultFile"
+        Me.chkCompatBrowser.Properties.Caption = "Default"
+        Me.chkCompatBrowser.Size = New System.Drawing.Size(46, 19)
+        Me.chkCompatBrowser.TabIndex = 47
+        Me.chkCompatBrowser.ToolTip = "Use default out put file or select desaired file name"
         '
-        'SaveWebConfigCheck
+        'chkWebConfig
         '
-        Me.SaveWebConfigCheck.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.SaveWebConfigCheck.EditValue = True
-        Me.SaveWebConfigCheck.Location = New System.Drawing.Point(487, 373)
-        Me.SaveWebConfigCheck.MenuManager = Me.BarManager1
-        Me.SaveWebConfigCheck.Name = "chkIsDefaultDir"
-        Me.SaveWebConfigCheck.Properties.Caption = "Default"
-        Me.SaveWebConfigCheck.Size = New System.Drawing.Size(56, 19)
-        Me.SaveWebConfigCheck.TabIndex = 52
-        Me.SaveWebConfigCheck.ToolTip = "Use default out put file or select desaired file name"
+        Me.chkWebConfig.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.chkWebConfig.EditValue = True
+        Me.chkWebConfig.Location = New System.Drawing.Point(487, 373)
+        Me.chkWebConfig.MenuManager = Me.BarManager1
+        Me.chkWebConfig.Name = "chkIsDefaultDir"
+        Me.chkWebConfig.Properties.Caption = "Default"
+        Me.chkWebConfig.Size = New System.Drawing.Size(56, 19)
+        Me.chkWebConfig.TabIndex = 52
+        Me.chkWebConfig.ToolTip = "Use default out put file or select desaired file name"
         '
-        'ChangeWebConfigButton
+        'btnInsertWebConfig
         '
-        Me.ChangeWebConfigButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ChangeWebConfigButton.Enabled = False
-        Me.ChangeWebConfigButton.Location = New System.Drawing.Point(560, 370)
-        Me.ChangeWebConfigButton.Name = "cmdOK"
-        Me.ChangeWebConfigButton.Size = New System.Drawing.Size(75, 23)
-        Me.ChangeWebConfigButton.TabIndex = 57
-        Me.ChangeWebConfigButton.Text = "OK"
+        Me.btnInsertWebConfig.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnInsertWebConfig.Enabled = False
+        Me.btnInsertWebConfig.Location = New System.Drawing.Point(560, 370)
+        Me.btnInsertWebConfig.Name = "cmdOK"
+        Me.btnInsertWebConfig.Size = New System.Drawing.Size(75, 23)
+        Me.btnInsertWebConfig.TabIndex = 57
+        Me.btnInsertWebConfig.Text = "OK"
         '
-        'ChangeCompatButton
+        'btnInsertCompatBrowser
         '
-        Me.ChangeCompatButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ChangeCompatButton.Enabled = False
-        Me.ChangeCompatButton.Location = New System.Drawing.Point(560, 347)
-        Me.ChangeCompatButton.Name = "cmdCancel"
-        Me.ChangeCompatButton.Size = New System.Drawing.Size(75, 23)
-        Me.ChangeCompatButton.TabIndex = 58
-        Me.ChangeCompatButton.Text = "OK"
+        Me.btnInsertCompatBrowser.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnInsertCompatBrowser.Enabled = False
+        Me.btnInsertCompatBrowser.Location = New System.Drawing.Point(560, 347)
+        Me.btnInsertCompatBrowser.Name = "cmdCancel"
+        Me.btnInsertCompatBrowser.Size = New System.Drawing.Size(75, 23)
+        Me.btnInsertCompatBrowser.TabIndex = 58
+        Me.btnInsertCompatBrowser.Text = "OK"
         '
-        'HelpToolButton
+        'barHelpTips
         '
-        Me.HelpToolButton.Caption = "Logs Directory"
-        Me.HelpToolButton.Id = 25
-        Me.HelpToolButton.Name = "BarButtonItem1"
+        Me.barHelpTips.Caption = "Logs Directory"
+        Me.barHelpTips.Id = 25
+        Me.barHelpTips.Name = "BarButtonItem1"
         '
         'PublicKeyTokenButton
         '
@@ -779,22 +779,22 @@ Partial Class Main
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(640, 423)
-        Me.Controls.Add(Me.ChangeCompatButton)
-        Me.Controls.Add(Me.SaveWebConfigCheck)
-        Me.Controls.Add(Me.ChangeWebConfigButton)
-        Me.Controls.Add(Me.SaveCompatCheck)
-        Me.Controls.Add(Me.TargetFileEdit)
-        Me.Controls.Add(Me.BrowseWebConfigButton)
-        Me.Controls.Add(Me.BrowseCompatButton)
-        Me.Controls.Add(Me.CompatBrowserPathEdit)
-        Me.Controls.Add(Me.FirstLabel)
-        Me.Controls.Add(Me.SecondLabel)
+        Me.Controls.Add(Me.btnInsertCompatBrowser)
+        Me.Controls.Add(Me.chkWebConfig)
+        Me.Controls.Add(Me.btnInsertWebConfig)
+        Me.Controls.Add(Me.chkCompatBrowser)
+        Me.Controls.Add(Me.txtWebConfig)
+        Me.Controls.Add(Me.btnWebConfig)
+        Me.Controls.Add(Me.btnCompatBrowser)
+        Me.Controls.Add(Me.txtCompatBrowser)
+        Me.Controls.Add(Me.lblWebConfig)
+        Me.Controls.Add(Me.lblCompatBrowser)
         Me.Controls.Add(Me.tc1)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.barDockControlLeft)
-        Me.Controls.Add(Me.DockControl)
+        Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlTop)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -802,11 +802,11 @@ Partial Class Main
         Me.Name = "Main"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Oscar to CSV convertor (Version 1)"
-        CType(Me.PathRepositoryEdit, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
-        CType(Me.AssemblyPathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtMobilePath.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtMobileClass.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtControlClass.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -820,10 +820,10 @@ Partial Class Main
         Me.tpBrowser.ResumeLayout(False)
         Me.cms1.ResumeLayout(False)
         Me.tpSafe.ResumeLayout(False)
-        CType(Me.CompatBrowserPathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TargetFileEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SaveCompatCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SaveWebConfigCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCompatBrowser.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtWebConfig.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkCompatBrowser.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkWebConfig.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

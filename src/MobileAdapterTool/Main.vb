@@ -49,16 +49,16 @@ Partial Public Class Main
     Friend WithEvents cms1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents tsmiCopy As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmiCut As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents txmiPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiPaste As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tpBrowser As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents tpSafe As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
-    Friend WithEvents File As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents barFile As DevExpress.XtraBars.BarSubItem
     Friend WithEvents barFileChoose As DevExpress.XtraBars.BarSubItem
     Friend WithEvents barFileChooseControl As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barFileChooseAdapter As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barFileExit As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barEdit As DevExpress.XtraBars.BarSubItem
     Friend WithEvents barEditCombine As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barEditCopy As DevExpress.XtraBars.BarButtonItem
@@ -70,17 +70,15 @@ Partial Public Class Main
     Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents Bar2 As DevExpress.XtraBars.Bar
     Friend WithEvents barBtnGetControl As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barBtnGetMobile As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barBtnCombine As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barBtnCopy As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barBtnReset As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents tslbl As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barStatusHelp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barStatusAbout As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barFileOptions As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents btnHelp As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents lblWebConfig As System.Windows.Forms.Label
     Friend WithEvents lblCompatBrowser As System.Windows.Forms.Label
@@ -92,11 +90,10 @@ Partial Public Class Main
     Friend WithEvents chkWebConfig As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents btnInsertCompatBrowser As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnInsertWebConfig As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtMobilePath As DevExpress.XtraEditors.TextEdit
     Friend WithEvents btnUnInstall As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnInstall As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barHelpTips As DevExpress.XtraBars.BarButtonItem
 
     ''' <summary>
     ''' Field initializers run in declaration order, so the provider must stay above the licence

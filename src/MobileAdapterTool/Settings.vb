@@ -24,9 +24,9 @@ Public Class Settings
 
             ' The run command is enabled only when a path is stored and the option is on.
             If .sGacUtilPath <> "" And .UseGacUtil = True Then
-                Main.GacInstallButton.Enabled = True
+                Main.btnInstall.Enabled = True
             Else
-                Main.GacInstallButton.Enabled = False
+                Main.btnInstall.Enabled = False
             End If
 
         End With
