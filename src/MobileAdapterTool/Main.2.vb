@@ -16,7 +16,7 @@ Partial Public Class Main
     Friend WithEvents PathLabelControl As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PublicKeyTokenButton As DevExpress.XtraBars.BarButtonItem
 
-    Private Sub SaveBrowserPathSettings(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub SaveDefaultPaths(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             If chkCompatBrowser.Checked = True Then
                 If txtCompatBrowser.Text <> "" Then
@@ -72,7 +72,7 @@ Partial Public Class Main
                 SplashScreen1.Show()
             End If
 
-            ClearErrorLists()
+            ClearNamespaceLists()
 
             Me.Visible = True 'Show the form so we can see things going on in the background
             ' Saved paths and check states must be loaded before the tips window opens on top of

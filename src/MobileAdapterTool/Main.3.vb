@@ -7,7 +7,7 @@ Namespace MobileAdapterTool
 Partial Public Class Main
     Inherits XtraForm
 
-    Private Sub ClearErrorLists()
+    Private Sub ClearNamespaceLists()
         Try
             cboControl.Items.Clear()
             cboMobile.Items.Clear()
@@ -38,9 +38,7 @@ Partial Public Class Main
         Try
             If (dialog.ShowDialog = System.Windows.Forms.DialogResult.OK) Then
 
-                Dim asm As Assembly = Nothing
-
-                asm = Assembly.LoadFrom(dialog.FileName)
+                Dim asm As Assembly = Assembly.LoadFrom(dialog.FileName)
 
                 Dim sbasmfullname As New StringBuilder()
 
@@ -51,18 +49,14 @@ Partial Public Class Main
                 If toLoad = StringTable.GetString(8368) Then
 
 
-                    Dim asmKeyNamestring As String = asmKeyName.ToString()
-
-                    sbasmfullname.Append(asmKeyNamestring)
+                    sbasmfullname.Append(asmKeyName.ToString())
 
                     cboControl.Items.Clear()
 
                 ElseIf toLoad = StringTable.GetString(8383) Then
 
 
-                    Dim asmKeyNamestring As String = asmKeyName.ToString()
-
-                    sbasmfullname.Append(asmKeyNamestring)
+                    sbasmfullname.Append(asmKeyName.ToString())
 
 
 
@@ -72,40 +66,33 @@ Partial Public Class Main
 
                 End If
 
-                Dim types As Type() = Nothing
+                Dim types As Type() = asm.GetTypes()
 
-                types = asm.GetTypes()
-
-                Dim namespaces As HashSet(Of String) = New HashSet(Of String)
-                For Each tt As Type In types
-                    Dim nn As String = tt.Namespace
+                For Each t As Type In types
+                    Dim ns As String = t.Namespace
                     ' Types in the global namespace have no namespace, so skip them before ToUpper
                     ' is called on a null value.
-                    If nn Is Nothing Then Continue For
+                    If ns Is Nothing Then Continue For
                     If toLoad = StringTable.GetString(8368) Then
                         ' The combo check keeps each namespace listed once, even though many types
                         ' share it.
-                        If Not cboControl.Items.Contains(nn) Then
+                        If Not cboControl.Items.Contains(ns) Then
                             ' The name is upper-cased before the test, so the excluded text only
                             ' ever matches if that key is itself upper case.
-                            If nn.ToUpper.Contains(StringTable.GetString(8396)) Then
-                            Else
-                                cboControl.Items.Add(nn)
+                            If Not ns.ToUpper.Contains(StringTable.GetString(8396)) Then
+                                cboControl.Items.Add(ns)
                             End If
                         End If
                     ElseIf toLoad = StringTable.GetString(8383) Then
-                        If Not cboMobile.Items.Contains(nn) Then
-                            If nn.ToUpper.Contains(StringTable.GetString(8396)) Then
-                            Else
-                                cboMobile.Items.Add(nn)
+                        If Not cboMobile.Items.Contains(ns) Then
+                            If Not ns.ToUpper.Contains(StringTable.GetString(8396)) Then
+                                cboMobile.Items.Add(ns)
                                 txtMobilePath.Text = dialog.FileName
                             End If
                         End If
                     End If
 
                 Next
-
-                asmKeyName = Nothing
 
                 ' LastPath is only updated after a library has been picked and all its types have
                 ' loaded.
@@ -121,10 +108,10 @@ Partial Public Class Main
             Dim sb As New StringBuilder
             ' Each loader exception describes one type that failed to load; they are all joined
             ' into one message box.
-            For Each Exception As Exception In typeEx.LoaderExceptions
-                sb.Append(Exception.ToString())
+            For Each loaderEx As Exception In typeEx.LoaderExceptions
+                sb.Append(loaderEx.ToString())
             Next
-            Dim box As DialogResult = MessageBox.Show(sb.ToString())
+            MessageBox.Show(sb.ToString())
 
             StatusItem.Caption = BuildErrorMessage(typeEx, StringTable.GetString(8401))
         End Try
@@ -158,12 +145,12 @@ Partial Public Class Main
     End Function
 
     ''' <summary>
-    ''' The label receives the full display name, which BuildComparisonReport later writes into the
+    ''' The label receives the full display name, which CombineEntries later writes into the
     ''' generated text.
     ''' </summary>
-    Private Sub ShowScanResult(ByVal b As LabelControl, ByVal tooltoLoad As String)
+    Private Sub ShowAssemblyName(ByVal label As LabelControl, ByVal toLoad As String)
         Try
-            b.Text = LoadAssemblyNamespaces(tooltoLoad)
+            label.Text = LoadAssemblyNamespaces(toLoad)
         Catch ex As Exception
             StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8444))
         End Try
@@ -171,10 +158,10 @@ Partial Public Class Main
 
 #Region "enable or disable"
 
-    Private Sub OnScanButtonClick(ByVal sender As System.Object, _
+    Private Sub OnControlDllClick(ByVal sender As System.Object, _
                            ByVal e As System.EventArgs)
 
-        EnableControlsOnLoad()
+        LoadControlAssembly()
 
     End Sub
 
@@ -193,10 +180,10 @@ Partial Public Class Main
     ''' Step one of the workflow: loading the first library unlocks the second scan and both alias
     ''' inputs. This happens whether or not a library was picked; ResetAllControls locks them again.
     ''' </summary>
-    Private Sub EnableControlsOnLoad()
+    Private Sub LoadControlAssembly()
         Try
 
-            ShowScanResult(lblCtrl, StringTable.GetString(8368))
+            ShowAssemblyName(lblCtrl, StringTable.GetString(8368))
 
 
             barBtnGetMobile.Enabled = True
@@ -209,13 +196,13 @@ Partial Public Class Main
         End Try
     End Sub
     ''' <summary>
-    ''' Step two: the compare button is only enabled from here. BuildComparisonReport then enables
-    ''' the fourth button.
+    ''' Step two: the combine button is only enabled from here. CombineEntries then enables
+    ''' the copy button.
     ''' </summary>
-    Private Sub ProcessSecondAssembly()
+    Private Sub LoadAdapterAssembly()
         Try
 
-            ShowScanResult(lblMobile, StringTable.GetString(8383))
+            ShowAssemblyName(lblMobile, StringTable.GetString(8383))
 
             barBtnCombine.Enabled = True
 
@@ -226,9 +213,9 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub OnSecondScanClick(ByVal sender As System.Object, _
+    Private Sub OnAdapterDllClick(ByVal sender As System.Object, _
                            ByVal e As System.EventArgs)
-        ProcessSecondAssembly()
+        LoadAdapterAssembly()
     End Sub
 
     Private Sub OnResetClick(ByVal sender As System.Object, _
@@ -249,7 +236,7 @@ Partial Public Class Main
             GroupBox2.Enabled = False
             lblCtrl.Text = ""
             lblMobile.Text = ""
-            ClearErrorLists()
+            ClearNamespaceLists()
             StatusItem.Caption = ""
             Compat.Text = ""
             Safe.Text = ""
@@ -266,23 +253,23 @@ Partial Public Class Main
     Private Sub ShowPublicKeyToken(ByVal sender As System.Object, _
                                            ByVal e As System.EventArgs) Handles PublicKeyTokenButton.ItemClick
 
-        Dim o As New OpenFileDialog
-        o.Title = StringTable.GetString(8306)
-        o.Filter = StringTable.GetString(8331)
+        Dim dialog As New OpenFileDialog
+        dialog.Title = StringTable.GetString(8306)
+        dialog.Filter = StringTable.GetString(8331)
 
         Try
-            If (o.ShowDialog = System.Windows.Forms.DialogResult.OK) Then
-                Dim lAsmItem As System.Reflection.Assembly = System.Reflection.Assembly.LoadFrom(o.FileName)
+            If (dialog.ShowDialog = System.Windows.Forms.DialogResult.OK) Then
+                Dim asm As Assembly = Assembly.LoadFrom(dialog.FileName)
 
-                Dim bytes() As Byte = lAsmItem.GetName().GetPublicKeyToken()
-                Dim box As DialogResult = MessageBox.Show(FormatByteArray(bytes))
+                Dim bytes() As Byte = asm.GetName().GetPublicKeyToken()
+                MessageBox.Show(FormatByteArray(bytes))
             End If
         Catch ex As Exception
             StatusItem.Caption = BuildErrorMessage(ex, StringTable.GetString(8573))
         End Try
     End Sub
 
-    Private Sub OnPublicKeyClick(ByVal sender As System.Object, _
+    Private Sub OnPathChanged(ByVal sender As System.Object, _
                                            ByVal e As System.EventArgs) Handles txtCompatBrowser.EditValueChanged, txtWebConfig.EditValueChanged
         UpdateStatusCaption()
     End Sub
@@ -291,12 +278,12 @@ Partial Public Class Main
 
 #Region "Dialog Launchers"
 
-    Private Sub OnCompareClick(ByVal sender As System.Object, _
+    Private Sub OnCombineClick(ByVal sender As System.Object, _
                                   ByVal e As System.EventArgs)
-        BuildComparisonReport()
+        CombineEntries()
     End Sub
 
-    Private Sub BuildComparisonReport()
+    Private Sub CombineEntries()
         ' Both namespaces must be chosen, because each one goes into the generated text.
         If cboControl.Text = "" Or cboMobile.Text = "" Then
 
@@ -371,7 +358,7 @@ Partial Public Class Main
             End If
 
 
-            ' The fourth button only becomes usable once the text has been built without an
+            ' The copy button only becomes usable once the text has been built without an
             ' exception.
             barBtnCopy.Enabled = True
 
@@ -389,9 +376,9 @@ Partial Public Class Main
         rtf.SelectionColor = col
     End Sub
 
-    Private Sub OnFocusSearchClick(ByVal sender As System.Object, _
+    Private Sub OnCopyClick(ByVal sender As System.Object, _
               ByVal e As System.EventArgs)
-        CopySelectedText()
+        CopyFocusedText()
     End Sub
 
 
@@ -403,24 +390,24 @@ Partial Public Class Main
 
     Private Sub OnOptionsClick(ByVal sender As System.Object, _
               ByVal e As System.EventArgs)
-        Dim box As DialogResult = My.Forms.Settings.ShowDialog()
+        My.Forms.Settings.ShowDialog()
     End Sub
 
-    Private Sub OnMenuItemClick(ByVal sender As System.Object, _
+    Private Sub OnChooseClick(ByVal sender As System.Object, _
               ByVal e As System.EventArgs)
         Dim item As ToolStripMenuItem = ChooseToolStripMenuItem
     End Sub
 
     Private Sub OnFocusedCopyClick(ByVal sender As System.Object, _
               ByVal e As System.EventArgs) Handles barBtnCopy.ItemClick, tsmiCopy.Click
-        CopySelectedText()
+        CopyFocusedText()
     End Sub
 
     ''' <summary>
     ''' The source box gets focus first. The target box is only tried when the source box cannot
     ''' take focus.
     ''' </summary>
-    Private Sub CopySelectedText()
+    Private Sub CopyFocusedText()
         Try
             If Compat.Focus = True Then
                 CopyText(Compat)
@@ -433,7 +420,7 @@ Partial Public Class Main
         End Try
     End Sub
 
-    Private Sub SelectFocusedText()
+    Private Sub CutFocusedText()
         Try
             If Compat.Focus = True Then
                 CutText(Compat)

@@ -69,40 +69,40 @@ Namespace MobileAdapterTool
             box.Text = Clipboard.GetText()
         End Sub
 
-        Private Sub OnInstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnGetControl.ItemClick
-            EnableControlsOnLoad()
+        Private Sub OnGetControlItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnGetControl.ItemClick
+            LoadControlAssembly()
         End Sub
 
-        Private Sub OnUninstallItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnGetMobile.ItemClick
-            ProcessSecondAssembly()
+        Private Sub OnGetMobileItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnGetMobile.ItemClick
+            LoadAdapterAssembly()
         End Sub
 
-        Private Sub OnRefreshItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnCombine.ItemClick
-            BuildComparisonReport()
+        Private Sub OnCombineItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnCombine.ItemClick
+            CombineEntries()
         End Sub
 
-        Private Sub OnInstallAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barFileChooseControl.ItemClick
-            EnableControlsOnLoad()
+        Private Sub OnFileChooseControlItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barFileChooseControl.ItemClick
+            LoadControlAssembly()
         End Sub
 
-        Private Sub OnUninstallAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barFileChooseAdapter.ItemClick
-            ProcessSecondAssembly()
+        Private Sub OnFileChooseAdapterItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barFileChooseAdapter.ItemClick
+            LoadAdapterAssembly()
         End Sub
 
-        Private Sub OnRefreshAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditCombine.ItemClick
-            BuildComparisonReport()
+        Private Sub OnEditCombineItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditCombine.ItemClick
+            CombineEntries()
         End Sub
 
-        Private Sub OnCheckItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnReset.ItemClick
+        Private Sub OnResetItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barBtnReset.ItemClick
             ResetAllControls()
         End Sub
 
-        Private Sub OnCheckAltItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditReset.ItemClick
+        Private Sub OnEditResetItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditReset.ItemClick
             ResetAllControls()
         End Sub
 
-        Private Sub OnAboutItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditCopy.ItemClick
-            CopySelectedText()
+        Private Sub OnEditCopyItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barEditCopy.ItemClick
+            CopyFocusedText()
         End Sub
 
         Private Sub OnSettingsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
@@ -117,7 +117,7 @@ Namespace MobileAdapterTool
             My.Forms.Settings.ShowDialog()
         End Sub
 
-        Private Sub OnAltOptionsItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barHelpAbout.ItemClick
+        Private Sub OnAboutItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles barHelpAbout.ItemClick
             My.Forms.AboutBox1.ShowDialog()
         End Sub
 
@@ -150,8 +150,8 @@ Namespace MobileAdapterTool
             Help.ShowHelp(Me.Parent, Application.StartupPath & StringTable.GetString(9838))
         End Sub
 
-        Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles tsmiCut.Click
-            SelectFocusedText()
+        Private Sub OnCutClick(ByVal sender As Object, ByVal e As EventArgs) Handles tsmiCut.Click
+            CutFocusedText()
         End Sub
 
         Private Sub UpdateLicenseState()
@@ -171,7 +171,7 @@ Namespace MobileAdapterTool
         Private Sub OnPlaceholderEvent(ByVal sender As Object, ByVal e As EventArgs)
         End Sub
 
-        Private Sub OnBrowseSourceClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnCompatBrowser.Click
+        Private Sub OnBrowseCompatBrowserClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnCompatBrowser.Click
             Dim dialog As New OpenFileDialog()
             Try
                 dialog.Filter = StringTable.GetString(9887)
@@ -188,7 +188,7 @@ Namespace MobileAdapterTool
             End Try
         End Sub
 
-        Private Sub OnBrowseTargetClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnWebConfig.Click
+        Private Sub OnBrowseWebConfigClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnWebConfig.Click
             Dim dialog As New OpenFileDialog()
             Try
                 dialog.Filter = StringTable.GetString(10066)
@@ -203,7 +203,7 @@ Namespace MobileAdapterTool
             End Try
         End Sub
 
-        Private Sub OnReplaceSourceClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnInsertCompatBrowser.Click
+        Private Sub OnInsertCompatBrowserClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnInsertCompatBrowser.Click
             ' Blank or whitespace-only text is refused before the file is read. When text passes,
             ' it is inserted untrimmed.
             If Compat.Text.Trim() = "" Then
@@ -220,7 +220,7 @@ Namespace MobileAdapterTool
             End Try
         End Sub
 
-        Private Sub OnReplaceTargetClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnInsertWebConfig.Click
+        Private Sub OnInsertWebConfigClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnInsertWebConfig.Click
             If Safe.Text.Trim() = "" Then
                 StatusItem.Caption = StringTable.GetString(10219)
                 Return
@@ -269,13 +269,13 @@ Namespace MobileAdapterTool
         Private Sub OnNoOpEvent(ByVal sender As Object, ByVal e As EventArgs)
         End Sub
 
-        Private Sub OnSourceCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkCompatBrowser.CheckedChanged
+        Private Sub OnCompatBrowserCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkCompatBrowser.CheckedChanged
             ' The change button is usable only while the box is ticked, and the box itself only
             ' becomes enabled after a file is picked through browse.
             btnInsertCompatBrowser.Enabled = chkCompatBrowser.Checked
         End Sub
 
-        Private Sub OnTargetCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkWebConfig.CheckedChanged
+        Private Sub OnWebConfigCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkWebConfig.CheckedChanged
             btnInsertWebConfig.Enabled = chkWebConfig.Checked
         End Sub
 
