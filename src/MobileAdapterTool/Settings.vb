@@ -47,7 +47,6 @@ Public Class Settings
         SplashScreenCheck.Checked = My.Settings.ShowSplashScreen
         UseDefaultPathCheck.Checked = My.Settings.UseDefaultPath
 
-        sDfltPth = My.Settings.DefaultPath
         DefaultPathText.ToolTipTitle = "Default Path"
         DefaultPathText.ToolTip = sDfltPth
         DefaultPathText.Text = sDfltPth
@@ -97,7 +96,7 @@ Public Class Settings
         End If
     End Sub
 
-    Private Sub XtraGroupBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles OptionsGroup.Paint
+    Private Sub OptionsGroup_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles OptionsGroup.Paint
 
     End Sub
 
